@@ -829,7 +829,7 @@ Public Class FrmMigMenu
             ' MigAlarmView writes UCase(STR_NO) into alarm cells with no alarm; any other text
             ' opens the decoded alarm for the row.
             If Not ((DGV_Mig.CurrentCell.Value) = UCase(STR_NO(MIG_SettingValue.Type_Language))) Then
-                Dim Alarm As String = DecodeAlarm(CInt(MIG_StrRowDataFilter(e.RowIndex, 15)), Strings.LSet(MIG_StrRowDataDGV(e.RowIndex, 2), 6))
+                Dim Alarm As String = MModuleMig.DecodeAlarm(CInt(MIG_StrRowDataFilter(e.RowIndex, 15)), Strings.LSet(MIG_StrRowDataDGV(e.RowIndex, 2), 6))
 
                 MessageBox.Show(Alarm,
                                            UCase(STR_ALARM(MIG_SettingValue.Type_Language)),
@@ -1128,7 +1128,7 @@ Public Class FrmMigMenu
                                 ' from the StrCode functions applied to the stored codes. Other
                                 ' cells use Value.ToString, which throws if a cell has no value.
                                 If MIG_ValueDataDGV.nCol = 8 Then
-                                    .Cells(nRowExcel + 1, MIG_ValueDataDGV.nCol + 1) = StrCodeProcess(MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, 8), False)     'PROCESS
+                                    .Cells(nRowExcel + 1, MIG_ValueDataDGV.nCol + 1) = MModuleMig.StrCodeProcess(MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, 8), False)     'PROCESS
                                 ElseIf MIG_ValueDataDGV.nCol = 9 Then
                                     .Cells(nRowExcel + 1, MIG_ValueDataDGV.nCol + 1) = StrCodeMaterial(MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, 9), False)   'MATERIAL
                                 ElseIf MIG_ValueDataDGV.nCol = 10 Then
@@ -1136,9 +1136,9 @@ Public Class FrmMigMenu
                                 ElseIf MIG_ValueDataDGV.nCol = 11 Then
                                     .Cells(nRowExcel + 1, MIG_ValueDataDGV.nCol + 1) = StrCodeGas(MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, 11), MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, 2), False)       'GAS
                                 ElseIf MIG_ValueDataDGV.nCol = 12 Then
-                                    .Cells(nRowExcel + 1, MIG_ValueDataDGV.nCol + 1) = StrCodeModality(MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, 12), False)       'MODALITY
+                                    .Cells(nRowExcel + 1, MIG_ValueDataDGV.nCol + 1) = MModuleMig.StrCodeModality(MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, 12), False)       'MODALITY
                                 ElseIf MIG_ValueDataDGV.nCol = 16 Then
-                                    .Cells(nRowExcel + 1, MIG_ValueDataDGV.nCol + 1) = StrCodeTorch(MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, 16), MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, 18), MIG_ValueDataDGV.nRow, False)     'TORCH
+                                    .Cells(nRowExcel + 1, MIG_ValueDataDGV.nCol + 1) = MModuleMig.StrCodeTorch(MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, 16), MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, 18), MIG_ValueDataDGV.nRow, False)     'TORCH
                                 Else
                                     .Cells(nRowExcel + 1, MIG_ValueDataDGV.nCol + 1) = DGV_Mig.Rows(MIG_ValueDataDGV.nRow).Cells(MIG_ValueDataDGV.nCol).Value.ToString
                                 End If

@@ -274,12 +274,12 @@ Partial Public Class FrmMigSummaryData
         TB_EndTime.Text = Mid(Temp_EndTime, 1, 8)
         TB_Jobs.Text = Temp_CodeJobSelected
 
-        PB_Process1.Image = ImgCodeProcess(MIG_StrProcessCode(0), True)
-        PB_Process2.Image = ImgCodeProcess(MIG_StrProcessCode(1), True)
-        PB_Process3.Image = ImgCodeProcess(MIG_StrProcessCode(2), True)
-        PB_Process4.Image = ImgCodeProcess(MIG_StrProcessCode(3), True)
-        PB_Process5.Image = ImgCodeProcess(MIG_StrProcessCode(4), True)
-        PB_Process6.Image = ImgCodeProcess(MIG_StrProcessCode(5), True)
+        PB_Process1.Image = MModuleMig.ImgCodeProcess(MIG_StrProcessCode(0), True)
+        PB_Process2.Image = MModuleMig.ImgCodeProcess(MIG_StrProcessCode(1), True)
+        PB_Process3.Image = MModuleMig.ImgCodeProcess(MIG_StrProcessCode(2), True)
+        PB_Process4.Image = MModuleMig.ImgCodeProcess(MIG_StrProcessCode(3), True)
+        PB_Process5.Image = MModuleMig.ImgCodeProcess(MIG_StrProcessCode(4), True)
+        PB_Process6.Image = MModuleMig.ImgCodeProcess(MIG_StrProcessCode(5), True)
 
         PB_Material1.Image = ImgCodeMaterial(MIG_StrMaterialCode(0), True)
         PB_Material2.Image = ImgCodeMaterial(MIG_StrMaterialCode(1), True)

@@ -389,12 +389,12 @@ Partial Public Class FrmTigMenu
             ' "10:15:03.0" and record "10:17:20.5" the elapsed time is 37040 - 36903 = 137 s.
             TIG_ValueData.TimeJobSec = TimeSpan.Parse(TIG_ValueData.TimeEnd).TotalSeconds - TimeSpan.Parse(TIG_ValueData.TimeStart).TotalSeconds
             TIG_StrRowData(TIG_ValueData.nRow, 18) = CStr(TIG_ValueData.TimeJobSec)
-            TIG_ValueData.GasLiter = CodeGasFlow()
+            TIG_ValueData.GasLiter = MModuleTig.CodeGasFlow()
             ' Each record stands for half a second. If CodeGasFlow returns 12, the record adds 12
             ' / 60 * 0.5 = 0.1.
             TIG_ValueData.GasLiter = (TIG_ValueData.GasLiter / 60) * 0.5  '2 sample per sec sample
             TIG_StrRowData(TIG_ValueData.nRow, 20) = String.Format("{0:f6}", TIG_ValueData.GasLiter)
-            TIG_ValueData.GasPrice = CodeGasPrice()
+            TIG_ValueData.GasPrice = MModuleTig.CodeGasPrice()
             TIG_ValueData.GasPrice = TIG_ValueData.GasLiter * TIG_ValueData.GasPrice
             TIG_StrRowData(TIG_ValueData.nRow, 21) = String.Format("{0:f6}", TIG_ValueData.GasPrice)
             TIG_ValueData.Vout = CDbl(TIG_StrRowData(TIG_ValueData.nRow, 9))
@@ -675,7 +675,7 @@ Partial Public Class FrmTigMenu
             Else
                 Dim Tmp_TitleSTR As String = UCase(STR_ALARM(TIG_SettingValue.Type_Language))
                 ' LSet pads or cuts the firmware text to 6 characters.
-                Dim Tmp_MgsStr As String = DecodeAlarm(TIG_StrRowDataFilter(e.RowIndex, 14), LSet(TIG_StrRowDataDGV(e.RowIndex, 2), 6))
+                Dim Tmp_MgsStr As String = MModuleTig.DecodeAlarm(TIG_StrRowDataFilter(e.RowIndex, 14), LSet(TIG_StrRowDataDGV(e.RowIndex, 2), 6))
                 MessageBox.Show(Tmp_MgsStr, Tmp_TitleSTR, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End If
         ElseIf e.ColumnIndex = 1 And e.RowIndex >= 0 Then
@@ -914,15 +914,15 @@ Partial Public Class FrmTigMenu
                             ' Columns 8-13 are image columns in the grid, so their text is built
                             ' from the codes kept in TIG_StrRowDataDGV.
                             If TIG_ValueDataDGV.nCol = 8 Then
-                                oSheet.Cells(nCountRow + 1, TIG_ValueDataDGV.nCol + 1).value = StrCodeProcess(TIG_StrRowDataDGV(TIG_ValueDataDGV.nRow, 8), False)
+                                oSheet.Cells(nCountRow + 1, TIG_ValueDataDGV.nCol + 1).value = MModuleTig.StrCodeProcess(TIG_StrRowDataDGV(TIG_ValueDataDGV.nRow, 8), False)
                             ElseIf TIG_ValueDataDGV.nCol = 9 Then
                                 oSheet.Cells(nCountRow + 1, TIG_ValueDataDGV.nCol + 1).value = StrCodeWeldingType(TIG_StrRowDataDGV(TIG_ValueDataDGV.nRow, 9), False)
                             ElseIf TIG_ValueDataDGV.nCol = 10 Then
                                 oSheet.Cells(nCountRow + 1, TIG_ValueDataDGV.nCol + 1).value = StrCodeWaveformPolarity(TIG_StrRowDataDGV(TIG_ValueDataDGV.nRow, 10), TIG_StrRowDataDGV(TIG_ValueDataDGV.nRow, 9), False)
                             ElseIf TIG_ValueDataDGV.nCol = 11 Then
-                                oSheet.Cells(nCountRow + 1, TIG_ValueDataDGV.nCol + 1).value = StrCodeModality(TIG_StrRowDataDGV(TIG_ValueDataDGV.nRow, 11), TIG_StrRowDataDGV(TIG_ValueDataDGV.nRow, 8), False)
+                                oSheet.Cells(nCountRow + 1, TIG_ValueDataDGV.nCol + 1).value = MModuleTig.StrCodeModality(TIG_StrRowDataDGV(TIG_ValueDataDGV.nRow, 11), TIG_StrRowDataDGV(TIG_ValueDataDGV.nRow, 8), False)
                             ElseIf TIG_ValueDataDGV.nCol = 12 Then
-                                oSheet.Cells(nCountRow + 1, TIG_ValueDataDGV.nCol + 1).value = StrCodeTorch(TIG_StrRowDataDGV(TIG_ValueDataDGV.nRow, 12), False)
+                                oSheet.Cells(nCountRow + 1, TIG_ValueDataDGV.nCol + 1).value = MModuleTig.StrCodeTorch(TIG_StrRowDataDGV(TIG_ValueDataDGV.nRow, 12), False)
                             ElseIf TIG_ValueDataDGV.nCol = 13 Then
                                 oSheet.Cells(nCountRow + 1, TIG_ValueDataDGV.nCol + 1).value = StrCodeRemote(TIG_StrRowDataDGV(TIG_ValueDataDGV.nRow, 13), False)
                             Else

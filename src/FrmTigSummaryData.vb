@@ -539,12 +539,12 @@ Public Class FrmTigSummaryData
         TB_EndTime.Text = Mid(W4_EndTime, 1, 8)
         TB_Jobs.Text = TimeCounter
 
-        PB_Process1.Image = ImgCodeProcess(TIG_StrProcessCode(0), True)
-        PB_Process2.Image = ImgCodeProcess(TIG_StrProcessCode(1), True)
-        PB_Process3.Image = ImgCodeProcess(TIG_StrProcessCode(2), True)
-        PB_Process4.Image = ImgCodeProcess(TIG_StrProcessCode(3), True)
-        PB_Process5.Image = ImgCodeProcess(TIG_StrProcessCode(4), True)
-        PB_Process6.Image = ImgCodeProcess(TIG_StrProcessCode(5), True)
+        PB_Process1.Image = MModuleTig.ImgCodeProcess(TIG_StrProcessCode(0), True)
+        PB_Process2.Image = MModuleTig.ImgCodeProcess(TIG_StrProcessCode(1), True)
+        PB_Process3.Image = MModuleTig.ImgCodeProcess(TIG_StrProcessCode(2), True)
+        PB_Process4.Image = MModuleTig.ImgCodeProcess(TIG_StrProcessCode(3), True)
+        PB_Process5.Image = MModuleTig.ImgCodeProcess(TIG_StrProcessCode(4), True)
+        PB_Process6.Image = MModuleTig.ImgCodeProcess(TIG_StrProcessCode(5), True)
 
         PB_WeldingType1.Image = ImgCodeWeldingType(TIG_StrWeldingTypeCode(0), True)
         PB_WeldingType2.Image = ImgCodeWeldingType(TIG_StrWeldingTypeCode(1), True)

@@ -1,4 +1,5 @@
 Module MBMPChargeTIG
+    Private Const length As Integer = 1
     ''' <summary>
     ''' Each of the three arrays holds length bitmaps, indexed 0 to length - 1.
     ''' </summary>

@@ -2,7 +2,7 @@ Module MModule
 
     Public Function FormatNumDecimal(ByRef Value As Double, ByRef MaxDecimal As Byte) As String
         'Local Variable
-        Dim MyNumb As Double = FormatNumber(Value, 6)
+        Dim MyNumb As Double = FormatNumber(Value, 6, GroupDigits:=TriState.False)
         Dim StrNumb As String
         Dim TmpLen As Integer = Len(CStr(MyNumb))
         Dim TMPINStr As Integer = InStr(CStr(MyNumb), ",")

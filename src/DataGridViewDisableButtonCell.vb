@@ -1,0 +1,6 @@
+''' <summary>
+''' The cell template of DataGridViewDisableButtonColumn.
+''' </summary>
+Public Class DataGridViewDisableButtonCell
+    Inherits DataGridViewButtonCell
+End Class
