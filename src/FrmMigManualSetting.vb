@@ -71,6 +71,34 @@ Public Class FrmMigManualSetting
 
     End Sub
 
+
+    ''' <summary>
+    ''' Applies the chosen material, wire and gas (row + 1) to the selected manual-process jobs
+    ''' (10 or 20) of the filter table, computes their wire and gas values again and refreshes the
+    ''' menu, which keeps the edited filter rows and clears the selection.
+    ''' </summary>
+    Private Sub btnConfirmation_Click(sender As Object, e As EventArgs)
+
+        For Row As Integer = 0 To MIG_ValueDataFilter.MaxRows - 1
+            If MIG_StrRowDataFilter(Row, 29) = CStr(True) And (MIG_StrRowDataFilter(Row, 4) = CStr(10) Or MIG_StrRowDataFilter(Row, 4) = CStr(20)) Then
+                MIG_StrRowDataFilter(Row, 5) = CStr(MIG_ManualSetting.SelectMaterial + 1)
+                MIG_StrRowDataFilter(Row, 6) = CStr(MIG_ManualSetting.SelectWire + 1)
+                MIG_StrRowDataFilter(Row, 7) = CStr(MIG_ManualSetting.SelectGas + 1)
+                FrmMigMenu.FrmMigMenu_StrRowData_AddWireGasValues(MIG_StrRowDataFilter, Row)
+            End If
+        Next
+
+        ' The update clears every selection, so the counters restart as after opening a file.
+        MIG_ManualSetting.nSelectProcessManual = 0
+        MIG_ManualSetting.nSelectProcessNoManual = 0
+        MIG_ValueDataDGV.JobsNumberSelected = 0
+        MIG_ValueDataDGV.DataWeldingTmp = String.Empty
+        FrmMigMenu.MSB_MigManualSetting.Enabled = False
+        FrmMigMenu.FrmMigMenu_Update(True, True)
+
+        Me.Close()
+
+    End Sub
     Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnBack.Click
 
         Me.Close()

@@ -139,9 +139,9 @@ Public Class FrmMigMenu
 
 
         ' Stays off until MigNumberSelectItem sees a selection made only of manual-process jobs.
-        TSM_MigManualSetting.Enabled = False
-        TSM_MigSummaryData.Enabled = True
-        TSM_MigGraphic.Enabled = True
+        MSB_MigManualSetting.Enabled = False
+        MSB_SummaryData.Enabled = True
+        MSB_Graphic.Enabled = True
         DGV_Mig.Enabled = True
 
     End Sub
@@ -489,6 +489,58 @@ Public Class FrmMigMenu
         End If
     End Sub
 
+    ''' <summary>
+    ''' Per raw row: 17 job start, 18 this row's time, 19 seconds since the job start, then the
+    ''' wire and gas values (21-25), the energy in watt-seconds (26), its price (27) and the work
+    ''' price (28) of the 0.5 s sample.
+    ''' </summary>
+    Private Sub FrmMigMenu_StrRowData_AddValues()
+        MIG_ValueData.nJob = 0
+
+        For MIG_ValueData.nRow = 0 To MIG_ValueData.MaxRows - 1
+            If CInt(MIG_StrRowData(MIG_ValueData.nRow, 0)) = 0 Then
+                MIG_ValueData.nJob += 1
+                MIG_ValueData.TimeStart = MIG_StrRowData(MIG_ValueData.nRow, 3)
+            End If
+
+            MIG_StrRowData(MIG_ValueData.nRow, 17) = MIG_ValueData.TimeStart
+            MIG_StrRowData(MIG_ValueData.nRow, 18) = MIG_StrRowData(MIG_ValueData.nRow, 3)
+            MIG_ValueData.TimeEnd = MIG_StrRowData(MIG_ValueData.nRow, 3).Substring(0, 8)
+            MIG_ValueData.TimeJobSec = TimeSpan.Parse(MIG_ValueData.TimeEnd).TotalSeconds - TimeSpan.Parse(MIG_ValueData.TimeStart).TotalSeconds
+            MIG_StrRowData(MIG_ValueData.nRow, 19) = CStr(MIG_ValueData.TimeJobSec)
+
+            FrmMigMenu_StrRowData_AddWireGasValues(MIG_StrRowData, MIG_ValueData.nRow)
+
+            ' Volts (column 11) times amps (column 10) over the 0.5 s sample give watt-seconds.
+            MIG_ValueData.Vout = CDbl(MIG_StrRowData(MIG_ValueData.nRow, 11))
+            MIG_ValueData.Iout = CDbl(MIG_StrRowData(MIG_ValueData.nRow, 10))
+            MIG_ValueData.EnergyWattSec = (MIG_ValueData.Vout * MIG_ValueData.Iout) * TIME_STEP_WELDING
+            MIG_StrRowData(MIG_ValueData.nRow, 26) = String.Format("{0:f6}", MIG_ValueData.EnergyWattSec)
+            MIG_ValueData.EnergyPriceWatt = (MIG_SettingValue.Price_Energy / 3600) / 1000 * MIG_ValueData.EnergyWattSec
+            MIG_StrRowData(MIG_ValueData.nRow, 27) = String.Format("{0:f6}", MIG_ValueData.EnergyPriceWatt)
+            MIG_ValueData.WorkPrice = (MIG_SettingValue.Price_Work / 3600) * TIME_STEP_WELDING
+            MIG_StrRowData(MIG_ValueData.nRow, 28) = String.Format("{0:f6}", MIG_ValueData.WorkPrice)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Wire and gas of one row of Data from its material, wire and gas codes (columns 5-7): 21
+    ''' wire metres in the 0.5 s sample (column 9 is m/min), 22 wire weight, 23 wire price, 24 gas
+    ''' litres, 25 gas price. The gas codes read the firmware of filter row Row, so the filter
+    ''' rows get their own values again once the filter table holds them.
+    ''' </summary>
+    Public Sub FrmMigMenu_StrRowData_AddWireGasValues(Data(,) As String, Row As Integer)
+        Dim Meter As Double = CDbl(Data(Row, 9)) / 60 * TIME_STEP_WELDING
+        Data(Row, 21) = String.Format("{0:f6}", Meter)
+        ' Section in mm2 times length in mm gives mm3, and the specific weight is in kg/dm3.
+        Dim Weight As Double = Pi * (CodeWireDiameter(Data(Row, 6)) / 2) ^ 2 * (Meter * 1000) / 1000000 * CodeWireSpecificWeight(Data(Row, 5))
+        Data(Row, 22) = String.Format("{0:f6}", Weight)
+        Data(Row, 23) = String.Format("{0:f6}", Weight * CodeWirePrice(Data(Row, 5)))
+        Dim Liter As Double = MModuleMig.CodeGasFlow(Data(Row, 7), Row) / 60 * TIME_STEP_WELDING
+        Data(Row, 24) = String.Format("{0:f6}", Liter)
+        Data(Row, 25) = String.Format("{0:f6}", Liter * MModuleMig.CodeGasPrice(Data(Row, 7), Row))
+    End Sub
+
     Private Sub FrmMigMenu_StrRowData_AddJobTime()
         'Switch To Id::FrmMigMain
         Dim DataWeldingEnd As Boolean = False
@@ -547,6 +599,8 @@ Public Class FrmMigMenu
                         End If
                     End If
                 Next
+                ' The copied row now holds its firmware where the gas codes read it.
+                If MIG_UpdateStrRowData.UpdateProcessJob = False Then FrmMigMenu_StrRowData_AddWireGasValues(MIG_StrRowDataFilter, MIG_ValueDataFilter.nRow)
                 MIG_ValueDataFilter.nRow += 1
             End If
         Next
@@ -761,14 +815,34 @@ Public Class FrmMigMenu
 
     End Sub
 
+    ''' <summary>
+    ''' One grid row per MIG_StrRowDataDGV row, in order; grid columns 18-25 show array columns
+    ''' 19-26. ImgCodeProcess and ImgCodeTorch read MIG_ValueDataDGV.nRow.
+    ''' </summary>
+    Private Sub FrmMigMenu_DGV_Create()
+        DGV_Mig.Rows.Clear()
+        For MIG_ValueDataDGV.nRow = 0 To MIG_ValueDataDGV.MaxRows - 1
+            Dim R As Integer = MIG_ValueDataDGV.nRow
+            DGV_Mig.Rows.Add(MIG_StrRowDataDGV(R, 0), MIG_StrRowDataDGV(R, 1) = CStr(True), MIG_StrRowDataDGV(R, 2), MIG_StrRowDataDGV(R, 3),
+                             MIG_StrRowDataDGV(R, 4), MIG_StrRowDataDGV(R, 5), MIG_StrRowDataDGV(R, 6), MIG_StrRowDataDGV(R, 7),
+                             MModuleMig.ImgCodeProcess(MIG_StrRowDataDGV(R, 8), False), ImgCodeMaterial(MIG_StrRowDataDGV(R, 9), False),
+                             ImgCodeWire(MIG_StrRowDataDGV(R, 10), False), ImgCodeGas(MIG_StrRowDataDGV(R, 11), MIG_StrRowDataDGV(R, 2), False),
+                             MModuleMig.ImgCodeModality(MIG_StrRowDataDGV(R, 12), False), MIG_StrRowDataDGV(R, 13), MIG_StrRowDataDGV(R, 14),
+                             MIG_StrRowDataDGV(R, 15), MModuleMig.ImgCodeTorch(MIG_StrRowDataDGV(R, 16), MIG_StrRowDataDGV(R, 18), R, False), "",
+                             MIG_StrRowDataDGV(R, 19), MIG_StrRowDataDGV(R, 20), MIG_StrRowDataDGV(R, 21), MIG_StrRowDataDGV(R, 22),
+                             MIG_StrRowDataDGV(R, 23), MIG_StrRowDataDGV(R, 24), MIG_StrRowDataDGV(R, 25), MIG_StrRowDataDGV(R, 26))
+            MigAlarmView(MIG_StrRowDataDGV(R, 17), R)
+        Next
+    End Sub
+
     Public Sub FrmMigMenu_CheckLanguage()
-        TSM_MigOpen.Text = STR_OPEN(MIG_SettingValue.Type_Language)
-        TSM_MigSetting.Text = STR_SETTING(MIG_SettingValue.Type_Language)
-        TSM_MigGraphic.Text = STR_GRAPHIC(MIG_SettingValue.Type_Language)
-        TSM_MigSummaryData.Text = STR_SUMMARY_DATA(MIG_SettingValue.Type_Language)
-        TSM_MigManualSetting.Text = STR_MIG_MANUAL_SETTING(MIG_SettingValue.Type_Language)
-        TSM_MigInfo.Text = STR_INFO(MIG_SettingValue.Type_Language)
-        TSM_MigClose.Text = STR_CLOSE(MIG_SettingValue.Type_Language)
+        MSB_Open.Text = STR_OPEN(MIG_SettingValue.Type_Language)
+        MSB_Setting.Text = STR_SETTING(MIG_SettingValue.Type_Language)
+        MSB_Graphic.Text = STR_GRAPHIC(MIG_SettingValue.Type_Language)
+        MSB_SummaryData.Text = STR_SUMMARY_DATA(MIG_SettingValue.Type_Language)
+        MSB_MigManualSetting.Text = STR_MIG_MANUAL_SETTING(MIG_SettingValue.Type_Language)
+        MSB_Info.Text = STR_INFO(MIG_SettingValue.Type_Language)
+        MSB_Close.Text = STR_CLOSE(MIG_SettingValue.Type_Language)
 
         ' These indexes must match the designer order of the DGV_Mig columns; column 2 keeps its
         ' designer header.
@@ -829,7 +903,7 @@ Public Class FrmMigMenu
             ' MigAlarmView writes UCase(STR_NO) into alarm cells with no alarm; any other text
             ' opens the decoded alarm for the row.
             If Not ((DGV_Mig.CurrentCell.Value) = UCase(STR_NO(MIG_SettingValue.Type_Language))) Then
-                Dim Alarm As String = MModuleMig.DecodeAlarm(CInt(MIG_StrRowDataFilter(e.RowIndex, 15)), Strings.LSet(MIG_StrRowDataDGV(e.RowIndex, 2), 6))
+                Dim Alarm As String = MModuleMig.DecodeAlarm(CInt(MIG_StrRowDataDGV(e.RowIndex, 17)), Strings.LSet(MIG_StrRowDataDGV(e.RowIndex, 2), 6))
 
                 MessageBox.Show(Alarm,
                                            UCase(STR_ALARM(MIG_SettingValue.Type_Language)),
@@ -897,11 +971,11 @@ Public Class FrmMigMenu
             End If
 
             If MIG_ManualSetting.nSelectProcessNoManual > 0 Then
-                TSM_MigManualSetting.Enabled = False
+                MSB_MigManualSetting.Enabled = False
             ElseIf MIG_ManualSetting.nSelectProcessManual > 0 Then
-                TSM_MigManualSetting.Enabled = True
+                MSB_MigManualSetting.Enabled = True
             Else
-                TSM_MigManualSetting.Enabled = False
+                MSB_MigManualSetting.Enabled = False
             End If
             If MIG_ValueDataDGV.JobsNumberSelected > 0 Then
                 MIG_ValueDataDGV.JobsNumberSelected -= 1
@@ -956,11 +1030,11 @@ Public Class FrmMigMenu
                 End If
 
                 If MIG_ManualSetting.nSelectProcessNoManual > 0 Then
-                    TSM_MigManualSetting.Enabled = False
+                    MSB_MigManualSetting.Enabled = False
                 ElseIf MIG_ManualSetting.nSelectProcessManual > 0 Then
-                    TSM_MigManualSetting.Enabled = True
+                    MSB_MigManualSetting.Enabled = True
                 Else
-                    TSM_MigManualSetting.Enabled = False
+                    MSB_MigManualSetting.Enabled = False
                 End If
                 MIG_ValueDataDGV.JobsNumberSelected += 1
             Else

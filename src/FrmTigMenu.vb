@@ -107,8 +107,8 @@ Partial Public Class FrmTigMenu
         TIG_ValueDataDGV.DataWeldingTmp = String.Empty
     End Sub
     Private Sub FrmTigMenu_InitObject()
-        MSB_SummaryData.Enabled = True
-        MSB_Graphic.Enabled = True
+        MSB_SummaryDataTig.Enabled = True
+        MSB_GraphicTig.Enabled = True
         DGV_Tig.Enabled = True
     End Sub
 
@@ -617,17 +617,37 @@ Partial Public Class FrmTigMenu
     End Sub
 
     ''' <summary>
+    ''' One grid row per TIG_StrRowDataDGV row, in order; grid columns 15-20 show array columns
+    ''' 16-21.
+    ''' </summary>
+    Private Sub FrmTigMenu_DGV_Create()
+        DGV_Tig.Rows.Clear()
+        For TIG_ValueDataDGV.nRow = 0 To TIG_ValueDataDGV.MaxRows - 1
+            Dim R As Integer = TIG_ValueDataDGV.nRow
+            DGV_Tig.Rows.Add(TIG_StrRowDataDGV(R, 0), TIG_StrRowDataDGV(R, 1) = CStr(True), TIG_StrRowDataDGV(R, 2), TIG_StrRowDataDGV(R, 3),
+                             TIG_StrRowDataDGV(R, 4), TIG_StrRowDataDGV(R, 5), TIG_StrRowDataDGV(R, 6), TIG_StrRowDataDGV(R, 7),
+                             MModuleTig.ImgCodeProcess(TIG_StrRowDataDGV(R, 8), False), ImgCodeWeldingType(TIG_StrRowDataDGV(R, 9), False),
+                             ImgCodeWaveformPolarity(TIG_StrRowDataDGV(R, 10), TIG_StrRowDataDGV(R, 9), False),
+                             MModuleTig.ImgCodeModality(TIG_StrRowDataDGV(R, 11), TIG_StrRowDataDGV(R, 8), False),
+                             MModuleTig.ImgCodeTorch(TIG_StrRowDataDGV(R, 12), False), ImgCodeRemote(TIG_StrRowDataDGV(R, 13), False), "",
+                             TIG_StrRowDataDGV(R, 16), TIG_StrRowDataDGV(R, 17), TIG_StrRowDataDGV(R, 18), TIG_StrRowDataDGV(R, 19),
+                             TIG_StrRowDataDGV(R, 20), TIG_StrRowDataDGV(R, 21))
+            TigAlarmView(TIG_StrRowDataDGV(R, 14), R)
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Column indices follow the order of Columns.AddRange in the designer. The export (0-20),
     ''' TigAlarmView (14) and the click handlers (1, 14) use the same numbers. Column 2 keeps its
     ''' designer header.
     ''' </summary>
     Public Sub FrmTigMenu_CheckLanguage()
-        MSB_Open.Text = STR_OPEN(TIG_SettingValue.Type_Language)
-        MSB_Setting.Text = STR_SETTING(TIG_SettingValue.Type_Language)
-        MSB_Graphic.Text = STR_GRAPHIC(TIG_SettingValue.Type_Language)
-        MSB_SummaryData.Text = STR_SUMMARY_DATA(TIG_SettingValue.Type_Language)
-        MSB_Info.Text = STR_INFO(TIG_SettingValue.Type_Language)
-        MSB_Close.Text = STR_CLOSE(TIG_SettingValue.Type_Language)
+        MSB_OpenTig.Text = STR_OPEN(TIG_SettingValue.Type_Language)
+        MSB_SettingTig.Text = STR_SETTING(TIG_SettingValue.Type_Language)
+        MSB_GraphicTig.Text = STR_GRAPHIC(TIG_SettingValue.Type_Language)
+        MSB_SummaryDataTig.Text = STR_SUMMARY_DATA(TIG_SettingValue.Type_Language)
+        MSB_InfoTig.Text = STR_INFO(TIG_SettingValue.Type_Language)
+        MSB_CloseTig.Text = STR_CLOSE(TIG_SettingValue.Type_Language)
         '  Create DGV
         DGV_Tig.Columns(0).HeaderText = UCase(STR_JOB(TIG_SettingValue.Type_Language))
         DGV_Tig.Columns(1).HeaderText = UCase(STR_SELECTION(TIG_SettingValue.Type_Language))
@@ -675,7 +695,7 @@ Partial Public Class FrmTigMenu
             Else
                 Dim Tmp_TitleSTR As String = UCase(STR_ALARM(TIG_SettingValue.Type_Language))
                 ' LSet pads or cuts the firmware text to 6 characters.
-                Dim Tmp_MgsStr As String = MModuleTig.DecodeAlarm(TIG_StrRowDataFilter(e.RowIndex, 14), LSet(TIG_StrRowDataDGV(e.RowIndex, 2), 6))
+                Dim Tmp_MgsStr As String = MModuleTig.DecodeAlarm(TIG_StrRowDataDGV(e.RowIndex, 14), LSet(TIG_StrRowDataDGV(e.RowIndex, 2), 6))
                 MessageBox.Show(Tmp_MgsStr, Tmp_TitleSTR, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End If
         ElseIf e.ColumnIndex = 1 And e.RowIndex >= 0 Then
