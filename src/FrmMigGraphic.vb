@@ -251,7 +251,7 @@ Public Class FrmMigGraphic
             XItemEndJob(nJump) = Nothing
         Next
 
-        For i As Integer = 0 To MIG_ValueData.MaxRows - 1
+        For i As Integer = 0 To MIG_ValueDataFilter.MaxRows - 1
             If MIG_StrRowDataFilter(i, 29) = True Then
 
                 ' Column 4 equal to 30 or 31 on any kept row disables the wire feed speed box for
@@ -374,7 +374,7 @@ Public Class FrmMigGraphic
         '################## SERIE SALDABURA CORRENTE ###############################################
         If CB_Current.Checked = True Then
 
-            For i As Integer = 0 To MIG_ValueData.MaxRows - 1
+            For i As Integer = 0 To MIG_ValueDataFilter.MaxRows - 1
                 If MIG_StrRowDataFilter(i, 29) = True Then
                     Value = MIG_StrRowDataFilter(i, 10)
 
@@ -413,7 +413,7 @@ Public Class FrmMigGraphic
         '################## SERIE TENSIONE DI SALDATURA ###############################################
         If CB_Voltage.Checked = True Then
 
-            For i As Integer = 0 To MIG_ValueData.MaxRows - 1
+            For i As Integer = 0 To MIG_ValueDataFilter.MaxRows - 1
                 If MIG_StrRowDataFilter(i, 29) = True Then
                     Value = MIG_StrRowDataFilter(i, 11)
 
@@ -455,7 +455,7 @@ Public Class FrmMigGraphic
         '################## SERIE VELOCITA' SALDATURA ###############################################
         If CB_WireFeedSpeed.Checked = True Then
 
-            For i As Integer = 0 To MIG_ValueData.MaxRows - 1
+            For i As Integer = 0 To MIG_ValueDataFilter.MaxRows - 1
                 If MIG_StrRowDataFilter(i, 29) = True Then
                     Value = MIG_StrRowDataFilter(i, 9)
                     If MIG_SettingValue.Type_Measure = 1 Then

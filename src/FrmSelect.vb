@@ -13,7 +13,8 @@ Public Class FrmSelect
 
     Private Sub FrmSelect_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Closing this screen exits the whole application, including any menu form opened from it.
-        Application.Exit()
+        ' Application.Exit closes this form again; that second closing must not exit once more.
+        If e.CloseReason <> CloseReason.ApplicationExitCall Then Application.Exit()
     End Sub
 
     Private Sub MSB_Mig_MouseMove(sender As Object, e As MouseEventArgs) Handles MSB_Mig.MouseMove

@@ -256,7 +256,7 @@ Public Class FrmTigGraphic
             XItemStartJob(i) = 0
             XItemEndJob(i) = 0
         Next
-        For x As Integer = 0 To MVariablesTig.TIG_ValueData.MaxRows - 1
+        For x As Integer = 0 To MVariablesTig.TIG_ValueDataFilter.MaxRows - 1
             If CBool(MVariablesTig.TIG_StrRowDataFilter(x, 25)) = True Then
                 If flagstart = False Then
                     flagstart = True
@@ -344,7 +344,7 @@ Public Class FrmTigGraphic
         '·······················································
         ' B. Calculate Y-Max value to set the vertical scale
         If CB_Current.Checked Then
-            For i As Integer = 0 To MVariablesTig.TIG_ValueData.MaxRows - 1
+            For i As Integer = 0 To MVariablesTig.TIG_ValueDataFilter.MaxRows - 1
                 If CBool(MVariablesTig.TIG_StrRowDataFilter(i, 25)) = True Then
                     vValore = CDbl(MVariablesTig.TIG_StrRowDataFilter(i, 8))
                     ' vValoreMax keeps the smaller reading and vValoreMin the larger, starting
@@ -378,7 +378,7 @@ Public Class FrmTigGraphic
         End If
 
         If CB_Voltage.Checked Then
-            For i As Integer = 0 To MVariablesTig.TIG_ValueData.MaxRows - 1
+            For i As Integer = 0 To MVariablesTig.TIG_ValueDataFilter.MaxRows - 1
                 If CBool(MVariablesTig.TIG_StrRowDataFilter(i, 25)) = True Then
                     vValore = CDbl(MVariablesTig.TIG_StrRowDataFilter(i, 9))
                     If vValoreSecMax >= vValore Then vValoreSecMax = vValore

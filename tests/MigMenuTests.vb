@@ -8,10 +8,11 @@ Imports WeldingDataManagement.My
 Public Class MigMenuTests
     Private Menu As FrmMigMenu
 
-    ''' <summary>Shows the menu, with the saved settings, and plays the user at its dialogs.</summary>
+    ''' <summary>Shows the menu, with the default settings, and plays the user at its dialogs.</summary>
     Private Sub Start()
         Menu = MyProject.Forms.FrmMigMenu
         If Not Menu.Visible Then Menu.Show()
+        MyProject.Forms.FrmMigSetting.FrmSetting_SaveRestore()
         MyProject.Forms.FrmMigSetting.FrmSetting_OpenConfig()
         Ui.Reset(Menu)
     End Sub
@@ -33,6 +34,10 @@ Public Class MigMenuTests
     Public Sub Open_ReadsEveryLayoutAndRefusesAnInvalidFile()
         Ui.Go(Sub()
                   Start()
+                  Open("mig_v3_technomig243.log")
+                  Assert.Equal("TECHNOMIG 243 LINE 2", Menu.TSSL_Name.Text)
+                  Assert.Equal("63", Cell(7, 1))
+                  ' Right after another machine's file, the gas of code 2 is priced for this one.
                   Open("mig_v4_electromig330.log")
                   ' The second job lasts under a second and the job-time filter 0 drops it.
                   Assert.Equal(2, Menu.DGV_Mig.RowCount)
@@ -49,12 +54,185 @@ Public Class MigMenuTests
                   Assert.Equal(2, Menu.DGV_Mig.RowCount)
                   Open("mig_v2_technomig243.log")
                   Assert.Equal({"1", "2"}, {Cell(0, 0), Cell(0, 1)})
-                  Open("mig_v3_technomig243.log")
-                  Assert.Equal("TECHNOMIG 243 LINE 2", Menu.TSSL_Name.Text)
-                  Assert.Equal("63", Cell(7, 1))
 
                   Open("mig_invalid_fieldcount.log")
                   Assert.Equal({STR_FILEERROR(MIG_SettingValue.Type_Language)}, Ui.Messages)
               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Select_KeepsOneDateAndOneProcessGroup()
+        Ui.Go(Sub()
+                  Start()
+                  Open("mig_rules.log")
+                  SelectJob(1)
+                  ' Another date is refused with its message.
+                  SelectJob(0)
+                  ' An MMA job (process 30) is another group than MIG 11.
+                  SelectJob(2)
+                  SelectJob(3)
+                  Assert.Equal({STR_SELECTED_JOBS_DATE(0), STR_SELECTED_PROCESS_DIFFERENT(0)}, Ui.Messages)
+                  Assert.Equal({False, True, False, True}, Enumerable.Range(0, 4).Select(Function(r) CBool(Menu.DGV_Mig(1, r).Value)))
+                  Assert.Equal(2, MIG_ValueDataDGV.JobsNumberSelected)
+                  ' The graphic wants one unbroken block of jobs; the summary any selection.
+                  Assert.Equal(0, Menu.MigCheckSelectItem(True))
+                  Assert.Equal(2, Menu.MigCheckSelectItem(False))
+                  Assert.Equal(STR_JOBS_MUST_BE_SELECTED(0), Ui.Messages.Last())
+                  ' Clearing the last one frees the date again.
+                  SelectJob(1) : SelectJob(3) : SelectJob(0)
+                  Assert.Equal(1, MIG_ValueDataDGV.JobsNumberSelected)
+                  Assert.Equal("24-05-13", MIG_ValueDataDGV.DataWeldingTmp)
+                  ' The header box selects every row with it.
+                  Open("mig_v4_electromig330.log")
+                  Dim header = Menu.DGV_Mig.Controls.OfType(Of CheckBox)().First()
+                  header.Checked = True
+                  Ui.Run(Menu, "HeaderCheckBox_Clicked", header, EventArgs.Empty)
+                  Assert.Equal({True, True}, {CBool(Menu.DGV_Mig(1, 0).Value), CBool(Menu.DGV_Mig(1, 1).Value)})
+                  Assert.Equal(1, Menu.MigCheckSelectItem(True) - 1)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AlarmClick_DecodesTheAlarmOfTheClickedJob()
+        Ui.Go(Sub()
+                  Start()
+                  Open("mig_v4_electromig330.log")
+                  Menu.DGV_Mig.CurrentCell = Menu.DGV_Mig(17, 1)
+                  Ui.Run(Menu, "DGV_Mig_CellContentClick", Menu.DGV_Mig, New DataGridViewCellEventArgs(17, 1))
+                  Menu.DGV_Mig.CurrentCell = Menu.DGV_Mig(17, 0)
+                  Ui.Run(Menu, "DGV_Mig_CellContentClick", Menu.DGV_Mig, New DataGridViewCellEventArgs(17, 0))
+                  Assert.Equal({STR_PRIMARY_THERMAL_PROTECTION(0)}, Ui.Messages)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Setting_SaveAndRestoreRefreshTheGridAndTheLanguage()
+        Ui.Go(Sub()
+                  Start()
+                  Open("mig_v4_electromig330.log")
+                  Ui.OnForm.Enqueue(Sub(f)
+                                        Dim s = DirectCast(f, FrmMigSetting)
+                                        s.TB_FilterJob.Text = "2,5"
+                                        s.CB_Language.SelectedIndex = 1
+                                        Ui.Click(s, "BT_Save_Click")
+                                        Ui.Click(s, "BT_Back_Click")
+                                    End Sub)
+                  Ui.Click(Menu, "MSB_Setting_Click")
+                  ' Only the 3 s job passes a 2.5 s filter, and the menu speaks the new language.
+                  Assert.Equal(1, Menu.DGV_Mig.RowCount)
+                  Assert.Equal(STR_OPEN(1), Menu.MSB_Open.Text)
+                  Ui.OnForm.Enqueue(Sub(f)
+                                        Ui.Click(f, "BT_Restores_Click")
+                                        Ui.Click(f, "BT_Back_Click")
+                                    End Sub)
+                  Ui.Click(Menu, "MSB_Setting_Click")
+                  Assert.Equal(2, Menu.DGV_Mig.RowCount)
+                  Assert.Equal(STR_OPEN(0), Menu.MSB_Open.Text)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SummaryAndPrint_ShowTheSelectedJobsCosts()
+        Dim total As String = Nothing, report As String = Nothing
+        Ui.Go(Sub()
+                  Start()
+                  Open("mig_v4_electromig330.log")
+                  SelectJob(0)
+                  Ui.OnForm.Enqueue(Sub(f)
+                                        Dim s = DirectCast(f, FrmMigSummaryData)
+                                        s.CB_Total.Checked = True
+                                        s.CB_Total.Checked = False
+                                        s.CB_Wire.Checked = True
+                                        s.CB_Gas.Checked = True
+                                        total = s.TB_TotalPrice.Text
+                                        Ui.OnForm.Enqueue(Sub(r)
+                                                              report = DirectCast(r, FrmMigSummaryDataReport).ReportViewer1.Controls.OfType(Of TextBox)().First().Text
+                                                              r.Close()
+                                                          End Sub)
+                                        Ui.Click(s, "BT_Print_Click")
+                                        s.Close()
+                                    End Sub)
+                  Ui.Click(Menu, "MSB_SummaryData_Click")
+              End Sub)
+        ' Wire 0.005488 and gas 0.00384 of the one job.
+        Assert.Equal("0,009328", total)
+        Assert.Contains("0,009328", report)
+    End Sub
+
+    <Fact>
+    Public Sub ManualSetting_AppliesTheChoiceAndRecomputesTheCosts()
+        Ui.Go(Sub()
+                  Start()
+                  Open("mig_v3_technomig243.log")
+                  Dim gasBefore = Cell(20, 0)
+                  SelectJob(0)
+                  Assert.True(Menu.MSB_MigManualSetting.Enabled)
+                  MIG_ManualSetting.SelectMaterial = 0
+                  MIG_ManualSetting.SelectWire = 3
+                  MIG_ManualSetting.SelectGas = 2
+                  Ui.OnForm.Enqueue(Sub(f) Ui.Click(f, "btnConfirmation_Click"))
+                  Ui.Click(Menu, "MSB_MigManualSetting_Click")
+                  ' Job 1 (manual, all codes 0) now has FE, 1.0 mm and CO2 with their costs.
+                  Assert.Equal({"1", "4", "3"}, {MIG_StrRowDataDGV(0, 9), MIG_StrRowDataDGV(0, 10), MIG_StrRowDataDGV(0, 11)})
+                  Assert.Equal("0", gasBefore)
+                  Assert.NotEqual("0", Cell(18, 0))
+                  Assert.Equal("0,3", Cell(20, 0))
+                  ' The selection is cleared with the counters.
+                  Assert.Equal({False, False}, {CBool(Menu.DGV_Mig(1, 0).Value), Menu.MSB_MigManualSetting.Enabled})
+                  Assert.Equal({0, 0}, {MIG_ValueDataDGV.JobsNumberSelected, MIG_ManualSetting.nSelectProcessManual})
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Export_WritesTheSelectedJobsToXlsx()
+        Dim file As String = Path.Combine(Path.GetTempPath(), "mig_export_" & Guid.NewGuid().ToString("N") & ".xlsx")
+        Ui.Go(Sub()
+                  Start()
+                  Open("mig_v4_electromig330.log")
+                  SelectJob(1)
+                  Ui.Files.Enqueue(file)
+                  Ui.Click(Menu, "MSB_ExportFile_Click")
+                  Assert.Equal({"Excel file created"}, Ui.Messages)
+              End Sub)
+        Using book As New XLWorkbook(file)
+            Dim sheet = book.Worksheet(1)
+            Assert.Equal(Menu.DGV_Mig.Columns(0).HeaderText, sheet.Cell(1, 1).GetString())
+            Assert.True(sheet.Cell(1, 1).Style.Font.Bold)
+            Assert.Equal({"2", "MIG AB PULSE", "YES", "0,3"}, {sheet.Cell(2, 1).GetString(), sheet.Cell(2, 9).GetString(), sheet.Cell(2, 18).GetString(), sheet.Cell(2, 21).GetString()})
+            Assert.True(sheet.Cell(3, 1).IsEmpty())
+        End Using
+        IO.File.Delete(file)
+    End Sub
+
+    <Fact>
+    Public Sub GraphicInfoAndViewers_Open()
+        Dim points As Integer, info As String = Nothing
+        Ui.Go(Sub()
+                  Start()
+                  Open("mig_v4_electromig330.log")
+                  SelectJob(0) : SelectJob(1)
+                  Ui.OnForm.Enqueue(Sub(f)
+                                        Dim g = DirectCast(f, FrmMigGraphic)
+                                        points = g.CHT.Series.Sum(Function(s) s.Points.Count)
+                                        Ui.Click(g, "MSB_Back_Click")
+                                    End Sub)
+                  Ui.Click(Menu, "MSB_Graphic_Click")
+                  Ui.OnForm.Enqueue(Sub(f)
+                                        info = DirectCast(f, FrmInfo).L_ApplicationTitle.Text
+                                        f.Close()
+                                    End Sub)
+                  Ui.Click(Menu, "MSB_Info_Click")
+                  For Each viewer In {"MSB_StrRowData_Click", "MSB_StrRowDataFilter_Click", "MSB_StrRowDataDGV_Click"}
+                      Ui.Click(Menu, viewer)
+                  Next
+                  Assert.Equal(MIG_ValueData.MaxRows, MyProject.Forms.FrmMigViewValueData.Controls.OfType(Of DataGridView)().First().RowCount)
+                  Assert.Equal("10:00:00.5", MyProject.Forms.FrmMigViewValueDataFilter.Controls.OfType(Of DataGridView)().First()(4, 1).Value)
+                  Assert.Equal("2", MyProject.Forms.FrmMigViewValueDataDGV.DGV_ViewValueDataDGV(1, 1).Value)
+                  MyProject.Forms.FrmMigViewValueData.Close()
+                  MyProject.Forms.FrmMigViewValueDataFilter.Close()
+                  MyProject.Forms.FrmMigViewValueDataDGV.Close()
+              End Sub)
+        Assert.True(points > 0)
+        Assert.Equal(STR_TITLE_PROJECT, info)
     End Sub
 End Class

@@ -71,7 +71,9 @@ Friend Module Ui
                 f.AcceptButton.PerformClick()
             ElseIf OnForm.Count > 0 AndAlso Not kind.StartsWith("System.") Then
                 ' Run after this tick, so a dialog the action opens is answered too.
+                ' A closed dialog is hidden, not disposed: its next showing is a new one to answer.
                 Driven.Add(f)
+                AddHandler f.FormClosed, Sub() Driven.Remove(f)
                 f.BeginInvoke(OnForm.Dequeue(), f)
             End If
         Next

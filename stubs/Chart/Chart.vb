@@ -7,10 +7,10 @@
 '   data's range otherwise, grid lines, axis labels and titles, point labels and markers, then the
 '   annotations;
 ' - each axis paints only its ScaleView (Position, Size; ZoomReset shows it all again);
-' - with CursorX / CursorY.IsUserEnabled a press moves the cursor's Position to the value under the
-'   mouse and a drag keeps it there (with IsUserSelectionEnabled the dragged span is shaded), before
-'   MouseDown / MouseMove / MouseUp are raised; a drag on a Zoomable axis zooms its ScaleView to the
-'   span on release and raises AxisViewChanged;
+' - with CursorX / CursorY.IsUserEnabled a press (any button) moves the cursor's Position to the
+'   value under the mouse and a drag keeps it there (with IsUserSelectionEnabled the dragged span
+'   is shaded), before MouseDown / MouseMove / MouseUp are raised; a drag on a Zoomable axis zooms
+'   its ScaleView to the span on release and raises AxisViewChanged;
 ' - HitTest(x, y) answers from the last painted geometry.
 Imports System.Collections.ObjectModel
 Imports System.ComponentModel
@@ -190,11 +190,19 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             _layoutDirty = False
         End Sub
 
+        ''' <summary>Lays out again only if something changed since the last paint, measuring on this
+        ''' control's own surface so the geometry matches what the paint computes.</summary>
         Private Sub EnsureLayout()
             If Not _layoutDirty Then Return
-            Using bmp As New Bitmap(1, 1), g = Graphics.FromImage(bmp)
-                LayoutAll(g)
-            End Using
+            If IsHandleCreated Then
+                Using g = CreateGraphics()
+                    LayoutAll(g)
+                End Using
+            Else
+                Using bmp As New Bitmap(1, 1), g = Graphics.FromImage(bmp)
+                    LayoutAll(g)
+                End Using
+            End If
         End Sub
 
         Private Sub LayoutArea(g As Graphics, area As ChartArea, outer As RectangleF)
@@ -480,7 +488,8 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             If ax.Title <> "" Then
                 Dim sz = g.MeasureString(ax.Title, ax.TitleFont)
                 Dim state = g.Save()
-                Dim x = If(onRight, edge + 6 + maxW + 4 + sz.Height, edge - 6 - maxW - 4 - sz.Height)
+                ' Turned a quarter: the text's height runs outward from x, away from the labels.
+                Dim x = If(onRight, edge + 6 + maxW + 4, edge - 6 - maxW - 4 - sz.Height)
                 g.TranslateTransform(x, r.Top + r.Height / 2)
                 g.RotateTransform(If(onRight, 90, -90))
                 Using tb As New SolidBrush(ax.TitleForeColor)
@@ -506,6 +515,12 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                     Dim indexed = s.IsIndexed()
                     Dim first, last As Integer
                     VisibleRange(area, s, first, last)
+                    If indexed Then
+                        ' Point i sits at X = i + 1: look only near the mouse.
+                        Dim v1 = area.AxisX.PixelToValue(CSng(x - radius)), v2 = area.AxisX.PixelToValue(CSng(x + radius))
+                        first = Math.Max(first, CInt(Math.Floor(Math.Min(v1, v2))) - 2)
+                        last = Math.Min(last, CInt(Math.Ceiling(Math.Max(v1, v2))))
+                    End If
                     For i = first To last
                         Dim p = PointPixel(area, s, indexed, i)
                         If Not RectangleF.Inflate(r, 1, 1).Contains(p) Then Continue For
@@ -557,16 +572,15 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         End Sub
 
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
-            If e.Button = MouseButtons.Left Then
-                EnsureLayout()
-                _dragArea = AreaAt(e.Location)
-                If _dragArea IsNot Nothing Then MoveCursors(_dragArea, e.Location, True)
-            End If
+            ' Any button, so Position is set whenever the screens' MouseDown handler reads it.
+            EnsureLayout()
+            _dragArea = AreaAt(e.Location)
+            If _dragArea IsNot Nothing Then MoveCursors(_dragArea, e.Location, True)
             MyBase.OnMouseDown(e)
         End Sub
 
         Protected Overrides Sub OnMouseMove(e As MouseEventArgs)
-            If _dragArea IsNot Nothing AndAlso _dragArea.Owner Is Me AndAlso (e.Button And MouseButtons.Left) <> 0 Then
+            If _dragArea IsNot Nothing AndAlso _dragArea.Owner Is Me AndAlso e.Button <> MouseButtons.None Then
                 MoveCursors(_dragArea, e.Location, False)
             End If
             MyBase.OnMouseMove(e)
@@ -575,7 +589,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
             Dim area = _dragArea
             _dragArea = Nothing
-            If area IsNot Nothing AndAlso area.Owner Is Me AndAlso e.Button = MouseButtons.Left Then
+            If area IsNot Nothing AndAlso area.Owner Is Me Then
                 MoveCursors(area, e.Location, False)
                 Dim zoomed = False
                 For Each c In {area.CursorX, area.CursorY}
