@@ -1,4 +1,3 @@
-Imports System.Globalization
 Imports System.Threading
 
 ''' <summary>
@@ -39,17 +38,14 @@ Public Class RuleTests
 
     <Fact>
     Public Sub FormatNumDecimal_KeepsThousandsAfterTheCommaSwitch()
-        Dim before = Thread.CurrentThread.CurrentCulture
-        Try
-            ' The switch the menus make on load: the culture's decimal separator becomes ",".
-            Dim c As New CultureInfo("en-US")
-            c.NumberFormat.NumberDecimalSeparator = ","
-            Thread.CurrentThread.CurrentCulture = c
-            Assert.Equal("1234,5", FormatNumDecimal(1234.5, 2))
-            Assert.Equal("999,25", FormatNumDecimal(999.25, 2))
-            Assert.Equal("1235", FormatNumDecimal(1234.5, 0))
-        Finally
-            Thread.CurrentThread.CurrentCulture = before
-        End Try
+        Ui.Go(Sub()
+                  ' The menu switches this thread's decimal separator to "," on load.
+                  Dim menu = WeldingDataManagement.My.MyProject.Forms.FrmMigMenu
+                  If Not menu.Visible Then menu.Show()
+                  Assert.Equal(",", Thread.CurrentThread.CurrentCulture.NumberFormat.NumberDecimalSeparator)
+                  Assert.Equal("1234,5", FormatNumDecimal(1234.5, 2))
+                  Assert.Equal("999,25", FormatNumDecimal(999.25, 2))
+                  Assert.Equal("1235", FormatNumDecimal(1234.5, 0))
+              End Sub)
     End Sub
 End Class
