@@ -261,12 +261,53 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         End Property
     End Class
 
-    Public Class ChartAreaCollection
-        Inherits Collection(Of ChartArea)
+    ''' <summary>
+    ''' A collection of the chart's own elements: an element added belongs to the chart, and any
+    ''' change repaints it.
+    ''' </summary>
+    Public MustInherit Class ChartElementCollection(Of T)
+        Inherits Collection(Of T)
         Private ReadOnly _chart As Chart
+        Private ReadOnly _setOwner As Action(Of T, Chart)
+
+        Friend Sub New(chart As Chart, setOwner As Action(Of T, Chart))
+            _chart = chart
+            _setOwner = setOwner
+        End Sub
+
+        Protected Overrides Sub InsertItem(index As Integer, item As T)
+            _setOwner(item, _chart)
+            MyBase.InsertItem(index, item)
+            _chart.Touch()
+        End Sub
+
+        Protected Overrides Sub SetItem(index As Integer, item As T)
+            _setOwner(Me(index), Nothing)
+            _setOwner(item, _chart)
+            MyBase.SetItem(index, item)
+            _chart.Touch()
+        End Sub
+
+        Protected Overrides Sub RemoveItem(index As Integer)
+            _setOwner(Me(index), Nothing)
+            MyBase.RemoveItem(index)
+            _chart.Touch()
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            For Each element In Me
+                _setOwner(element, Nothing)
+            Next
+            MyBase.ClearItems()
+            _chart.Touch()
+        End Sub
+    End Class
+
+    Public Class ChartAreaCollection
+        Inherits ChartElementCollection(Of ChartArea)
 
         Friend Sub New(chart As Chart)
-            _chart = chart
+            MyBase.New(chart, Sub(element, owner) element.Owner = owner)
         End Sub
 
         Default Public Overloads ReadOnly Property Item(name As String) As ChartArea
@@ -283,33 +324,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Add(a)
             Return a
         End Function
-
-        Protected Overrides Sub InsertItem(index As Integer, item As ChartArea)
-            item.Owner = _chart
-            MyBase.InsertItem(index, item)
-            _chart.Touch()
-        End Sub
-
-        Protected Overrides Sub SetItem(index As Integer, item As ChartArea)
-            Me(index).Owner = Nothing
-            item.Owner = _chart
-            MyBase.SetItem(index, item)
-            _chart.Touch()
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            Me(index).Owner = Nothing
-            MyBase.RemoveItem(index)
-            _chart.Touch()
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            For Each a In Me
-                a.Owner = Nothing
-            Next
-            MyBase.ClearItems()
-            _chart.Touch()
-        End Sub
     End Class
 
     ' ---------------------------------------------------------------- series and points
@@ -473,11 +487,10 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     End Class
 
     Public Class SeriesCollection
-        Inherits Collection(Of Series)
-        Private ReadOnly _chart As Chart
+        Inherits ChartElementCollection(Of Series)
 
         Friend Sub New(chart As Chart)
-            _chart = chart
+            MyBase.New(chart, Sub(element, owner) element.Owner = owner)
         End Sub
 
         Default Public Overloads ReadOnly Property Item(name As String) As Series
@@ -494,33 +507,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Add(s)
             Return s
         End Function
-
-        Protected Overrides Sub InsertItem(index As Integer, item As Series)
-            item.Owner = _chart
-            MyBase.InsertItem(index, item)
-            _chart.Touch()
-        End Sub
-
-        Protected Overrides Sub SetItem(index As Integer, item As Series)
-            Me(index).Owner = Nothing
-            item.Owner = _chart
-            MyBase.SetItem(index, item)
-            _chart.Touch()
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            Me(index).Owner = Nothing
-            MyBase.RemoveItem(index)
-            _chart.Touch()
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            For Each s In Me
-                s.Owner = Nothing
-            Next
-            MyBase.ClearItems()
-            _chart.Touch()
-        End Sub
     End Class
 
     ' ---------------------------------------------------------------- kept only
