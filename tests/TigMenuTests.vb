@@ -181,7 +181,7 @@ Public Class TigMenuTests
 
     <Fact>
     Public Sub Graphic_PlotsTheSelectedJobs()
-        Dim points As Integer, jobs As String = Nothing, day As String = Nothing
+        Dim points, later As Integer, jobs As String = Nothing, day As String = Nothing
         Ui.Go(Sub()
                   Start()
                   Open("tig_220acdc.log")
@@ -194,10 +194,19 @@ Public Class TigMenuTests
                                         Ui.Click(g, "MSB_Back_Click")
                                     End Sub)
                   Ui.Click(Menu, "MSB_GraphicTig_Click")
+                  ' A shorter file whose filter drops a job: only its own rows are plotted.
+                  Open("tig_rules.log")
+                  SelectJob(4)
+                  Ui.OnForm.Enqueue(Sub(f)
+                                        later = DirectCast(f, FrmTigGraphic).CHT_Tig.Series.Sum(Function(s) s.Points.Count)
+                                        Ui.Click(f, "MSB_Back_Click")
+                                    End Sub)
+                  Ui.Click(Menu, "MSB_GraphicTig_Click")
               End Sub)
-        ' Current and voltage of the 8 + 6 samples of jobs 1 and 2.
+        ' Current and voltage of the 8 + 6 samples of jobs 1 and 2, then of the 2 of the last job.
         Assert.Equal(28, points)
         Assert.Equal({"2", "2024-05-14"}, {jobs, day})
+        Assert.Equal(4, later)
     End Sub
 
     <Fact>
