@@ -91,8 +91,7 @@ Public Class FrmMigManualSetting
         ' The update clears every selection, so the counters restart as after opening a file.
         MIG_ManualSetting.nSelectProcessManual = 0
         MIG_ManualSetting.nSelectProcessNoManual = 0
-        MIG_ValueDataDGV.JobsNumberSelected = 0
-        MIG_ValueDataDGV.DataWeldingTmp = String.Empty
+        FrmMigMenu.FrmMigMenu_InitVariables()
         FrmMigMenu.MSB_MigManualSetting.Enabled = False
         FrmMigMenu.FrmMigMenu_Update(True, True)
 

@@ -126,7 +126,7 @@ Public Class FrmMigMenu
         Environment.Exit(0)
     End Sub
 
-    Private Sub FrmMigMenu_InitVariables()
+    Public Sub FrmMigMenu_InitVariables()
 
         ' Reset whenever a file is loaded, together with the MIG_ManualSetting counters.
         MIG_ValueDataDGV.JobsNumberSelected = 0
