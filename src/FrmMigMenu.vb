@@ -93,6 +93,19 @@ Public Class FrmMigMenu
 
         Me.Text = STR_TITLE_PROJECT
 
+        ' The current culture's NumberFormat is read-only, so a new CultureInfo is built from its
+        ' name to get a writable copy.
+        Dim napa As String = System.Threading.Thread.CurrentThread.CurrentCulture.Name       '//en-US
+        Dim nfi As System.Globalization.CultureInfo = New System.Globalization.CultureInfo(napa)
+        ' Only a "." separator is swapped to ",". The loader produces strings like "12,5", and
+        ' CDbl and the other conversions use this culture. It is switched before the settings are
+        ' read, so the prices saved as text ("1,53") are read with the separator they were saved
+        ' with.
+        If nfi.NumberFormat.NumberDecimalSeparator = "." Then
+            nfi.NumberFormat.NumberDecimalSeparator = ","
+            System.Threading.Thread.CurrentThread.CurrentCulture = nfi
+        End If
+
         ' If the config cannot be opened, FrmSetting_SaveRestore runs and the config is opened
         ' once more; the second result is not checked.
         If FrmMigSetting.FrmSetting_OpenConfig() = False Then
@@ -109,17 +122,6 @@ Public Class FrmMigMenu
         FrmMigMenu_InitVariables()
         FrmMigMenu_InitObject()
         FrmMigMenu_CheckLanguage()
-
-        ' The current culture's NumberFormat is read-only, so a new CultureInfo is built from its
-        ' name to get a writable copy.
-        Dim napa As String = System.Threading.Thread.CurrentThread.CurrentCulture.Name       '//en-US
-        Dim nfi As System.Globalization.CultureInfo = New System.Globalization.CultureInfo(napa)
-        ' Only a "." separator is swapped to ",". The loader produces strings like "12,5", and
-        ' CDbl and the other conversions use this culture.
-        If nfi.NumberFormat.NumberDecimalSeparator = "." Then
-            nfi.NumberFormat.NumberDecimalSeparator = ","
-            System.Threading.Thread.CurrentThread.CurrentCulture = nfi
-        End If
     End Sub
 
     Private Sub FrmMigMenu_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing

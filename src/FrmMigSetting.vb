@@ -13,8 +13,8 @@ Public Class FrmMigSetting
     Public L_BACKCOLOR As Color = Me.BackColor
 
     ''' <summary>
-    ''' The row read by the last successful open. Save copies from it, and currency or weight
-    ''' switches reload from it.
+    ''' The row read by the last successful open or written by the last save. Save copies from it,
+    ''' and currency or weight switches reload from it.
     ''' </summary>
     Private xRowOpen As DS_Settings.MainMigRow
 
@@ -115,7 +115,7 @@ Public Class FrmMigSetting
         ' any column not copied here and not overwritten from the controls is written out empty.
         ' Only the prices for the selected currency and weight unit, and the densities for the
         ' selected weight unit, are taken from the controls. The other combinations keep the
-        ' values read at the last open.
+        ' values read at the last open or written by the last save.
         DRXmlWrite.FLOW_LT_GAS_ARCO2 = xRowOpen.FLOW_LT_GAS_ARCO2
         DRXmlWrite.FLOW_LT_GAS_ARCO2_7525 = xRowOpen.FLOW_LT_GAS_ARCO2_7525
         DRXmlWrite.FLOW_LT_GAS_ARCO2_9208 = xRowOpen.FLOW_LT_GAS_ARCO2_9208
@@ -124,6 +124,29 @@ Public Class FrmMigSetting
         DRXmlWrite.FLOW_LT_GAS_AR_100 = xRowOpen.FLOW_LT_GAS_AR_100
         DRXmlWrite.FLOW_LT_GAS_CO2_100 = xRowOpen.FLOW_LT_GAS_CO2_100
         DRXmlWrite.JOBTIME_FILTER = xRowOpen.JOBTIME_FILTER
+        DRXmlWrite.PRICE_BRL_ENERGY = xRowOpen.PRICE_BRL_ENERGY
+        DRXmlWrite.PRICE_BRL_KG_WIRE_ALMG5 = xRowOpen.PRICE_BRL_KG_WIRE_ALMG5
+        DRXmlWrite.PRICE_BRL_KG_WIRE_ALMGMN = xRowOpen.PRICE_BRL_KG_WIRE_ALMGMN
+        DRXmlWrite.PRICE_BRL_KG_WIRE_ALSI5 = xRowOpen.PRICE_BRL_KG_WIRE_ALSI5
+        DRXmlWrite.PRICE_BRL_KG_WIRE_CUAL8 = xRowOpen.PRICE_BRL_KG_WIRE_CUAL8
+        DRXmlWrite.PRICE_BRL_KG_WIRE_CUSI3 = xRowOpen.PRICE_BRL_KG_WIRE_CUSI3
+        DRXmlWrite.PRICE_BRL_KG_WIRE_FE = xRowOpen.PRICE_BRL_KG_WIRE_FE
+        DRXmlWrite.PRICE_BRL_KG_WIRE_SS = xRowOpen.PRICE_BRL_KG_WIRE_SS
+        DRXmlWrite.PRICE_BRL_LB_WIRE_ALMG5 = xRowOpen.PRICE_BRL_LB_WIRE_ALMG5
+        DRXmlWrite.PRICE_BRL_LB_WIRE_ALMGMN = xRowOpen.PRICE_BRL_LB_WIRE_ALMGMN
+        DRXmlWrite.PRICE_BRL_LB_WIRE_ALSI5 = xRowOpen.PRICE_BRL_LB_WIRE_ALSI5
+        DRXmlWrite.PRICE_BRL_LB_WIRE_CUAL8 = xRowOpen.PRICE_BRL_LB_WIRE_CUAL8
+        DRXmlWrite.PRICE_BRL_LB_WIRE_CUSI3 = xRowOpen.PRICE_BRL_LB_WIRE_CUSI3
+        DRXmlWrite.PRICE_BRL_LB_WIRE_FE = xRowOpen.PRICE_BRL_LB_WIRE_FE
+        DRXmlWrite.PRICE_BRL_LB_WIRE_SS = xRowOpen.PRICE_BRL_LB_WIRE_SS
+        DRXmlWrite.PRICE_BRL_LT_GAS_ARCO2 = xRowOpen.PRICE_BRL_LT_GAS_ARCO2
+        DRXmlWrite.PRICE_BRL_LT_GAS_ARCO2_7525 = xRowOpen.PRICE_BRL_LT_GAS_ARCO2_7525
+        DRXmlWrite.PRICE_BRL_LT_GAS_ARCO2_9208 = xRowOpen.PRICE_BRL_LT_GAS_ARCO2_9208
+        DRXmlWrite.PRICE_BRL_LT_GAS_ARCO2_9802 = xRowOpen.PRICE_BRL_LT_GAS_ARCO2_9802
+        DRXmlWrite.PRICE_BRL_LT_GAS_ARO2_9802 = xRowOpen.PRICE_BRL_LT_GAS_ARO2_9802
+        DRXmlWrite.PRICE_BRL_LT_GAS_AR_100 = xRowOpen.PRICE_BRL_LT_GAS_AR_100
+        DRXmlWrite.PRICE_BRL_LT_GAS_CO2_100 = xRowOpen.PRICE_BRL_LT_GAS_CO2_100
+        DRXmlWrite.PRICE_BRL_WORK = xRowOpen.PRICE_BRL_WORK
         DRXmlWrite.PRICE_EUR_ENERGY = xRowOpen.PRICE_EUR_ENERGY
         DRXmlWrite.PRICE_EUR_KG_WIRE_ALMG5 = xRowOpen.PRICE_EUR_KG_WIRE_ALMG5
         DRXmlWrite.PRICE_EUR_KG_WIRE_ALMGMN = xRowOpen.PRICE_EUR_KG_WIRE_ALMGMN
@@ -444,11 +467,12 @@ Public Class FrmMigSetting
         ' DS_Settings are dropped on reading.
         DSMain.MainMig.AddMainMigRow(DRXmlWrite)
         DSMain.WriteXml(AppDataPath, XmlWriteMode.IgnoreSchema)
+        xRowOpen = DRXmlWrite
 
     End Sub
 
     ''' <summary>
-    ''' Sets AppDataPath and xRowOpen. Nothing else in this class assigns them, so this must have
+    ''' Sets AppDataPath and xRowOpen. Only Save assigns xRowOpen too, so this must have
     ''' run on this instance before Save, Restores, or a currency or weight change; otherwise those
     ''' paths hit an empty path or a null row. Load does not call it.
     ''' </summary>
@@ -810,7 +834,7 @@ Public Class FrmMigSetting
     End Sub
 
     ''' <summary>
-    ''' Values are reloaded from xRowOpen, the row captured at the last open, not from the file read
+    ''' Values are reloaded from xRowOpen, the row of the last open or save, not from the file read
     ''' here. The file read only checks that a row exists, and ReadXml throws if the file is
     ''' missing. Unsaved edits in the grids and text boxes are lost on a currency or weight switch.
     ''' </summary>

@@ -68,6 +68,22 @@ Partial Public Class FrmTigMenu
 
     Private Sub FrmTigMenu_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = STR_TITLE_PROJECT
+        ' Get the name of the current culture
+        Dim name As String = Threading.Thread.CurrentThread.CurrentCulture.Name
+
+        ' A CultureInfo built from a name can be changed. Swapping "." for "," on this thread's
+        ' culture lets CDbl parse the "25,3" voltage strings. It also makes the "{0:f6}" values in
+        ' the tables use the same separator they are summed back with. Cultures that already use
+        ' "," are left as they are. The settings are read after it, with the separator that their
+        ' prices saved as text were written with.
+        Dim c As New CultureInfo(name)
+        If c.NumberFormat.NumberDecimalSeparator = "." Then
+            ' Change the decimal characters to commas
+            c.NumberFormat.NumberDecimalSeparator = ","
+
+            ' Set the current culture to use the updated CultureInfo object
+            Threading.Thread.CurrentThread.CurrentCulture = c
+        End If
         If (FrmTigSetting.FrmSetting_OpenConfig() = False) Then
             FrmTigSetting.FrmSetting_SaveRestore()
             FrmTigSetting.FrmSetting_OpenConfig()
@@ -80,21 +96,6 @@ Partial Public Class FrmTigMenu
         ' Re-enables the grid that DGV_Tig_Init has just disabled.
         FrmTigMenu_InitObject()
         FrmTigMenu_CheckLanguage()
-        ' Get the name of the current culture
-        Dim name As String = Threading.Thread.CurrentThread.CurrentCulture.Name
-
-        ' A CultureInfo built from a name can be changed. Swapping "." for "," on this thread's
-        ' culture lets CDbl parse the "25,3" voltage strings. It also makes the "{0:f6}" values in
-        ' the tables use the same separator they are summed back with. Cultures that already use
-        ' "," are left as they are.
-        Dim c As New CultureInfo(name)
-        If c.NumberFormat.NumberDecimalSeparator = "." Then
-            ' Change the decimal characters to commas
-            c.NumberFormat.NumberDecimalSeparator = ","
-
-            ' Set the current culture to use the updated CultureInfo object
-            Threading.Thread.CurrentThread.CurrentCulture = c
-        End If
     End Sub
 
     Private Sub FrmTigMenu_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing

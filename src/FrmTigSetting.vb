@@ -90,11 +90,14 @@ Public Class FrmTigSetting
 
         Dim row = ds.MainTig.NewMainTigRow
 
-        ' Every column is first copied from the row loaded by OpenConfig. This keeps the prices of
-        ' the currencies not selected now, since only the selected currency is overwritten below.
-        ' xRowOpen must already be set by OpenConfig before saving.
+        ' Every column is first copied from the row of the last open or save. This keeps the prices
+        ' of the currencies not selected now, since only the selected currency is overwritten below.
+        ' xRowOpen must already be set by OpenConfig before the first save.
         row.FLOW_LT_GAS_AR_100 = xRowOpen.FLOW_LT_GAS_AR_100
         row.JOBTIME_FILTER = xRowOpen.JOBTIME_FILTER
+        row.PRICE_BRL_ENERGY = xRowOpen.PRICE_BRL_ENERGY
+        row.PRICE_BRL_LT_GAS_AR_100 = xRowOpen.PRICE_BRL_LT_GAS_AR_100
+        row.PRICE_BRL_WORK = xRowOpen.PRICE_BRL_WORK
         row.PRICE_EUR_ENERGY = xRowOpen.PRICE_EUR_ENERGY
         row.PRICE_EUR_LT_GAS_AR_100 = xRowOpen.PRICE_EUR_LT_GAS_AR_100
         row.PRICE_EUR_WORK = xRowOpen.PRICE_EUR_WORK
@@ -168,6 +171,7 @@ Public Class FrmTigSetting
         ' WriteXml replaces the whole file with this single row. AppDataPath must already hold the
         ' full file path set in OpenConfig.
         ds.WriteXml(AppDataPath, XmlWriteMode.IgnoreSchema)
+        xRowOpen = row
 
     End Sub
 
@@ -306,7 +310,7 @@ Public Class FrmTigSetting
 
     ''' <summary>
     ''' The file is read only to check that a row exists. The prices themselves come from xRowOpen,
-    ''' the row as last loaded, so edits in the text boxes that have not been saved are lost when
+    ''' the row as last loaded or saved, so edits in the text boxes that have not been saved are lost when
     ''' the currency changes.
     ''' </summary>
     Private Sub FrmSetting_ChangeValueCurrencyOrWeight()
@@ -421,6 +425,7 @@ Public Class FrmTigSetting
         Call FrmSetting_ChangeTextCurrency()
 
         Call TB_Init()
+        Call DGV_Gas_Init()
         Call DGV_ClearSelection()
 
     End Sub

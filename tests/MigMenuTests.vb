@@ -30,6 +30,23 @@ Public Class MigMenuTests
         Return Menu.DGV_Mig(col, row).Value.ToString()
     End Function
 
+    ''' <summary>A new start of the program: the system's "." culture again, then a menu's own load.</summary>
+    Private Sub NewStart()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+        Ui.Run(New FrmMigMenu, "FrmMigMenu_Load", Nothing, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Opens Setting from the menu and plays the user at it.</summary>
+    Private Sub InSetting(steps As Action(Of FrmMigSetting))
+        Ui.OnForm.Enqueue(Sub(f) steps(DirectCast(f, FrmMigSetting)))
+        Ui.Click(Menu, "MSB_Setting_Click")
+    End Sub
+
+    Private Sub ChooseCurrency(s As FrmMigSetting, currency As Integer)
+        s.CB_Currency.SelectedIndex = currency
+        Ui.Run(s, "CB_Currency_SelectionChangeCommitted", s.CB_Currency, EventArgs.Empty)
+    End Sub
+
     <Fact>
     Public Sub Open_ReadsEveryLayoutAndRefusesAnInvalidFile()
         Ui.Go(Sub()
@@ -129,6 +146,46 @@ Public Class MigMenuTests
                   Assert.Equal(2, Menu.DGV_Mig.RowCount)
                   Assert.Equal(STR_OPEN(0), Menu.MSB_Open.Text)
               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Setting_SavedPricesComeBackAfterANewStart()
+        Dim brlWork As String = Nothing
+        Ui.Go(Sub()
+                  Start()
+                  InSetting(Sub(s)
+                                Ui.Click(s, "BT_Save_Click")
+                                Ui.Click(s, "BT_Back_Click")
+                            End Sub)
+                  NewStart()
+                  ' The Ar/CO2 price is stored as the text "1,53": a job pays 1,53 per 200 l.
+                  Assert.Equal(1.53 / 200, MModuleMig.CodeGasPrice("1", 0))
+                  ' The save kept the BRL prices, so BRL can be chosen.
+                  InSetting(Sub(s)
+                                ChooseCurrency(s, 3)
+                                brlWork = s.TB_Work.Text
+                                Ui.Click(s, "BT_Back_Click")
+                            End Sub)
+              End Sub)
+        Assert.Equal("31,82", brlWork)
+    End Sub
+
+    <Fact>
+    Public Sub Setting_ASecondSaveKeepsTheFirst()
+        Dim eurWork As String = Nothing
+        Ui.Go(Sub()
+                  Start()
+                  InSetting(Sub(s)
+                                s.TB_Work.Text = "80"
+                                Ui.Click(s, "BT_Save_Click")
+                                ChooseCurrency(s, 1)
+                                Ui.Click(s, "BT_Save_Click")
+                                ChooseCurrency(s, 0)
+                                eurWork = s.TB_Work.Text
+                                Ui.Click(s, "BT_Back_Click")
+                            End Sub)
+              End Sub)
+        Assert.Equal("80", eurWork)
     End Sub
 
     <Fact>

@@ -30,6 +30,23 @@ Public Class TigMenuTests
         Return Menu.DGV_Tig(col, row).Value.ToString()
     End Function
 
+    ''' <summary>A new start of the program: the system's "." culture again, then a menu's own load.</summary>
+    Private Sub NewStart()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+        Ui.Run(New FrmTigMenu, "FrmTigMenu_Load", Nothing, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Opens Setting from the menu and plays the user at it.</summary>
+    Private Sub InSetting(steps As Action(Of FrmTigSetting))
+        Ui.OnForm.Enqueue(Sub(f) steps(DirectCast(f, FrmTigSetting)))
+        Ui.Click(Menu, "MSB_SettingTig_Click")
+    End Sub
+
+    Private Sub ChooseCurrency(s As FrmTigSetting, currency As Integer)
+        s.CB_Currency.SelectedIndex = currency
+        Ui.Run(s, "CB_Currency_SelectionChangeCommitted", s.CB_Currency, EventArgs.Empty)
+    End Sub
+
     Private Function Checked() As Boolean()
         Return Enumerable.Range(0, Menu.DGV_Tig.RowCount).Select(Function(r) CBool(Menu.DGV_Tig(1, r).Value)).ToArray()
     End Function
@@ -177,6 +194,50 @@ Public Class TigMenuTests
         ' samples cost 0.04; the menu speaks Italian and prices in dollars.
         Assert.Equal({"2", STR_OPEN(1), "SI", "0,8", "0,04", STR_UNIT_CURRENCY(2, 1), "30"}, saved)
         Assert.Equal({"3", STR_OPEN(0), "YES", "0,4", "0,044448", STR_UNIT_CURRENCY(0, 1), "6"}, restored)
+    End Sub
+
+    <Fact>
+    Public Sub Setting_SavedPricesComeBackAfterANewStart()
+        Dim brlEnergy As String = Nothing
+        Ui.Go(Sub()
+                  Start()
+                  InSetting(Sub(s)
+                                Ui.Click(s, "BT_Save_Click")
+                                Ui.Click(s, "BT_Back_Click")
+                            End Sub)
+                  NewStart()
+                  ' The save in EUR kept the BRL prices: BRL can be chosen, and saved as text.
+                  InSetting(Sub(s)
+                                ChooseCurrency(s, 3)
+                                brlEnergy = s.TB_Energy.Text
+                                Ui.Click(s, "BT_Save_Click")
+                                Ui.Click(s, "BT_Back_Click")
+                            End Sub)
+                  NewStart()
+                  ' "1,23" and "47,5" come back as they were written.
+                  Assert.Equal({1.23, 47.5 / 200}, {TIG_SettingValue.Price_Energy, MModuleTig.CodeGasPrice()})
+              End Sub)
+        Assert.Equal("1,23", brlEnergy)
+    End Sub
+
+    <Fact>
+    Public Sub Setting_CurrencySwitchShowsTheLastSavedPrices()
+        Dim gbpGas As String = Nothing, eurWork As String = Nothing
+        Ui.Go(Sub()
+                  Start()
+                  InSetting(Sub(s)
+                                s.TB_Work.Text = "80"
+                                Ui.Click(s, "BT_Save_Click")
+                                ChooseCurrency(s, 1)
+                                gbpGas = CStr(s.DGV_Gas(1, 0).Value)
+                                Ui.Click(s, "BT_Save_Click")
+                                ChooseCurrency(s, 0)
+                                eurWork = s.TB_Work.Text
+                                Ui.Click(s, "BT_Back_Click")
+                            End Sub)
+              End Sub)
+        ' The gas grid follows the currency; the second save keeps the first one's price.
+        Assert.Equal({"0,97", "80"}, {gbpGas, eurWork})
     End Sub
 
     <Fact>

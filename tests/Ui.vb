@@ -22,6 +22,9 @@ Friend Module Ui
     Private ReadOnly Work As New Concurrent.BlockingCollection(Of Action)
     Private UiThread As Thread
 
+    ''' <summary>What a queued action threw: its dialog is closed and the test fails with it.</summary>
+    Private ActionFailure As Exception
+
     ''' <summary>
     ''' Runs a test body on the one thread that owns every form, as the program's own thread does.
     ''' </summary>
@@ -36,12 +39,14 @@ Friend Module Ui
             UiThread.Start()
         End If
         Dim failure As Exception = Nothing
+        ActionFailure = Nothing
         Using done As New ManualResetEventSlim
             Work.Add(Sub()
                          Try
                              body()
+                             If ActionFailure IsNot Nothing Then failure = ActionFailure
                          Catch ex As Exception
-                             failure = If(TypeOf ex Is TargetInvocationException, ex.InnerException, ex)
+                             failure = If(ActionFailure, If(TypeOf ex Is TargetInvocationException, ex.InnerException, ex))
                          Finally
                              Clock.Stop()
                              done.Set()
@@ -74,7 +79,15 @@ Friend Module Ui
                 ' A closed dialog is hidden, not disposed: its next showing is a new one to answer.
                 Driven.Add(f)
                 AddHandler f.FormClosed, Sub() Driven.Remove(f)
-                f.BeginInvoke(OnForm.Dequeue(), f)
+                Dim action = OnForm.Dequeue()
+                f.BeginInvoke(New Action(Sub()
+                                             Try
+                                                 action(f)
+                                             Catch ex As Exception
+                                                 ActionFailure = If(TypeOf ex Is TargetInvocationException, ex.InnerException, ex)
+                                                 f.Close()
+                                             End Try
+                                         End Sub))
             End If
         Next
     End Sub
