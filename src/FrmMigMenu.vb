@@ -259,12 +259,11 @@ Public Class FrmMigMenu
         DGV_Mig.EndEdit()
         Dim i As Integer = 0
         For Each row As DataGridViewRow In DGV_Mig.Rows
-            ' Each row first goes through MigNumberSelectItem, which updates the counters and
-            ' filter column 29 from the row's current state. The cell is then set to the header
-            ' box's state. i stays in step with the row index.
-            MigNumberSelectItem(sender, i)
+            ' Each row whose box differs from the header box goes through MigNumberSelectItem,
+            ' which updates the counters and filter column 29 and sets the box to what it
+            ' decided, refusing a job as a click would. i stays in step with the row index.
+            If CBool(row.Cells("DGV_JobSelection").Value) <> headerCheckBox.Checked Then MigNumberSelectItem(sender, i)
             i = i + 1
-            TryCast(row.Cells("DGV_JobSelection"), DataGridViewCheckBoxCell).Value = headerCheckBox.Checked
         Next
     End Sub
 
@@ -338,8 +337,6 @@ Public Class FrmMigMenu
                 MIG_ValueData.nRow = MIG_ValueData.nRow + 1
             End While
 
-            Array.Clear(MIG_StrRowData, 0, MIG_StrRowData.Length)
-
             If ErrorFile = True Then
                 MessageBox.Show(
                                     STR_FILEERROR(MIG_SettingValue.Type_Language),
@@ -348,6 +345,8 @@ Public Class FrmMigMenu
                                     MessageBoxIcon.Error)
                 Exit Sub
             End If
+
+            Array.Clear(MIG_StrRowData, 0, MIG_StrRowData.Length)
             TSSL_FileName.Text = OFD.FileName
             If Not MIG_ValueData.SerialNumber = "" Then
                 TSSL_SN.Text = "S/N=" & MIG_ValueData.SerialNumber
@@ -826,7 +825,7 @@ Public Class FrmMigMenu
         For MIG_ValueDataDGV.nRow = 0 To MIG_ValueDataDGV.MaxRows - 1
             Dim R As Integer = MIG_ValueDataDGV.nRow
             DGV_Mig.Rows.Add(MIG_StrRowDataDGV(R, 0), MIG_StrRowDataDGV(R, 1) = CStr(True), MIG_StrRowDataDGV(R, 2), MIG_StrRowDataDGV(R, 3),
-                             MIG_StrRowDataDGV(R, 4), MIG_StrRowDataDGV(R, 5), MIG_StrRowDataDGV(R, 6), MIG_StrRowDataDGV(R, 7),
+                             MIG_StrRowDataDGV(R, 4), MIG_StrRowDataDGV(R, 5), New TimeSpan(0, 0, CInt(MIG_StrRowDataDGV(R, 6))).ToString, New TimeSpan(0, 0, CInt(MIG_StrRowDataDGV(R, 7))).ToString,
                              MModuleMig.ImgCodeProcess(MIG_StrRowDataDGV(R, 8), False), ImgCodeMaterial(MIG_StrRowDataDGV(R, 9), False),
                              ImgCodeWire(MIG_StrRowDataDGV(R, 10), False), ImgCodeGas(MIG_StrRowDataDGV(R, 11), MIG_StrRowDataDGV(R, 2), False),
                              MModuleMig.ImgCodeModality(MIG_StrRowDataDGV(R, 12), False), MIG_StrRowDataDGV(R, 13), MIG_StrRowDataDGV(R, 14),
@@ -834,6 +833,11 @@ Public Class FrmMigMenu
                              MIG_StrRowDataDGV(R, 19), MIG_StrRowDataDGV(R, 20), MIG_StrRowDataDGV(R, 21), MIG_StrRowDataDGV(R, 22),
                              MIG_StrRowDataDGV(R, 23), MIG_StrRowDataDGV(R, 24), MIG_StrRowDataDGV(R, 25), MIG_StrRowDataDGV(R, 26))
             MigAlarmView(MIG_StrRowDataDGV(R, 17), R)
+            ' A ticked job keeps the colours MigNumberSelectItem gives it.
+            If MIG_StrRowDataDGV(R, 1) = CStr(True) Then
+                DGV_Mig.Rows(R).DefaultCellStyle.BackColor = DGV_BACKCOLOR_CHECKBOX_SELECTION_UP
+                If DGV_Mig.Item(17, R).Value = UCase(STR_NO(MIG_SettingValue.Type_Language)) Then DGV_Mig.Item(17, R).Style.BackColor = DGV_BACKCOLOR_CHECKBOX_SELECTION_UP
+            End If
         Next
     End Sub
 
@@ -1043,8 +1047,9 @@ Public Class FrmMigMenu
                 MIG_StrRowDataDGV(RowDGV, 1) = CStr(False)
 
                 DGV_Mig.Item(1, RowDGV).Value = False
-                ' RefreshEdit drops the pending edit so the cell shows the reset value.
-                DGV_Mig.RefreshEdit()
+                ' CancelEdit drops the pending edit of the checkbox cell, so the cell keeps the reset
+                ' value (RefreshEdit wants an editing control, which Mono's checkbox cell has not).
+                DGV_Mig.CancelEdit()
 
                 If Not MIG_StrRowDataDGV(RowDGV, 3) = MIG_ValueDataDGV.DataWeldingTmp Then
                     MessageBox.Show(STR_SELECTED_JOBS_DATE(MIG_SettingValue.Type_Language),

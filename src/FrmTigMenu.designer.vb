@@ -322,6 +322,7 @@ Partial Class FrmTigMenu
         '
         'SS
         '
+        Me.SS.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TSSL_FileName, Me.TSSL_SN, Me.TSSL_Name})
         Me.SS.Location = New System.Drawing.Point(0, 675)
         Me.SS.Name = "SS"
         Me.SS.Padding = New System.Windows.Forms.Padding(1, 0, 16, 0)

@@ -216,11 +216,10 @@ Partial Public Class FrmTigMenu
         DGV_Tig.EndEdit()
         Dim i As Integer = 0
         For Each ROW_DGV As DataGridViewRow In DGV_Tig.Rows
-            ' This runs before the cell is set, so it sees the row's old state. The header state
-            ' is then written over whatever it decided.
-            TigNumberSelectItem(sender, i)
+            ' Only a row whose box differs from the header box is toggled, and its box shows what
+            ' TigNumberSelectItem decided, refusing a job as a click would.
+            If CBool(ROW_DGV.Cells("DGV_JobSelection").Value) <> headerCheckBox.Checked Then TigNumberSelectItem(sender, i)
             i = i + 1
-            TryCast(ROW_DGV.Cells("DGV_JobSelection"), DataGridViewCheckBoxCell).Value = headerCheckBox.Checked
         Next
     End Sub
     Private Sub FrmTigMenu_StrRowData()
@@ -267,10 +266,10 @@ Partial Public Class FrmTigMenu
                 TIG_ValueData.nRow += 1
             Loop
 
-            Array.Clear(TIG_StrRowData, 0, TIG_StrRowData.Length)
             If FileError Then
                 MessageBox.Show(STR_FILEERROR(TIG_SettingValue.Type_Language), STR_INVALID_FILE(TIG_SettingValue.Type_Language), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Else
+                Array.Clear(TIG_StrRowData, 0, TIG_StrRowData.Length)
                 TSSL_FileName.Text = OFD.FileName
                 If (TIG_ValueData.SerialNumber <> "") Then
                     TSSL_SN.Text = "S/N=" + CStr(TIG_ValueData.SerialNumber)
@@ -626,7 +625,7 @@ Partial Public Class FrmTigMenu
         For TIG_ValueDataDGV.nRow = 0 To TIG_ValueDataDGV.MaxRows - 1
             Dim R As Integer = TIG_ValueDataDGV.nRow
             DGV_Tig.Rows.Add(TIG_StrRowDataDGV(R, 0), TIG_StrRowDataDGV(R, 1) = CStr(True), TIG_StrRowDataDGV(R, 2), TIG_StrRowDataDGV(R, 3),
-                             TIG_StrRowDataDGV(R, 4), TIG_StrRowDataDGV(R, 5), TIG_StrRowDataDGV(R, 6), TIG_StrRowDataDGV(R, 7),
+                             TIG_StrRowDataDGV(R, 4), TIG_StrRowDataDGV(R, 5), New TimeSpan(0, 0, CInt(TIG_StrRowDataDGV(R, 6))).ToString, New TimeSpan(0, 0, CInt(TIG_StrRowDataDGV(R, 7))).ToString,
                              MModuleTig.ImgCodeProcess(TIG_StrRowDataDGV(R, 8), False), ImgCodeWeldingType(TIG_StrRowDataDGV(R, 9), False),
                              ImgCodeWaveformPolarity(TIG_StrRowDataDGV(R, 10), TIG_StrRowDataDGV(R, 9), False),
                              MModuleTig.ImgCodeModality(TIG_StrRowDataDGV(R, 11), TIG_StrRowDataDGV(R, 8), False),
@@ -634,6 +633,11 @@ Partial Public Class FrmTigMenu
                              TIG_StrRowDataDGV(R, 16), TIG_StrRowDataDGV(R, 17), TIG_StrRowDataDGV(R, 18), TIG_StrRowDataDGV(R, 19),
                              TIG_StrRowDataDGV(R, 20), TIG_StrRowDataDGV(R, 21))
             TigAlarmView(TIG_StrRowDataDGV(R, 14), R)
+            ' A ticked job keeps the colours TigNumberSelectItem gives it.
+            If TIG_StrRowDataDGV(R, 1) = CStr(True) Then
+                DGV_Tig.Rows(R).DefaultCellStyle.BackColor = DGV_BACKCOLOR_CHECKBOX_SELECTION_UP
+                If DGV_Tig(14, R).Value = UCase(STR_NO(TIG_SettingValue.Type_Language)) Then DGV_Tig(14, R).Style.BackColor = DGV_BACKCOLOR_CHECKBOX_SELECTION_UP
+            End If
         Next
     End Sub
 
@@ -789,9 +793,9 @@ Partial Public Class FrmTigMenu
             Else
                 TIG_StrRowDataDGV(RowDGV, 1) = CStr(False)
                 DGV_Tig(1, RowDGV).Value = False
-                ' RefreshEdit pushes the reset value into a checkbox cell that is still in edit
-                ' mode.
-                DGV_Tig.RefreshEdit()
+                ' CancelEdit drops the pending edit of the checkbox cell, so the cell keeps the reset
+                ' value (RefreshEdit wants an editing control, which Mono's checkbox cell has not).
+                DGV_Tig.CancelEdit()
                 If (TIG_StrRowDataDGV(RowDGV, 3) <> TIG_ValueDataDGV.DataWeldingTmp) Then
                     MessageBox.Show(STR_SELECTED_JOBS_DATE(TIG_SettingValue.Type_Language), STR_INFO(TIG_SettingValue.Type_Language), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Exit Sub

@@ -7,6 +7,6 @@ Imports System.Drawing.Printing
 ''' <summary>
 ''' The summary form's BT_Print opens this form modally through its default instance.
 ''' </summary>
-Public Class FrmTigSummaryDataReport
+Partial Public Class FrmTigSummaryDataReport
 
 End Class

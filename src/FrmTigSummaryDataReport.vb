@@ -1,6 +1,6 @@
 Imports Microsoft.Reporting.WinForms
 
-Public Class FrmTigSummaryDataReport
+Partial Public Class FrmTigSummaryDataReport
     Private Sub FrmSummaryDataReport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Data sources and parameters must be in place before the first RefreshReport, or the
         ' viewer renders without them.

@@ -53,18 +53,20 @@ Public Class MigMenuTests
                   Start()
                   Open("mig_v3_technomig243.log")
                   Assert.Equal("TECHNOMIG 243 LINE 2", Menu.TSSL_Name.Text)
-                  Assert.Equal("63", Cell(7, 1))
+                  ' Times show as hh:mm:ss: job 2 starts 63 s after job 1.
+                  Assert.Equal("00:01:03", Cell(7, 1))
                   ' Right after another machine's file, the gas of code 2 is priced for this one.
                   Open("mig_v4_electromig330.log")
                   ' The second job lasts under a second and the job-time filter 0 drops it.
                   Assert.Equal(2, Menu.DGV_Mig.RowCount)
-                  Assert.Equal({"1", "False", "S00503", "24-05-13", "10:00:00.0", "3", "8,5", "168", "20,6", "NO"},
+                  Assert.Equal({"1", "False", "S00503", "24-05-13", "10:00:00.0", "00:00:03", "8,5", "168", "20,6", "NO"},
                                {Cell(0, 0), Cell(1, 0), Cell(2, 0), Cell(3, 0), Cell(4, 0), Cell(6, 0), Cell(13, 0), Cell(14, 0), Cell(15, 0), Cell(17, 0)})
                   ' Wire, gas, energy and work of the first job: 8 samples of 0.5 s.
                   Assert.Equal({"0,003544", "0,005488", "0,4", "0,00384", "0,00384", "0,000883", "0,044448"},
                                {Cell(18, 0), Cell(19, 0), Cell(20, 0), Cell(21, 0), Cell(22, 0), Cell(23, 0), Cell(24, 0)})
                   Assert.Equal("YES", Cell(17, 1))
                   Assert.Equal("ELECTROMIG 330", Menu.TSSL_Name.Text)
+                  Assert.True({Menu.TSSL_FileName, Menu.TSSL_SN, Menu.TSSL_Name}.All(Function(label) label.Visible))
                   Assert.IsType(Of Bitmap)(Menu.DGV_Mig(8, 0).Value)
 
                   Open("mig_v1_electromig330.log")
@@ -74,6 +76,9 @@ Public Class MigMenuTests
 
                   Open("mig_invalid_fieldcount.log")
                   Assert.Equal({STR_FILEERROR(MIG_SettingValue.Type_Language)}, Ui.Messages)
+                  ' The refused file leaves the open one as it was, for the next rebuild too.
+                  InSetting(Sub(s) Ui.Click(s, "BT_Back_Click"))
+                  Assert.Equal({"1", "2"}, {Cell(0, 0), Cell(0, 1)})
               End Sub)
     End Sub
 
@@ -106,6 +111,46 @@ Public Class MigMenuTests
                   Ui.Run(Menu, "HeaderCheckBox_Clicked", header, EventArgs.Empty)
                   Assert.Equal({True, True}, {CBool(Menu.DGV_Mig(1, 0).Value), CBool(Menu.DGV_Mig(1, 1).Value)})
                   Assert.Equal(1, Menu.MigCheckSelectItem(True) - 1)
+                  ' It ticks no job that the rules refuse: jobs 2 to 4 are of another date.
+                  Open("mig_rules.log")
+                  header.Checked = True
+                  Ui.Run(Menu, "HeaderCheckBox_Clicked", header, EventArgs.Empty)
+                  Assert.Equal({True, False, False, False}, Enumerable.Range(0, 4).Select(Function(r) CBool(Menu.DGV_Mig(1, r).Value)))
+                  Assert.Equal({1, 1}, {MIG_ValueDataDGV.JobsNumberSelected, Menu.MigCheckSelectItem(False)})
+                  Assert.Equal(STR_SELECTED_JOBS_DATE(0), Ui.Messages.Last())
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RefusedClick_LeavesTheBoxUntickedWithItsMessage()
+        Ui.Go(Sub()
+                  Start()
+                  Open("mig_rules.log")
+                  Dim ticked = Function(r As Integer) {CBool(Menu.DGV_Mig(1, r).Value), CBool(Menu.DGV_Mig(1, r).EditedFormattedValue)}
+                  Ui.ClickCell(Menu.DGV_Mig, 1, 1)
+                  ' Job 1 is of another date than job 2.
+                  Ui.ClickCell(Menu.DGV_Mig, 1, 0)
+                  Assert.Equal({STR_SELECTED_JOBS_DATE(0)}, Ui.Messages)
+                  Assert.Equal({False, False}, ticked(0))
+                  ' Moving on to another box doesn't tick the refused one later.
+                  Ui.ClickCell(Menu.DGV_Mig, 1, 1)
+                  Assert.Equal({False, False, False, False}, ticked(0).Concat(ticked(1)))
+                  Ui.ClickCell(Menu.DGV_Mig, 1, 0)
+                  Assert.Equal({True, True}, ticked(0))
+                  Assert.Equal(1, MIG_ValueDataDGV.JobsNumberSelected)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SettingBack_KeepsTheTickedJobsColoured()
+        Ui.Go(Sub()
+                  Start()
+                  Open("mig_v4_electromig330.log")
+                  SelectJob(0)
+                  InSetting(Sub(s) Ui.Click(s, "BT_Back_Click"))
+                  Assert.True(CBool(Menu.DGV_Mig(1, 0).Value))
+                  Assert.Equal({Menu.DGV_BACKCOLOR_CHECKBOX_SELECTION_UP, Menu.DGV_BACKCOLOR_CHECKBOX_SELECTION_UP},
+                               {Menu.DGV_Mig.Rows(0).DefaultCellStyle.BackColor, Menu.DGV_Mig(17, 0).Style.BackColor})
               End Sub)
     End Sub
 

@@ -58,9 +58,10 @@ Public Class TigMenuTests
                   Open("tig_220acdc.log")
                   Assert.Equal(3, Menu.DGV_Tig.RowCount)
                   Assert.Equal({"TIG 220 AC/DC", "S/N=220987654"}, {Menu.TSSL_Name.Text, Menu.TSSL_SN.Text})
+                  Assert.True({Menu.TSSL_FileName, Menu.TSSL_SN, Menu.TSSL_Name}.All(Function(label) label.Visible))
                   ' Job 1: 8 samples of 0.5 s from 09:15:00, 6 l/min of argon at 1.12 per 200 l,
                   ' 0.23 per kWh, 40 per hour of work.
-                  Assert.Equal({"1", "False", "S00601", "24-05-14", "09:15:00.0", "3", "0", "NO"},
+                  Assert.Equal({"1", "False", "S00601", "24-05-14", "09:15:00.0", "00:00:03", "00:00:00", "NO"},
                                {Cell(0, 0), Cell(1, 0), Cell(2, 0), Cell(3, 0), Cell(4, 0), Cell(6, 0), Cell(7, 0), Cell(14, 0)})
                   Assert.Equal({"0,4", "0,00224", "0,001635", "0,000378", "0,044448", "0"},
                                {Cell(15, 0), Cell(16, 0), Cell(17, 0), Cell(18, 0), Cell(19, 0), Cell(20, 0)})
@@ -68,11 +69,14 @@ Public Class TigMenuTests
                       Assert.IsType(Of Bitmap)(Menu.DGV_Tig(col, 0).Value)
                   Next
                   ' Job 2 ends on alarm 1; job 3 starts 208 s after job 2's last second.
-                  Assert.Equal({"2", "87", "YES", "0,966667"}, {Cell(6, 1), Cell(7, 1), Cell(14, 1), Cell(20, 1)})
-                  Assert.Equal({"1", "208", "NO", "2,311111"}, {Cell(6, 2), Cell(7, 2), Cell(14, 2), Cell(20, 2)})
+                  Assert.Equal({"00:00:02", "00:01:27", "YES", "0,966667"}, {Cell(6, 1), Cell(7, 1), Cell(14, 1), Cell(20, 1)})
+                  Assert.Equal({"00:00:01", "00:03:28", "NO", "2,311111"}, {Cell(6, 2), Cell(7, 2), Cell(14, 2), Cell(20, 2)})
 
                   Open("mig_v3_technomig243.log")
                   Assert.Equal({STR_FILEERROR(0)}, Ui.Messages)
+                  ' The refused file leaves the open one as it was, for the next rebuild too.
+                  InSetting(Sub(s) Ui.Click(s, "BT_Back_Click"))
+                  Assert.Equal({3, "00:03:28"}, {CObj(Menu.DGV_Tig.RowCount), Cell(7, 2)})
               End Sub)
     End Sub
 
@@ -88,7 +92,7 @@ Public Class TigMenuTests
                   Assert.Equal({"10:00:00.0", "10:00:50.0", "10:02:00.0"}, {Cell(4, 0), Cell(4, 1), Cell(4, 2)})
                   ' A break runs from the last second of the previous shown job: 10:00:51 to
                   ' 10:02:00 is 69 s, over the dropped job.
-                  Assert.Equal({"0", "49", "69", "178", "59"}, Enumerable.Range(0, 5).Select(Function(r) Cell(7, r)))
+                  Assert.Equal({"00:00:00", "00:00:49", "00:01:09", "00:02:58", "00:00:59"}, Enumerable.Range(0, 5).Select(Function(r) Cell(7, r)))
                   Assert.Equal("0,766667", Cell(20, 2))
               End Sub)
     End Sub
@@ -120,6 +124,47 @@ Public Class TigMenuTests
                   SelectJob(3) : SelectJob(4) : SelectJob(1)
                   Assert.Equal({False, True, False, False, True}, Checked())
                   Assert.Equal(3, Ui.Messages.Count)
+                  ' The header box ticks no job that the rules refuse: job 3 is MMA.
+                  Open("tig_220acdc.log")
+                  Dim header = Menu.DGV_Tig.Controls.OfType(Of CheckBox)().First()
+                  header.Checked = True
+                  Ui.Run(Menu, "HeaderCheckBox_Clicked", header, EventArgs.Empty)
+                  Assert.Equal({True, True, False}, Checked())
+                  Assert.Equal({2, 2}, {TIG_ValueDataDGV.JobsNumberSelected, Menu.TigCheckSelectItem(False)})
+                  Assert.Equal(STR_SELECTED_PROCESS_DIFFERENT(0), Ui.Messages.Last())
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RefusedClick_LeavesTheBoxUntickedWithItsMessage()
+        Ui.Go(Sub()
+                  Start()
+                  Open("tig_rules.log")
+                  Dim ticked = Function(r As Integer) {CBool(Menu.DGV_Tig(1, r).Value), CBool(Menu.DGV_Tig(1, r).EditedFormattedValue)}
+                  Ui.ClickCell(Menu.DGV_Tig, 1, 0)
+                  ' Job 2 is MMA, job 1 TIG.
+                  Ui.ClickCell(Menu.DGV_Tig, 1, 1)
+                  Assert.Equal({STR_SELECTED_PROCESS_DIFFERENT(0)}, Ui.Messages)
+                  Assert.Equal({False, False}, ticked(1))
+                  ' Moving on to another box doesn't tick the refused one later.
+                  Ui.ClickCell(Menu.DGV_Tig, 1, 0)
+                  Assert.Equal({False, False, False, False}, ticked(0).Concat(ticked(1)))
+                  Ui.ClickCell(Menu.DGV_Tig, 1, 1)
+                  Assert.Equal({True, True}, ticked(1))
+                  Assert.Equal(1, TIG_ValueDataDGV.JobsNumberSelected)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SettingBack_KeepsTheTickedJobsColoured()
+        Ui.Go(Sub()
+                  Start()
+                  Open("tig_220acdc.log")
+                  SelectJob(0)
+                  InSetting(Sub(s) Ui.Click(s, "BT_Back_Click"))
+                  Assert.True(CBool(Menu.DGV_Tig(1, 0).Value))
+                  Assert.Equal({Menu.DGV_BACKCOLOR_CHECKBOX_SELECTION_UP, Menu.DGV_BACKCOLOR_CHECKBOX_SELECTION_UP},
+                               {Menu.DGV_Tig.Rows(0).DefaultCellStyle.BackColor, Menu.DGV_Tig(14, 0).Style.BackColor})
               End Sub)
     End Sub
 

@@ -107,6 +107,15 @@ Friend Module Ui
         target.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {target, EventArgs.Empty})
     End Sub
 
+    ''' <summary>Clicks the middle of a grid cell as the grid receives a mouse click.</summary>
+    Public Sub ClickCell(grid As DataGridView, col As Integer, row As Integer)
+        Dim cell = grid.GetCellDisplayRectangle(col, row, False)
+        Dim at As New MouseEventArgs(MouseButtons.Left, 1, cell.X + cell.Width \ 2, cell.Y + cell.Height \ 2, 0)
+        For Each stage In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            Run(grid, stage, at)
+        Next
+    End Sub
+
     Public Sub Run(target As Object, method As String, ParamArray args() As Object)
         target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(target, args)
     End Sub
