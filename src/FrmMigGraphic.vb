@@ -283,18 +283,18 @@ Public Class FrmMigGraphic
                 End If
 
                 ' A row whose column 0 is 0 opens a job. Starts are stored from index 1 and the
-                ' guard stops at 19, so at most 19 starts are kept and index 0 is never written.
+                ' guard stops at 20, so at most 20 starts are kept and index 0 is never written.
                 ' XPointStartJob takes the number of kept rows before this one, which is the row's
                 ' zero-based position among kept rows.
-                If CInt(MIG_StrRowDataFilter(i, 0)) = 0 And ValueCHT.nLineStartJob < 20 Then
+                If CInt(MIG_StrRowDataFilter(i, 0)) = 0 And ValueCHT.nLineStartJob <= 20 Then
                     XPointStartJob(ValueCHT.nLineStartJob) = ValueCHT.nPointAsseX_Real
                     XItemStartJob(ValueCHT.nLineStartJob) = i
                     ValueCHT.nLineStartJob += 1
                 End If
                 ' This is written after the counter may have moved on, so XItemEndJob(n) ends up
-                ' holding the last row read before job n's start row. Once the counter reaches 20,
-                ' every later row overwrites XItemEndJob(20).
-                XItemEndJob(ValueCHT.nLineStartJob) = i
+                ' holding the last row read before job n's start row. Once the counter passes 20,
+                ' later rows are not stored.
+                If ValueCHT.nLineStartJob <= 20 Then XItemEndJob(ValueCHT.nLineStartJob) = i
 
                 'CB SelectTime
                 CB_StartTime.Items.Add(MIG_StrRowDataFilter(i, 3))
@@ -355,8 +355,8 @@ Public Class FrmMigGraphic
         Dim MinY3 As Double = 1000
         Dim MaxY3 As Double = 0
 
-        ' This is counted only in the current loop. When current is not plotted it stays 0, and
-        ' the X step below falls to 1.
+        ' This is counted in the current loop and set again from the kept-row count before the X
+        ' step below, so it holds the row count whichever series are plotted.
         Dim ExtraSeries As Integer = 0
         ' Every rebuild starts from an empty chart: series, area and annotations are all
         ' recreated. Cursor, zoom and measure settings made on the old area are therefore gone and
@@ -530,6 +530,7 @@ Public Class FrmMigGraphic
             .AxisY2.ScaleView.ZoomReset()
 
             'Zoom
+            ExtraSeries = ValueCHT.nPointAsseX_Real
             If ExtraSeries < 10 Then
                 Me.TB_StepAsseX.Text = 1
             ElseIf ExtraSeries > 200 Then
@@ -735,11 +736,13 @@ Public Class FrmMigGraphic
         Dim ItemStart As Integer = ValueCHT.ItemStartTime + CB_StartTime.SelectedIndex
         Dim ItemEnd As Integer = ValueCHT.ItemEndTime - (ValueCHT.nPointAsseX_Real - 1 - CB_EndTime.SelectedIndex)
 
-        If ItemStart = -1 Then
+        If CB_StartTime.SelectedIndex = -1 Then
+            ItemStart = ValueCHT.ItemStartTime
             Me.CB_StartTime.Text = MIG_StrRowDataFilter(ItemStart, 3)
         End If
 
-        If ItemEnd = -1 Then
+        If CB_EndTime.SelectedIndex = -1 Then
+            ItemEnd = ValueCHT.ItemEndTime
             Me.CB_EndTime.Text = MIG_StrRowDataFilter(ItemEnd, 3)
         End If
 
@@ -896,8 +899,9 @@ Public Class FrmMigGraphic
             .LineWidth = LineInitJobSize
             .LineColor = LineInitJobColor
             .LineDashStyle = DataVisualization.Charting.ChartDashStyle.Dash
-            ' This is the job's start position taken from PNL_Create, in kept-row order.
-            .AnchorX = XPointStartJob(xPos) 'PUNTO DI INIZIO
+            ' This is the job's start position taken from PNL_Create, as a one-based point number
+            ' counted from the selected start.
+            .AnchorX = XPointStartJob(xPos) + 1 - CB_StartTime.SelectedIndex 'PUNTO DI INIZIO
             CHT.Annotations.Add(nLineJob)
         End With
     End Sub
@@ -915,16 +919,18 @@ Public Class FrmMigGraphic
 
         ' Column 3 must hold at least 8 characters whose text TimeSpan.Parse accepts. These lines
         ' sit outside the Try below, so a failure here leaves the method with the exception.
-        sSaldatura = MIG_StrRowDataFilter(XItemEndJob(nAnnotation) - 1, 3).Substring(0, 8)
+        sSaldatura = MIG_StrRowDataFilter(XItemEndJob(nAnnotation), 3).Substring(0, 8)
         sSaldatura1 = MIG_StrRowDataFilter(XItemStartJob(nAnnotation), 3).Substring(0, 8)
 
         ValueTsStart = TimeSpan.Parse(sSaldatura).TotalSeconds
         ValueTsEnd = TimeSpan.Parse(sSaldatura1).TotalSeconds
 
-        ' This is the later time minus the earlier one: from row XItemEndJob(n) - 1 to job n's
-        ' first row. Example: 10:15:30 to 10:17:05 gives 95, shown as 00:01:35. Only the time of
-        ' day is read, so a pair that crosses midnight comes out negative.
+        ' This is the later time minus the earlier one: from row XItemEndJob(n), the last row of
+        ' job n-1, to job n's first row. Example: 10:15:30 to 10:17:05 gives 95, shown as
+        ' 00:01:35. Only the time of day is read, so a pair that crosses midnight has one day
+        ' added: 23:59:50 to 00:00:20 gives 30.
         ValueDiff = ValueTsEnd - ValueTsStart
+        If ValueDiff < 0 Then ValueDiff += 86400
 
 
         nSecondiRichieste = ValueDiff
@@ -948,7 +954,7 @@ Public Class FrmMigGraphic
                 .LineDashStyle = DataVisualization.Charting.ChartDashStyle.Solid
                 .CalloutStyle = DataVisualization.Charting.CalloutStyle.RoundedRectangle
                 .AnchorAlignment = ContentAlignment.BottomCenter
-                .AnchorX = XPointStartJob(nAnnotation) 'PUNTO DI INIZIO
+                .AnchorX = XPointStartJob(nAnnotation) + 1 - CB_StartTime.SelectedIndex 'PUNTO DI INIZIO
 
                 ' The callout sits on the value of the raw row just before job n's start. The
                 ' value comes from the first plotted series in the order current, voltage, speed.
@@ -964,7 +970,7 @@ Public Class FrmMigGraphic
                 CHT.Annotations.Add(nCallJob)
             End With
         Catch ex As Exception
-            MessageBox.Show("?", STR_ERROR(MIG_SettingValue.Type_Language), MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(ex.Message, STR_ERROR(MIG_SettingValue.Type_Language), MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
 
@@ -1079,9 +1085,10 @@ Public Class FrmMigGraphic
             ' OnlyOneMeasure is 0 while waiting for the press and 1 while waiting for the release.
             ' One press and release pair therefore yields one ValueDa and one ValueA.
             If ValueCHT.OnlyOneMeasure = 0 Then
-                ' The cursor position is taken as a one-based point number, so 1 is subtracted to
-                ' get an offset. CalcoloMisure adds that offset to ItemStartTime.
-                ValueCHT.ValueDa = CInt(ValueCHT.ValueX.ToString) - 1
+                ' The cursor position is taken as a one-based point number counted from the
+                ' selected start, so 1 is subtracted and the start index added to get an offset
+                ' from the first kept row. CalcoloMisure adds that offset to ItemStartTime.
+                ValueCHT.ValueDa = CInt(ValueCHT.ValueX.ToString) - 1 + CB_StartTime.SelectedIndex
 
                 ' The value is moved back by one step only when it lies just outside the selected
                 ' start and end indexes. A position further out is kept as it is.
@@ -1108,7 +1115,7 @@ Public Class FrmMigGraphic
 
             ' Only a release that follows a recorded press computes the values.
             If ValueCHT.OnlyOneMeasure = 1 Then
-                ValueCHT.ValueA = CInt(ValueCHT.ValueX.ToString) - 1
+                ValueCHT.ValueA = CInt(ValueCHT.ValueX.ToString) - 1 + CB_StartTime.SelectedIndex
 
                 If ValueCHT.ValueA < CB_StartTime.SelectedIndex Then
                     ValueCHT.ValueA += 1
@@ -1278,8 +1285,8 @@ Public Class FrmMigGraphic
         If Me.CB_Zoom.Checked = True Then
             Me.BT_ZoomRestart.Enabled = True
             Me.HSB_Zoom.Enabled = True
-            Me.HSB_Zoom.Maximum = 0
-            Me.HSB_Zoom.Minimum = ValueCHT.nPointAsseX
+            Me.HSB_Zoom.Minimum = 0
+            Me.HSB_Zoom.Maximum = ValueCHT.nPointAsseX
             Me.CHT.Cursor = Cursors.Hand
 
             If CHT.ChartAreas(SerieArea).AxisX.ScaleView.Size > -1 Then
@@ -1479,8 +1486,8 @@ Public Class FrmMigGraphic
 
 
         ' The range is inclusive and read by raw index from ItemStartTime, including rows whose
-        ' column 29 is False. All three columns are read whichever series are checked. Column 9 is
-        ' used as stored, without the 39.37 scaling applied to the plotted wire speed.
+        ' column 29 is False. All three columns are read whichever series are checked. Column 9
+        ' gets the same 39.37 scaling as the plotted wire speed.
         For ValueDa = ValueCHT.ValueDa To ValueCHT.ValueA
             '################## CALCOLO CURRENT  ###############################################
             nCurrent = MIG_StrRowDataFilter(ValueCHT.ItemStartTime + ValueDa, 10)
@@ -1508,6 +1515,9 @@ Public Class FrmMigGraphic
 
             '################## CALCOLO WIRE SPEED  ###############################################
             nWirespeed = MIG_StrRowDataFilter(ValueCHT.ItemStartTime + ValueDa, 9)
+            If MIG_SettingValue.Type_Measure = 1 Then
+                nWirespeed = Convert.ToInt32(nWirespeed * 39.37F)
+            End If
             nWirespeed_Avg = nWirespeed_Avg + (nWirespeed)
 
             If nWirespeed > nWirespeed_Max Then
