@@ -343,6 +343,8 @@ Public Class FrmMigManualSetting
         DGV_Gas.Columns(0).HeaderText = UCase(STR_GAS(MIG_SettingValue.Type_Language))
 
         lblResultMaterial.Text = UCase(STR_MATERIAL(MIG_SettingValue.Type_Language))
+        lblResultWire.Text = UCase(STR_WIRE(MIG_SettingValue.Type_Language))
+        lblResultGas.Text = UCase(STR_GAS(MIG_SettingValue.Type_Language))
 
         btnConfirmation.Text = STR_CONFIRMATION(MIG_SettingValue.Type_Language)
         btnBack.Text = STR_BACK(MIG_SettingValue.Type_Language)
