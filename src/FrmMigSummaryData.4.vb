@@ -237,17 +237,17 @@ Partial Public Class FrmMigSummaryData
                 If Temp_CodeJobSelected = 0 Then
                     Temp_JobBreakTime = 0
                     BreakTimePrice = 0
-                    Temp_CodeJobRunning = Temp_CodeJobSelected
+                    Temp_CodeJobRunning = Counter
                 Else
-                    ' This only holds while every row up to this one has been selected. After the
-                    ' first unselected row the count stays below the row index, and the branch
-                    ' below runs for every later row.
-                    If Temp_CodeJobSelected = Counter Then
+                    ' Temp_CodeJobRunning holds the index of the previous selected row. This holds
+                    ' when this row directly follows it; otherwise the rows in between are counted
+                    ' as break time in the branch below.
+                    If Temp_CodeJobRunning + 1 = Counter Then
                         Temp_JobBreakTime += MIG_StrRowDataDGV(Counter, 7)
                         BreakTimePrice += MIG_StrRowDataDGV(Counter, 26)
-                        Temp_CodeJobRunning = Temp_CodeJobSelected
+                        Temp_CodeJobRunning = Counter
                     Else
-                        Temp_CodeJobRunning = Temp_CodeJobSelected
+                        Temp_CodeJobRunning += 1
                         'Inserito il ciclo while per calcolare il break time tra due jobs.
                         While Temp_CodeJobRunning < Counter
                             Temp_JobBreakTime += MIG_StrRowDataDGV(Temp_CodeJobRunning, 7)
