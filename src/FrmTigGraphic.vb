@@ -277,10 +277,10 @@ Public Class FrmTigGraphic
                     ValueCHT.nPointAsseX_Jump = 0
                 End If
                 ' A row whose column 0 converts to 0 is taken as the first row of a job. Slots
-                ' start at 1, so slot n holds the nth job start, and at most 19 starts are
+                ' start at 1, so slot n holds the nth job start, and at most 20 starts are
                 ' recorded. XPointStartJob stores how many included rows came before that row,
                 ' which is its zero-based position among the plotted points.
-                If CInt(MVariablesTig.TIG_StrRowDataFilter(x, 0)) = 0 And ValueCHT.nLineStartJob < 20 Then
+                If CInt(MVariablesTig.TIG_StrRowDataFilter(x, 0)) = 0 And ValueCHT.nLineStartJob <= 20 Then
                     XPointStartJob(ValueCHT.nLineStartJob) = ValueCHT.nPointAsseX_Real
                     XItemStartJob(ValueCHT.nLineStartJob) = x
                     ValueCHT.nLineStartJob += 1
@@ -288,7 +288,7 @@ Public Class FrmTigGraphic
                 ' This is written after the increment above. XItemEndJob(n) therefore ends up as
                 ' the last included row seen before job n starts, which is the last row of job
                 ' n-1. CalloutAnnotationJob reads it that way.
-                XItemEndJob(ValueCHT.nLineStartJob) = x
+                If ValueCHT.nLineStartJob <= 20 Then XItemEndJob(ValueCHT.nLineStartJob) = x
 
                 CB_StartTime.Items.Add(MVariablesTig.TIG_StrRowDataFilter(x, 3))
                 CB_EndTime.Items.Add(MVariablesTig.TIG_StrRowDataFilter(x, 3))
@@ -501,10 +501,12 @@ Public Class FrmTigGraphic
         ' contiguous. Example: ItemStartTime 100 with 50 included rows gives ItemEndTime 149, and
         ' end index 39 gives nFinish 139.
         Dim nFinish As Integer = ValueCHT.ItemEndTime - (ValueCHT.nPointAsseX_Real - 1 - CB_EndTime.SelectedIndex)
-        If nStart = -1 Then
+        If CB_StartTime.SelectedIndex = -1 Then
+            nStart = ValueCHT.ItemStartTime
             CB_StartTime.Text = MVariablesTig.TIG_StrRowDataFilter(nStart, 3)
         End If
-        If nFinish = -1 Then
+        If CB_EndTime.SelectedIndex = -1 Then
+            nFinish = ValueCHT.ItemEndTime
             CB_EndTime.Text = MVariablesTig.TIG_StrRowDataFilter(nFinish, 3)
         End If
 
@@ -641,9 +643,9 @@ Public Class FrmTigGraphic
             .LineColor = LineInitJobColor
             .LineDashStyle = ChartDashStyle.Dash
 
-            ' This is the zero-based position of the job's first row among all included rows. It
-            ' is counted from the first included row, not from the chosen start time.
-            .AnchorX = XPointStartJob(xPos)
+            ' This is the one-based point number of the job's first row, counted from the chosen
+            ' start time.
+            .AnchorX = XPointStartJob(xPos) + 1 - CB_StartTime.SelectedIndex
             CHT_Tig.Annotations.Add(nLineJob)
         End With
 
@@ -653,14 +655,15 @@ Public Class FrmTigGraphic
         ' The time text must have at least 8 characters, and its first 8 are parsed as a time
         ' span. These lines run before the Try, so a short or unparsable time throws to the
         ' caller.
-        Dim ItEnd As String = MVariablesTig.TIG_StrRowDataFilter(XItemEndJob(nAnnotation) - 1, 3).Substring(0, 8)
+        Dim ItEnd As String = MVariablesTig.TIG_StrRowDataFilter(XItemEndJob(nAnnotation), 3).Substring(0, 8)
         Dim ItStart As String = MVariablesTig.TIG_StrRowDataFilter(XItemStartJob(nAnnotation), 3).Substring(0, 8)
         Dim DtEnd As Double = TimeSpan.Parse(ItEnd).TotalSeconds
         Dim DtStart As Double = TimeSpan.Parse(ItStart).TotalSeconds
         ' The break is the start of job n minus the end of job n-1, in seconds. Example: 10:15:30
-        ' to 10:17:05 gives 95 s, shown as 00:01:35. A break across midnight comes out negative:
-        ' 23:59:50 to 00:00:20 gives -86370 s.
+        ' to 10:17:05 gives 95 s, shown as 00:01:35. A break across midnight has one day added:
+        ' 23:59:50 to 00:00:20 gives 30 s.
         Dim Dt As Double = DtStart - DtEnd
+        If Dt < 0 Then Dt += 86400
         ' Dt is converted to whole seconds here. The 8-character substring has already cut off any
         ' fraction.
         Dim TS As New TimeSpan(0, 0, Dt)
@@ -683,7 +686,7 @@ Public Class FrmTigGraphic
 
                 .CalloutStyle = CalloutStyle.RoundedRectangle
                 .AnchorAlignment = ContentAlignment.BottomCenter
-                .AnchorX = XPointStartJob(nAnnotation)
+                .AnchorX = XPointStartJob(nAnnotation) + 1 - CB_StartTime.SelectedIndex
 
                 If CB_Current.Checked = True Then
                     ' The callout sits on the last reading before the job starts, rounded to an
@@ -696,7 +699,7 @@ Public Class FrmTigGraphic
 
             CHT_Tig.Annotations.Add(nCallJob)
         Catch ex As Exception
-            MessageBox.Show("?", STR_ERROR(MVariablesTig.TIG_SettingValue.Type_Language), MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(ex.Message, STR_ERROR(MVariablesTig.TIG_SettingValue.Type_Language), MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
 
@@ -791,9 +794,10 @@ Public Class FrmTigGraphic
             ' OnlyOneMeasure pairs a press with a release. At 0 it waits for a press. At 1 it
             ' holds the start index until the release computes the span.
             If ValueCHT.OnlyOneMeasure = 0 Then
-                ' The cursor X position minus 1 is used as a zero-based point index. When it falls
-                ' just outside the chosen start and end indexes it is moved back by one step only.
-                ValueCHT.ValueDa = CInt(ValueCHT.ValueX.ToString()) - 1
+                ' The cursor X position counts points from the chosen start, so minus 1 plus the
+                ' start index is a zero-based point index from ItemStartTime. When it falls just
+                ' outside the chosen start and end indexes it is moved back by one step only.
+                ValueCHT.ValueDa = CInt(ValueCHT.ValueX.ToString()) - 1 + CB_StartTime.SelectedIndex
                 If ValueCHT.ValueDa < CB_StartTime.SelectedIndex Then
                     ValueCHT.ValueDa += 1
                 ElseIf ValueCHT.ValueDa > CB_EndTime.SelectedIndex Then
@@ -815,7 +819,7 @@ Public Class FrmTigGraphic
             ValueCHT.ValueY = CHT_Tig.ChartAreas(SerieArea).CursorY.Position
 
             If ValueCHT.OnlyOneMeasure = 1 Then
-                ValueCHT.ValueA = CInt(ValueCHT.ValueX.ToString()) - 1
+                ValueCHT.ValueA = CInt(ValueCHT.ValueX.ToString()) - 1 + CB_StartTime.SelectedIndex
                 If ValueCHT.ValueA < CB_StartTime.SelectedIndex Then
                     ValueCHT.ValueA += 1
                 ElseIf ValueCHT.ValueA > CB_EndTime.SelectedIndex Then
@@ -949,8 +953,8 @@ Public Class FrmTigGraphic
         End If
 
         If CB_Zoom.Checked Then
-            Dim VminScr As Integer = ValueCHT.nPointAsseX
-            Dim VmaxScr As Integer = 0
+            Dim VminScr As Integer = 0
+            Dim VmaxScr As Integer = ValueCHT.nPointAsseX
 
             BT_ZoomRestart.Enabled = True
             HSB_Zoom.Enabled = True
