@@ -468,12 +468,8 @@ Public Class FrmTigSummaryData
                 EnergyConsumer += TIG_StrRowDataDGV(r1, 18)
                 EnergyPrice += TIG_StrRowDataDGV(r1, 19)
 
-                ' Process code 5 sets both gas sums back to zero. This discards what earlier rows
-                ' added, not just this row's share, and later rows add again.
-                If (TIG_StrRowDataDGV(r1, 8) = 5) Then
-                    GasConsumer = 0
-                    GasPrice = 0
-                Else
+                ' Process code 5 adds nothing to the gas sums. What earlier rows added is kept.
+                If (TIG_StrRowDataDGV(r1, 8) <> 5) Then
                     GasConsumer += TIG_StrRowDataDGV(r1, 16)
                     GasPrice += TIG_StrRowDataDGV(r1, 17)
                 End If
@@ -489,23 +485,23 @@ Public Class FrmTigSummaryData
 
                     BreakTimeConsumer = 0.0
                     BreakTimePrice = 0.0
-                    TimePeriod = TimeCounter
+                    TimePeriod = r1
 
-                ElseIf TimeCounter = r1 Then
+                ElseIf TimePeriod + 1 = r1 Then
 
-                    ' Reached when no earlier row was skipped, so only this row's break columns 7
-                    ' and 21 are added.
+                    ' Reached when no row was skipped since the last counted one, so only this
+                    ' row's break columns 7 and 21 are added.
                     BreakTimeConsumer += TIG_StrRowDataDGV(r1, 7)
                     BreakTimePrice += TIG_StrRowDataDGV(r1, 21)
-                    TimePeriod = TimeCounter
+                    TimePeriod = r1
 
                 Else
 
-                    ' Some earlier row was skipped. Rows from index TimeCounter up to r1 - 1 add
-                    ' both job and break time, then this row adds its break time. Example: rows 0
-                    ' and 3 counted, 1 and 2 not. At r1 = 3, TimeCounter = 1, so rows 1 and 2 add
-                    ' columns 6+7 and 20+21, and row 3 adds 7 and 21.
-                    TimePeriod = TimeCounter
+                    ' Some row since the last counted one was skipped. Rows after the last counted
+                    ' row up to r1 - 1 add both job and break time, then this row adds its break
+                    ' time. Example: rows 0 and 3 counted, 1 and 2 not. At r1 = 3 the last counted
+                    ' row is 0, so rows 1 and 2 add columns 6+7 and 20+21, and row 3 adds 7 and 21.
+                    TimePeriod = TimePeriod + 1
 
                     Do While TimePeriod < r1
 
