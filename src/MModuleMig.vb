@@ -586,6 +586,8 @@ Module MModuleMig
                 Return 1.0
             Case 5
                 Return 1.2
+            Case 6
+                Return 1.6
             Case Else
                 Return 0
         End Select
@@ -660,7 +662,7 @@ Module MModuleMig
             Case 1
                 Return MIG_SettingValue.Price_Gas_ARCO2 / 200
             Case 2
-                If LSet(MIG_StrRowDataFilter(Row, 1), 6) = FW_ELECTROMIG_330 Then
+                If LSet(MIG_StrRowDataFilter(Row, 1), 6) = FW_ELECTROMIG_230 Or LSet(MIG_StrRowDataFilter(Row, 1), 6) = FW_ELECTROMIG_330 Or LSet(MIG_StrRowDataFilter(Row, 1), 6) = FW_ELECTROMIG_430 Or LSet(MIG_StrRowDataFilter(Row, 1), 6) = FW_INVERPULSE_4040 Or LSet(MIG_StrRowDataFilter(Row, 1), 6) = FW_INVERPULSE_6030 Or LSet(MIG_StrRowDataFilter(Row, 1), 6) = FW_INVERPULSE_6040 Then
                     Return MIG_SettingValue.Price_Gas_ARCO2_9208 / 200
                 Else
                     Return MIG_SettingValue.Price_Gas_ARCO2_7525 / 200
