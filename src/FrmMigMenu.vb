@@ -622,6 +622,7 @@ Public Class FrmMigMenu
         ' A job's break time is its start time minus the time of the row just before it, which is
         ' the last row of the previous job; the first job gets 0. Example: a previous row at
         ' "10:15:30.0" and a job start at "10:20:00.5" give 37200.5 - 36930 = 270.5 seconds.
+        ' A break across midnight has one day added.
         For MIG_ValueDataFilter.nRow = 0 To MIG_ValueDataFilter.MaxRows - 1
             If CInt(MIG_StrRowDataFilter(MIG_ValueDataFilter.nRow, 0)) = 0 Then
                 MIG_ValueDataFilter.nJob += 1
@@ -637,6 +638,7 @@ Public Class FrmMigMenu
                 End If
 
                 BreakTime = JobTimeTmp - BreakTimeTmp
+                If BreakTime < 0 Then BreakTime += 86400
             End If
 
             ' When selections are reset, the flag in column 29 is cleared on every filter row.

@@ -499,8 +499,10 @@ Partial Public Class FrmTigMenu
                 End If
                 ' JobTimeTMP still holds the time of the previous job's last record, so the break
                 ' is this start minus the previous end. For example, "10:17:20.5" is cut to 37040
-                ' s and a start of "10:20:00.0" is 37200 s, giving a break of 160 s.
+                ' s and a start of "10:20:00.0" is 37200 s, giving a break of 160 s. A break
+                ' across midnight has one day added.
                 BreakTimeTMP = JobAndBreakTimeTMP - JobTimeTMP
+                If BreakTimeTMP < 0 Then BreakTimeTMP += 86400
             End If
             If TIG_UpdateStrRowData.ResetJobSelection Then TIG_StrRowDataFilter(TIG_ValueDataFilter.nRow, 25) = CStr(False)
             ' Jobs are counted from job-start rows of the filtered table, the same way
