@@ -235,7 +235,7 @@ Public Class MigMenuTests
 
     <Fact>
     Public Sub SummaryAndPrint_ShowTheSelectedJobsCosts()
-        Dim total As String = Nothing, report As String = Nothing
+        Dim total As String = Nothing, report As String = Nothing, break As String = Nothing
         Ui.Go(Sub()
                   Start()
                   Open("mig_v4_electromig330.log")
@@ -255,10 +255,19 @@ Public Class MigMenuTests
                                         s.Close()
                                     End Sub)
                   Ui.Click(Menu, "MSB_SummaryData_Click")
+                  ' Jobs 2 and 4: the break spans job 3 (1 s and its 599 s break) and job 4's 599 s.
+                  Open("mig_rules.log")
+                  SelectJob(1) : SelectJob(3)
+                  Ui.OnForm.Enqueue(Sub(f)
+                                        break = DirectCast(f, FrmMigSummaryData).TB_BreakTimeConsumer.Text
+                                        f.Close()
+                                    End Sub)
+                  Ui.Click(Menu, "MSB_SummaryData_Click")
               End Sub)
         ' Wire 0.005488 and gas 0.00384 of the one job.
         Assert.Equal("0,009328", total)
         Assert.Contains("0,009328", report)
+        Assert.Equal("00:19:59", break)
     End Sub
 
     <Fact>
@@ -282,6 +291,13 @@ Public Class MigMenuTests
                   ' The selection is cleared with the counters.
                   Assert.Equal({False, False}, {CBool(Menu.DGV_Mig(1, 0).Value), Menu.MSB_MigManualSetting.Enabled})
                   Assert.Equal({0, 0}, {MIG_ValueDataDGV.JobsNumberSelected, MIG_ManualSetting.nSelectProcessManual})
+                  ' A 1.6 mm wire has its weight too.
+                  SelectJob(0)
+                  MIG_ManualSetting.SelectWire = 5
+                  Ui.OnForm.Enqueue(Sub(f) Ui.Click(f, "btnConfirmation_Click"))
+                  Ui.Click(Menu, "MSB_MigManualSetting_Click")
+                  Assert.Equal("6", MIG_StrRowDataDGV(0, 10))
+                  Assert.NotEqual("0", Cell(18, 0))
               End Sub)
     End Sub
 

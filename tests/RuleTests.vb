@@ -27,10 +27,13 @@ Public Class RuleTests
         MIG_SettingValue.Price_Gas_ARCO2_7525 = 60
         MIG_StrRowDataFilter(3, 1) = FW_ELECTROMIG_330 & "1.7.1"
         MIG_StrRowDataFilter(4, 1) = FW_TECHNOMIG_243
+        MIG_StrRowDataFilter(5, 1) = FW_INVERPULSE_6040
         Assert.Equal(12.0, MModuleMig.CodeGasFlow("2", 3))
         Assert.Equal(0.2, MModuleMig.CodeGasPrice("2", 3))
         Assert.Equal(15.0, MModuleMig.CodeGasFlow("2", 4))
         Assert.Equal(0.3, MModuleMig.CodeGasPrice("2", 4))
+        ' Every firmware that shows 92/08 is priced at 92/08.
+        Assert.Equal({12.0, 0.2}, {MModuleMig.CodeGasFlow("2", 5), MModuleMig.CodeGasPrice("2", 5)})
         Assert.Equal(0.0, MModuleMig.CodeGasFlow("9", 4))
         TIG_SettingValue.Price_Gas_AR_100 = 50
         Assert.Equal(0.25, MModuleTig.CodeGasPrice())

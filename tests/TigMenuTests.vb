@@ -185,6 +185,18 @@ Public Class TigMenuTests
                   Ui.Click(Menu, "MSB_GraphicTig_Click")
                   For r = 1 To 20 : SelectJob(r) : Next
                   Assert.Equal(20, Menu.TigCheckSelectItem(True))
+                  ' Jobs 2 to 20 get their lines on their first points, also from a later start.
+                  Dim lines As New List(Of Double)
+                  Ui.OnForm.Enqueue(Sub(f)
+                                        Dim g = DirectCast(f, FrmTigGraphic)
+                                        lines.AddRange(g.CHT_Tig.Annotations.OfType(Of DataVisualization.Charting.VerticalLineAnnotation)().Select(Function(a) a.AnchorX))
+                                        g.CB_StartTime.SelectedIndex = 2
+                                        Ui.Run(g, "CB_StartTime_SelectionChangeCommitted", g.CB_StartTime, EventArgs.Empty)
+                                        lines.AddRange(g.CHT_Tig.Annotations.OfType(Of DataVisualization.Charting.VerticalLineAnnotation)().Select(Function(a) a.AnchorX))
+                                        Ui.Click(g, "MSB_Back_Click")
+                                    End Sub)
+                  Ui.Click(Menu, "MSB_GraphicTig_Click")
+                  Assert.Equal(Enumerable.Range(1, 19).Select(Function(j) 2.0 * j + 1).Concat(Enumerable.Range(1, 19).Select(Function(j) 2.0 * j - 1)), lines)
                   ' A gap makes two blocks.
                   SelectJob(10)
                   Ui.Click(Menu, "MSB_GraphicTig_Click")
@@ -287,7 +299,7 @@ Public Class TigMenuTests
 
     <Fact>
     Public Sub Graphic_PlotsTheSelectedJobs()
-        Dim points, later As Integer, jobs As String = Nothing, day As String = Nothing
+        Dim points, later As Integer, jobs As String = Nothing, day As String = Nothing, measured As String() = Nothing
         Ui.Go(Sub()
                   Start()
                   Open("tig_220acdc.log")
@@ -297,6 +309,15 @@ Public Class TigMenuTests
                                         points = g.CHT_Tig.Series.Sum(Function(s) s.Points.Count)
                                         jobs = g.TB_WeldingJobs.Text
                                         day = g.TB_WeldingDate.Text
+                                        ' Measuring the first two points from job 2's start reads job 2's samples.
+                                        g.CB_StartTime.SelectedIndex = 8
+                                        Ui.Run(g, "CB_StartTime_SelectionChangeCommitted", g.CB_StartTime, EventArgs.Empty)
+                                        g.CB_Measure.Checked = True
+                                        For Each x In {1, 2}
+                                            g.CHT_Tig.ChartAreas(0).CursorX.Position = x
+                                            Ui.Run(g, If(x = 1, "CHT_MouseDown", "CHT_MouseUp"), g.CHT_Tig, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+                                        Next
+                                        measured = {g.L_MaxCurrent.Text, g.L_MinCurrent.Text}
                                         Ui.Click(g, "MSB_Back_Click")
                                     End Sub)
                   Ui.Click(Menu, "MSB_GraphicTig_Click")
@@ -312,12 +333,13 @@ Public Class TigMenuTests
         ' Current and voltage of the 8 + 6 samples of jobs 1 and 2, then of the 2 of the last job.
         Assert.Equal(28, points)
         Assert.Equal({"2", "2024-05-14"}, {jobs, day})
+        Assert.Equal({"88", "85"}, measured)
         Assert.Equal(4, later)
     End Sub
 
     <Fact>
     Public Sub SummaryAndPrint_ShowTheSelectedJobsCosts()
-        Dim shown As String() = Nothing, totals As String() = Nothing, report As String = Nothing
+        Dim shown As String() = Nothing, totals As String() = Nothing, report As String = Nothing, mma As String() = Nothing
         Ui.Go(Sub()
                   Start()
                   Open("tig_220acdc.log")
@@ -344,7 +366,18 @@ Public Class TigMenuTests
                                         Ui.Click(s, "BT_Back_Click")
                                     End Sub)
                   Ui.Click(Menu, "MSB_SummaryDataTig_Click")
+                  ' MMA jobs 2 and 5: job 5 (code 5) adds no gas and keeps job 2's 0.1 l; the
+                  ' break spans jobs 3 and 4 (2 + 69 s and 1 + 178 s) and job 5's 59 s.
+                  Open("tig_rules.log")
+                  SelectJob(1) : SelectJob(4)
+                  Ui.OnForm.Enqueue(Sub(f)
+                                        Dim s = DirectCast(f, FrmTigSummaryData)
+                                        mma = {s.TB_GasConsumer.Text, s.TB_BreakTimeConsumer.Text}
+                                        Ui.Click(s, "BT_Back_Click")
+                                    End Sub)
+                  Ui.Click(Menu, "MSB_SummaryDataTig_Click")
               End Sub)
+        Assert.Equal({"0,1", "00:05:09"}, mma)
         Assert.Equal({"2", "2024-05-14", "09:15:00", "0,002438", "0,000564", "0,7", "0,00392", "00:00:05", "0,077784",
                       "00:01:27", "0,966667", "00:06:00", "4"}, shown)
         ' Energy, gas, job time and setup by default; break time comes with Total.

@@ -65,12 +65,15 @@ Friend Module Ui
     End Sub
 
     Private Sub Clock_Tick(sender As Object, e As EventArgs) Handles Clock.Tick
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+        ' A message box comes first, and alone: a dialog that shows one while it loads gets its
+        ' action on a later tick, once it has finished loading.
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().OrderByDescending(Function(o) o.GetType().FullName.EndsWith("MessageBoxForm")).ToList()
             If Driven.Contains(f) OrElse Not f.Visible OrElse Not f.Modal Then Continue For
             Dim kind As String = f.GetType().FullName
             If kind.EndsWith("MessageBoxForm") Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                 f.AcceptButton.PerformClick()
+                Return
             ElseIf kind.EndsWith("DialogForm") AndAlso Files.Count > 0 Then
                 FileNameBox(f).Text = Files.Dequeue()
                 f.AcceptButton.PerformClick()
