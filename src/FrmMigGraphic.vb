@@ -1243,7 +1243,7 @@ Public Class FrmMigGraphic
 
     End Sub
 
-    Private Sub CB_WireSpeed_CheckedChanged(sender As Object, e As EventArgs) Handles CB_WireFeedSpeed.CheckedChanged
+    Private Sub CB_WireFeedSpeed_CheckedChanged(sender As Object, e As EventArgs) Handles CB_WireFeedSpeed.CheckedChanged
         If CB_WireFeedSpeed.Checked = False Then
             Me.CB_WireFeedSpeed.BackColor = Me.PNL.BackColor
             Me.CB_WireFeedSpeed.ForeColor = SystemColors.ControlText
