@@ -355,9 +355,10 @@ Public Class FrmMigGraphic
         Dim MinY3 As Double = 1000
         Dim MaxY3 As Double = 0
 
-        ' This is counted in the current loop and set again from the kept-row count before the X
-        ' step below, so it holds the row count whichever series are plotted.
-        Dim ExtraSeries As Integer = 0
+        ' The number of plotted points: counted in the current loop and set again from the
+        ' kept-row count before the X step below, so it holds the point count whichever series
+        ' are plotted.
+        Dim PointCount As Integer = 0
         ' Every rebuild starts from an empty chart: series, area and annotations are all
         ' recreated. Cursor, zoom and measure settings made on the old area are therefore gone and
         ' must be applied again after this method returns.
@@ -386,7 +387,7 @@ Public Class FrmMigGraphic
                         MaxY1 = Value
                     End If
 
-                    ExtraSeries += 1
+                    PointCount += 1
                 End If
             Next
 
@@ -530,11 +531,11 @@ Public Class FrmMigGraphic
             .AxisY2.ScaleView.ZoomReset()
 
             'Zoom
-            ExtraSeries = ValueCHT.nPointAsseX_Real
-            If ExtraSeries < 10 Then
+            PointCount = ValueCHT.nPointAsseX_Real
+            If PointCount < 10 Then
                 Me.TB_StepAsseX.Text = 1
-            ElseIf ExtraSeries > 200 Then
-                Me.TB_StepAsseX.Text = Fix(ExtraSeries / 20)
+            ElseIf PointCount > 200 Then
+                Me.TB_StepAsseX.Text = Fix(PointCount / 20)
             Else
                 Me.TB_StepAsseX.Text = 5
             End If
