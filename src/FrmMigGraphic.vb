@@ -1462,17 +1462,17 @@ Public Class FrmMigGraphic
         Dim nCurrent As Integer
         Dim nCurrent_Min As Integer = 10000
         Dim nCurrent_Max As Integer = 0
-        Dim nCurrent_Avg As Integer = 0
+        Dim nCurrent_Sum As Integer = 0
 
         Dim nVoltage As Double
         Dim nVoltage_Min As Double = 10000
         Dim nVoltage_Max As Double = 0
-        Dim nVoltage_Avg As Double = 0
+        Dim nVoltage_Sum As Double = 0
 
         Dim nWirespeed As Double
         Dim nWirespeed_Min As Double = 10000
         Dim nWirespeed_Max As Double = 0
-        Dim nWirespeed_Avg As Double = 0
+        Dim nWirespeed_Sum As Double = 0
 
         Dim ValueDa As Double
 
@@ -1492,7 +1492,7 @@ Public Class FrmMigGraphic
         For ValueDa = ValueCHT.ValueDa To ValueCHT.ValueA
             '################## CALCOLO CURRENT  ###############################################
             nCurrent = MIG_StrRowDataFilter(ValueCHT.ItemStartTime + ValueDa, 10)
-            nCurrent_Avg = nCurrent_Avg + (nCurrent)
+            nCurrent_Sum = nCurrent_Sum + (nCurrent)
 
             If nCurrent > nCurrent_Max Then
                 nCurrent_Max = nCurrent
@@ -1504,7 +1504,7 @@ Public Class FrmMigGraphic
 
             '################## CALCOLO VOLTAGE  ###############################################
             nVoltage = MIG_StrRowDataFilter(ValueCHT.ItemStartTime + ValueDa, 11)
-            nVoltage_Avg = nVoltage_Avg + (nVoltage)
+            nVoltage_Sum = nVoltage_Sum + (nVoltage)
 
             If nVoltage > nVoltage_Max Then
                 nVoltage_Max = nVoltage
@@ -1519,7 +1519,7 @@ Public Class FrmMigGraphic
             If MIG_SettingValue.Type_Measure = 1 Then
                 nWirespeed = Convert.ToInt32(nWirespeed * 39.37F)
             End If
-            nWirespeed_Avg = nWirespeed_Avg + (nWirespeed)
+            nWirespeed_Sum = nWirespeed_Sum + (nWirespeed)
 
             If nWirespeed > nWirespeed_Max Then
                 nWirespeed_Max = nWirespeed
@@ -1538,7 +1538,7 @@ Public Class FrmMigGraphic
                 ' This is the number of rows in the inclusive range. Offsets 3 to 7 give 5, so a
                 ' current sum of 750 shows an average of 150.
                 Dim Divisore As Double = ValueCHT.ValueA - ValueCHT.ValueDa + 1
-                Dim ValR As Single = (nCurrent_Avg / Divisore)
+                Dim ValR As Single = (nCurrent_Sum / Divisore)
                 ' The custom format "#" prints nothing for zero, so a zero value is written
                 ' directly instead.
                 If ValR = 0 Then
@@ -1572,7 +1572,7 @@ Public Class FrmMigGraphic
 
             With L_AvgVoltage
                 Dim Divisore As Double = ValueCHT.ValueA - ValueCHT.ValueDa + 1
-                Dim ValR As Single = (nVoltage_Avg / Divisore)
+                Dim ValR As Single = (nVoltage_Sum / Divisore)
                 If ValR = 0 Then
                     .Text = ValR
                 Else
@@ -1613,7 +1613,7 @@ Public Class FrmMigGraphic
 
             With L_AvgWireSpeed
                 Dim Divisore As Double = ValueCHT.ValueA - ValueCHT.ValueDa + 1
-                Dim ValR As Single = (nWirespeed_Avg / Divisore)
+                Dim ValR As Single = (nWirespeed_Sum / Divisore)
                 If ValR = 0 Then
                     .Text = ValR
                 Else

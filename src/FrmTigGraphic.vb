@@ -1111,11 +1111,11 @@ Public Class FrmTigGraphic
         ' and 10000.
         Dim ImisureMAX As Integer = 0
         Dim ImisureMIN As Integer = 10000
-        Dim ImisureAVG As Integer = 0
-        Dim Ai As Double
+        Dim ImisureSUM As Integer = 0
+        Dim Vi As Double
         Dim VmisureMAX As Double = 0
         Dim VmisureMIN As Double = 10000
-        Dim VmisureAVG As Double = 0
+        Dim VmisureSUM As Double = 0
 
         '***********************************************************************************
         If ValueCHT.ValueDa > ValueCHT.ValueA Then
@@ -1129,20 +1129,20 @@ Public Class FrmTigGraphic
         ' Double.
         For i = ValueCHT.ValueDa To ValueCHT.ValueA
             Ia = MVariablesTig.TIG_StrRowDataFilter(ValueCHT.ItemStartTime + i, 8)
-            ImisureAVG += Ia
+            ImisureSUM += Ia
             If Ia > ImisureMAX Then
                 ImisureMAX = Ia
             End If
             If Ia < ImisureMIN Then
                 ImisureMIN = Ia
             End If
-            Ai = MVariablesTig.TIG_StrRowDataFilter(ValueCHT.ItemStartTime + i, 9)
-            VmisureAVG += Ai
-            If Ai > VmisureMAX Then
-                VmisureMAX = Ai
+            Vi = MVariablesTig.TIG_StrRowDataFilter(ValueCHT.ItemStartTime + i, 9)
+            VmisureSUM += Vi
+            If Vi > VmisureMAX Then
+                VmisureMAX = Vi
             End If
-            If Ai < VmisureMIN Then
-                VmisureMIN = Ai
+            If Vi < VmisureMIN Then
+                VmisureMIN = Vi
             End If
         Next
 
@@ -1150,7 +1150,7 @@ Public Class FrmTigGraphic
             Dim nItem As Double = (ValueCHT.ValueA - ValueCHT.ValueDa) + 1
             ' Example: indexes 4 to 6 with currents 100, 110 and 121 give nItem 3 and an average
             ' of 110.33, shown as "110".
-            Dim nAvg As Single = ImisureAVG / nItem
+            Dim nAvg As Single = ImisureSUM / nItem
             ' A numeric Nothing equals 0, and format "#" prints an empty string for 0. Zero values
             ' are therefore written unformatted so the label shows "0".
             If nAvg = Nothing Then
@@ -1172,7 +1172,7 @@ Public Class FrmTigGraphic
 
         If CB_Voltage.Checked Then
             Dim nItem As Double = (ValueCHT.ValueA - ValueCHT.ValueDa) + 1
-            Dim nAvg As Single = VmisureAVG / nItem
+            Dim nAvg As Single = VmisureSUM / nItem
             If nAvg = Nothing Then
                 L_AvgVoltage.Text = nAvg
             Else
