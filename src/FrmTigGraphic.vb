@@ -326,10 +326,10 @@ Public Class FrmTigGraphic
     'COLLEGAMENTO VALORI E CREAZIONE DEL GRAFICO
     Private Sub CHT_Create()
         Dim vValore As Double
-        Dim vValoreMax As Double = 1000
-        Dim vValoreMin As Double = 0
-        Dim vValoreSecMax As Double = 1000
-        Dim vValoreSecMin As Double = 0
+        Dim vValoreMin As Double = 1000
+        Dim vValoreMax As Double = 0
+        Dim vValoreSecMin As Double = 1000
+        Dim vValoreSecMax As Double = 0
         Dim vPointAsseX As Integer = 0
 
         ' Each call rebuilds the whole chart, so areas, cursor and zoom settings are lost. Callers
@@ -347,12 +347,12 @@ Public Class FrmTigGraphic
             For i As Integer = 0 To MVariablesTig.TIG_ValueDataFilter.MaxRows - 1
                 If CBool(MVariablesTig.TIG_StrRowDataFilter(i, 25)) = True Then
                     vValore = CDbl(MVariablesTig.TIG_StrRowDataFilter(i, 8))
-                    ' vValoreMax keeps the smaller reading and vValoreMin the larger, starting
+                    ' vValoreMin keeps the smaller reading and vValoreMax the larger, starting
                     ' from 1000 and 0. The axis lines below use them in that sense. Example:
-                    ' currents from 80 to 150 give vValoreMax 80, vValoreMin 150, and an axis from
+                    ' currents from 80 to 150 give vValoreMin 80, vValoreMax 150, and an axis from
                     ' 70 to 160 with margin 10.
-                    If vValoreMax >= vValore Then vValoreMax = vValore
-                    If vValoreMin <= vValore Then vValoreMin = vValore
+                    If vValoreMin >= vValore Then vValoreMin = vValore
+                    If vValoreMax <= vValore Then vValoreMax = vValore
                     ' vPointAsseX is counted only in this pass. With current unchecked it stays 0,
                     ' and the X step below becomes 1.
                     vPointAsseX += 1
@@ -381,8 +381,8 @@ Public Class FrmTigGraphic
             For i As Integer = 0 To MVariablesTig.TIG_ValueDataFilter.MaxRows - 1
                 If CBool(MVariablesTig.TIG_StrRowDataFilter(i, 25)) = True Then
                     vValore = CDbl(MVariablesTig.TIG_StrRowDataFilter(i, 9))
-                    If vValoreSecMax >= vValore Then vValoreSecMax = vValore
-                    If vValoreSecMin <= vValore Then vValoreSecMin = vValore
+                    If vValoreSecMin >= vValore Then vValoreSecMin = vValore
+                    If vValoreSecMax <= vValore Then vValoreSecMax = vValore
                 End If
             Next
 
@@ -454,8 +454,8 @@ Public Class FrmTigGraphic
                 .AxisY.TitleFont = FD_CurrentY.Font
                 .AxisY.TitleForeColor = FD_CurrentY.Color
                 .AxisY.Title = STR_UNIT_A(1)
-                .AxisY.Maximum = vValoreMin + MARGINE_ASSE_Y
-                .AxisY.Minimum = vValoreMax - MARGINE_ASSE_Y
+                .AxisY.Maximum = vValoreMax + MARGINE_ASSE_Y
+                .AxisY.Minimum = vValoreMin - MARGINE_ASSE_Y
                 .AxisY.Interval = CInt(TB_StepAsseY.Text)
             End If
 
@@ -472,8 +472,8 @@ Public Class FrmTigGraphic
                     .AxisY2.TitleFont = FD_VoltageY.Font
                     .AxisY2.TitleForeColor = FD_VoltageY.Color
                     .AxisY2.Title = STR_UNIT_V(1)
-                    .AxisY2.Maximum = vValoreSecMin + MARGINE_ASSE_Y2
-                    .AxisY2.Minimum = vValoreSecMax - MARGINE_ASSE_Y2
+                    .AxisY2.Maximum = vValoreSecMax + MARGINE_ASSE_Y2
+                    .AxisY2.Minimum = vValoreSecMin - MARGINE_ASSE_Y2
                     .AxisY2.Interval = CInt(TB_StepAsseY2.Text)
                 Else
                     .AxisY.MajorGrid.Enabled = True
@@ -485,8 +485,8 @@ Public Class FrmTigGraphic
                     .AxisY.TitleFont = FD_VoltageY.Font
                     .AxisY.TitleForeColor = FD_VoltageY.Color
                     .AxisY.Title = STR_UNIT_V(1)
-                    .AxisY.Maximum = vValoreSecMin + MARGINE_ASSE_Y
-                    .AxisY.Minimum = vValoreSecMax - MARGINE_ASSE_Y
+                    .AxisY.Maximum = vValoreSecMax + MARGINE_ASSE_Y
+                    .AxisY.Minimum = vValoreSecMin - MARGINE_ASSE_Y
                     .AxisY.Interval = CInt(TB_StepAsseY.Text)
                 End If
             End If
