@@ -885,7 +885,7 @@ Public Class FrmMigGraphic
         End If
     End Sub
 
-    Private Sub LineVerticalJob(ByRef nLineJob As DataVisualization.Charting.VerticalLineAnnotation, ByRef xPos As Integer)
+    Private Sub LineVerticalJob(ByRef nLineJob As DataVisualization.Charting.VerticalLineAnnotation, ByRef nJob As Integer)
 
         With nLineJob
             .AxisX = CHT.ChartAreas(SerieArea).AxisX
@@ -902,7 +902,7 @@ Public Class FrmMigGraphic
             .LineDashStyle = DataVisualization.Charting.ChartDashStyle.Dash
             ' This is the job's start position taken from PNL_Create, as a one-based point number
             ' counted from the selected start.
-            .AnchorX = XPointStartJob(xPos) + 1 - CB_StartTime.SelectedIndex 'PUNTO DI INIZIO
+            .AnchorX = XPointStartJob(nJob) + 1 - CB_StartTime.SelectedIndex 'PUNTO DI INIZIO
             CHT.Annotations.Add(nLineJob)
         End With
     End Sub
@@ -975,7 +975,7 @@ Public Class FrmMigGraphic
         End Try
     End Sub
 
-    Private Sub RectangleJob(ByRef nRectJob As DataVisualization.Charting.RectangleAnnotation, ByRef xPos As Integer)
+    Private Sub RectangleJob(ByRef nRectJob As DataVisualization.Charting.RectangleAnnotation, ByRef nJob As Integer)
 
         With nRectJob
             .Text = "T"
@@ -986,7 +986,7 @@ Public Class FrmMigGraphic
             .Width = 10
             .Height = 10
             .BackColor = Color.Red
-            .AnchorX = XPointStartJob(xPos)
+            .AnchorX = XPointStartJob(nJob)
             .AnchorY = 104
             .AllowSelecting = True
             .AllowMoving = False

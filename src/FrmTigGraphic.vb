@@ -629,7 +629,7 @@ Public Class FrmTigGraphic
 
     End Sub
     'INIT LINE VERTICAL
-    Private Sub LineVerticalJob(ByRef nLineJob As VerticalLineAnnotation, ByRef xPos As Integer)
+    Private Sub LineVerticalJob(ByRef nLineJob As VerticalLineAnnotation, ByRef nJob As Integer)
         With nLineJob
             .AxisX = CHT_Tig.ChartAreas(SerieArea).AxisX
             .AxisY = CHT_Tig.ChartAreas(SerieArea).AxisY
@@ -645,7 +645,7 @@ Public Class FrmTigGraphic
 
             ' This is the one-based point number of the job's first row, counted from the chosen
             ' start time.
-            .AnchorX = XPointStartJob(xPos) + 1 - CB_StartTime.SelectedIndex
+            .AnchorX = XPointStartJob(nJob) + 1 - CB_StartTime.SelectedIndex
             CHT_Tig.Annotations.Add(nLineJob)
         End With
 
@@ -703,7 +703,7 @@ Public Class FrmTigGraphic
         End Try
     End Sub
 
-    Private Sub RectangleJob(ByRef nRectJob As RectangleAnnotation, ByRef xPos As Integer)
+    Private Sub RectangleJob(ByRef nRectJob As RectangleAnnotation, ByRef nJob As Integer)
         With nRectJob
             .Text = "T"
             .AxisX = CHT_Tig.ChartAreas(SerieArea).AxisX
@@ -715,7 +715,7 @@ Public Class FrmTigGraphic
 
             .BackColor = Color.Red
 
-            .AnchorX = XPointStartJob(xPos)
+            .AnchorX = XPointStartJob(nJob)
             .AnchorY = 104
 
             .AllowSelecting = True
