@@ -1146,7 +1146,7 @@ Public Class FrmMigGraphic
     Private Sub TB_StepAsseX_TextChanged(sender As Object, e As EventArgs) Handles TB_StepAsseX.TextChanged
         ' Empty text would make CInt throw, and "0" is skipped so the last step stays in place.
         ' Any other number is applied at once.
-        If Me.TB_StepAsseX.Text <> "" And Me.TB_StepAsseX.Text <> CStr(0) Then
+        If Me.TB_StepAsseX.Text <> "" And Me.TB_StepAsseX.Text <> "0" Then
             CHT.ChartAreas(SerieArea).AxisX.Interval = CInt(Me.TB_StepAsseX.Text)
         End If
     End Sub
@@ -1159,7 +1159,7 @@ Public Class FrmMigGraphic
     End Sub
 
     Private Sub TB_StepAsseY_TextChanged(sender As Object, e As EventArgs) Handles TB_StepAsseY.TextChanged
-        If Me.TB_StepAsseY.Text <> "" And Me.TB_StepAsseY.Text <> CStr(0) Then
+        If Me.TB_StepAsseY.Text <> "" And Me.TB_StepAsseY.Text <> "0" Then
             CHT.ChartAreas(0).AxisY.Interval = CInt(Me.TB_StepAsseY.Text)
         End If
     End Sub
@@ -1171,7 +1171,7 @@ Public Class FrmMigGraphic
     End Sub
 
     Private Sub TB_StepAsseY2_TextChanged(sender As Object, e As EventArgs) Handles TB_StepAsseY2.TextChanged
-        If Me.TB_StepAsseY2.Text <> "" And Me.TB_StepAsseY2.Text <> CStr(0) Then
+        If Me.TB_StepAsseY2.Text <> "" And Me.TB_StepAsseY2.Text <> "0" Then
             CHT.ChartAreas(0).AxisY2.Interval = CInt(Me.TB_StepAsseY2.Text)
         End If
     End Sub

@@ -848,7 +848,7 @@ Public Class FrmTigGraphic
     Private Sub TB_StepAsseX_TextChanged(sender As Object, e As EventArgs) Handles TB_StepAsseX.TextChanged
         ' Empty text is skipped because CInt("") throws, and "0" is skipped as a step. Text such
         ' as "00" still passes.
-        If TB_StepAsseX.Text <> "" And TB_StepAsseX.Text <> CStr(0) Then
+        If TB_StepAsseX.Text <> "" And TB_StepAsseX.Text <> "0" Then
             CHT_Tig.ChartAreas(SerieArea).AxisX.Interval = CInt(TB_StepAsseX.Text)
         End If
     End Sub
@@ -864,7 +864,7 @@ Public Class FrmTigGraphic
     'CHANGE SETTING STEP ASSE Y1
     '***********************************************************************************
     Private Sub TB_StepAsseY_TextChanged(sender As Object, e As EventArgs) Handles TB_StepAsseY.TextChanged
-        If TB_StepAsseY.Text <> "" And TB_StepAsseY.Text <> CStr(0) Then
+        If TB_StepAsseY.Text <> "" And TB_StepAsseY.Text <> "0" Then
             CHT_Tig.ChartAreas(0).AxisY.Interval = CInt(TB_StepAsseY.Text)
         End If
     End Sub
@@ -878,7 +878,7 @@ Public Class FrmTigGraphic
     'CHANGE SETTING STEP ASSE Y2 Voltage
     '***********************************************************************************
     Private Sub TB_StepAsseY2_TextChanged(sender As Object, e As EventArgs) Handles TB_StepAsseY2.TextChanged
-        If TB_StepAsseY2.Text <> "" And TB_StepAsseY2.Text <> CStr(0) Then
+        If TB_StepAsseY2.Text <> "" And TB_StepAsseY2.Text <> "0" Then
             CHT_Tig.ChartAreas(0).AxisY2.Interval = CInt(TB_StepAsseY2.Text)
         End If
     End Sub
