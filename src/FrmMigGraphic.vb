@@ -784,104 +784,103 @@ Public Class FrmMigGraphic
     End Sub
 
     Private Sub CHT_Annotation()
-        Dim Zero As Integer = 0
         Dim nJob As Integer = 2
 
         ' Lines and callouts start at job 2 because the first job has no break before it. At most
         ' 20 jobs are marked, and a higher count adds nothing more.
         If MIG_ValueDataFilter.nJobSelected >= 2 Then
             Me.LineVerticalJob(VerticalJob2, nJob)
-            Me.CalloutAnnotationJob(AnnotationJob2, nJob, Zero)
+            Me.CalloutAnnotationJob(AnnotationJob2, nJob, 0)
         End If
         If MIG_ValueDataFilter.nJobSelected >= 3 Then
             nJob = 3
             Me.LineVerticalJob(VerticalJob3, nJob)
-            Me.CalloutAnnotationJob(AnnotationJob3, nJob, Zero)
+            Me.CalloutAnnotationJob(AnnotationJob3, nJob, 0)
         End If
         If MIG_ValueDataFilter.nJobSelected >= 4 Then
             nJob = 4
             Me.LineVerticalJob(VerticalJob4, nJob)
-            Me.CalloutAnnotationJob(AnnotationJob4, nJob, Zero)
+            Me.CalloutAnnotationJob(AnnotationJob4, nJob, 0)
         End If
         If MIG_ValueDataFilter.nJobSelected >= 5 Then
             nJob = 5
             Me.LineVerticalJob(VerticalJob5, nJob)
-            Me.CalloutAnnotationJob(AnnotationJob5, nJob, Zero)
+            Me.CalloutAnnotationJob(AnnotationJob5, nJob, 0)
         End If
         If MIG_ValueDataFilter.nJobSelected >= 6 Then
             nJob = 6
             Me.LineVerticalJob(VerticalJob6, nJob)
-            Me.CalloutAnnotationJob(AnnotationJob6, nJob, Zero)
+            Me.CalloutAnnotationJob(AnnotationJob6, nJob, 0)
         End If
         If MIG_ValueDataFilter.nJobSelected >= 7 Then
             nJob = 7
             Me.LineVerticalJob(VerticalJob7, nJob)
-            Me.CalloutAnnotationJob(AnnotationJob7, nJob, Zero)
+            Me.CalloutAnnotationJob(AnnotationJob7, nJob, 0)
         End If
         If MIG_ValueDataFilter.nJobSelected >= 8 Then
             nJob = 8
             Me.LineVerticalJob(VerticalJob8, nJob)
-            Me.CalloutAnnotationJob(AnnotationJob8, nJob, Zero)
+            Me.CalloutAnnotationJob(AnnotationJob8, nJob, 0)
         End If
         If MIG_ValueDataFilter.nJobSelected >= 9 Then
             nJob = 9
             Me.LineVerticalJob(VerticalJob9, nJob)
-            Me.CalloutAnnotationJob(AnnotationJob9, nJob, Zero)
+            Me.CalloutAnnotationJob(AnnotationJob9, nJob, 0)
         End If
         If MIG_ValueDataFilter.nJobSelected >= 10 Then
             nJob = 10
             Me.LineVerticalJob(VerticalJob10, nJob)
-            Me.CalloutAnnotationJob(AnnotationJob10, nJob, Zero)
+            Me.CalloutAnnotationJob(AnnotationJob10, nJob, 0)
         End If
         If MIG_ValueDataFilter.nJobSelected >= 11 Then
             nJob = 11
             Me.LineVerticalJob(VerticalJob11, nJob)
-            Me.CalloutAnnotationJob(AnnotationJob11, nJob, Zero)
+            Me.CalloutAnnotationJob(AnnotationJob11, nJob, 0)
         End If
         If MIG_ValueDataFilter.nJobSelected >= 12 Then
             nJob = 12
             Me.LineVerticalJob(VerticalJob12, nJob)
-            Me.CalloutAnnotationJob(AnnotationJob12, nJob, Zero)
+            Me.CalloutAnnotationJob(AnnotationJob12, nJob, 0)
         End If
         If MIG_ValueDataFilter.nJobSelected >= 13 Then
             nJob = 13
             Me.LineVerticalJob(VerticalJob13, nJob)
-            Me.CalloutAnnotationJob(AnnotationJob13, nJob, Zero)
+            Me.CalloutAnnotationJob(AnnotationJob13, nJob, 0)
         End If
         If MIG_ValueDataFilter.nJobSelected >= 14 Then
             nJob = 14
             Me.LineVerticalJob(VerticalJob14, nJob)
-            Me.CalloutAnnotationJob(AnnotationJob14, nJob, Zero)
+            Me.CalloutAnnotationJob(AnnotationJob14, nJob, 0)
         End If
         If MIG_ValueDataFilter.nJobSelected >= 15 Then
             nJob = 15
             Me.LineVerticalJob(VerticalJob15, nJob)
-            Me.CalloutAnnotationJob(AnnotationJob15, nJob, Zero)
+            Me.CalloutAnnotationJob(AnnotationJob15, nJob, 0)
         End If
         If MIG_ValueDataFilter.nJobSelected >= 16 Then
             nJob = 16
             Me.LineVerticalJob(VerticalJob16, nJob)
-            Me.CalloutAnnotationJob(AnnotationJob16, nJob, Zero)
+            Me.CalloutAnnotationJob(AnnotationJob16, nJob, 0)
         End If
         If MIG_ValueDataFilter.nJobSelected >= 17 Then
             nJob = 17
             Me.LineVerticalJob(VerticalJob17, nJob)
-            Me.CalloutAnnotationJob(AnnotationJob17, nJob, Zero)
+            Me.CalloutAnnotationJob(AnnotationJob17, nJob, 0)
         End If
         If MIG_ValueDataFilter.nJobSelected >= 18 Then
             nJob = 18
             Me.LineVerticalJob(VerticalJob18, nJob)
-            Me.CalloutAnnotationJob(AnnotationJob18, nJob, Zero)
+            Me.CalloutAnnotationJob(AnnotationJob18, nJob, 0)
         End If
         If MIG_ValueDataFilter.nJobSelected >= 19 Then
             nJob = 19
             Me.LineVerticalJob(VerticalJob19, nJob)
-            Me.CalloutAnnotationJob(AnnotationJob19, nJob, Zero)
+            Me.CalloutAnnotationJob(AnnotationJob19, nJob, 0)
         End If
         If MIG_ValueDataFilter.nJobSelected >= 20 Then
             nJob = 20
             Me.LineVerticalJob(VerticalJob20, nJob)
-            Me.CalloutAnnotationJob(AnnotationJob20, nJob, Zero)
+            Me.CalloutAnnotationJob(AnnotationJob20, nJob, 0)
         End If
     End Sub
 
@@ -914,7 +913,6 @@ Public Class FrmMigGraphic
         Dim ValueDiff As Double
         Dim sSaldatura As String
         Dim sSaldatura1 As String
-        Dim nSecondiRichieste As Double
         Dim sTempoSaldatura As String
         Dim tP As TimeSpan
 
@@ -934,10 +932,9 @@ Public Class FrmMigGraphic
         If ValueDiff < 0 Then ValueDiff += 86400
 
 
-        nSecondiRichieste = ValueDiff
         ' The seconds come from hh:mm:ss text with no fraction, so passing them as whole seconds
         ' loses nothing.
-        tP = New TimeSpan(0, 0, nSecondiRichieste)
+        tP = New TimeSpan(0, 0, ValueDiff)
         sTempoSaldatura = tP.ToString
 
         Try
