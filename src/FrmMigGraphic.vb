@@ -1669,30 +1669,29 @@ Public Class FrmMigGraphic
     End Sub
 
     Private Sub CB_TimeBreak_CheckedChanged(sender As Object, e As EventArgs) Handles CB_TimeBreak.CheckedChanged
-        ' Xor with True inverts each callout rather than following CB_TimeBreak.Checked. This
+        ' Not inverts each callout rather than following CB_TimeBreak.Checked. This
         ' matches the box only because CHT_Create clears it whenever the callouts are recreated
         ' hidden. Callouts for jobs never added to the chart are flipped too, with no visible
         ' effect.
-        Dim Swap As Boolean = True
-        AnnotationJob2.Visible = AnnotationJob2.Visible Xor Swap
-        AnnotationJob3.Visible = AnnotationJob3.Visible Xor Swap
-        AnnotationJob4.Visible = AnnotationJob4.Visible Xor Swap
-        AnnotationJob5.Visible = AnnotationJob5.Visible Xor Swap
-        AnnotationJob6.Visible = AnnotationJob6.Visible Xor Swap
-        AnnotationJob7.Visible = AnnotationJob7.Visible Xor Swap
-        AnnotationJob8.Visible = AnnotationJob8.Visible Xor Swap
-        AnnotationJob9.Visible = AnnotationJob9.Visible Xor Swap
-        AnnotationJob10.Visible = AnnotationJob10.Visible Xor Swap
-        AnnotationJob11.Visible = AnnotationJob11.Visible Xor Swap
-        AnnotationJob12.Visible = AnnotationJob12.Visible Xor Swap
-        AnnotationJob13.Visible = AnnotationJob13.Visible Xor Swap
-        AnnotationJob14.Visible = AnnotationJob14.Visible Xor Swap
-        AnnotationJob15.Visible = AnnotationJob15.Visible Xor Swap
-        AnnotationJob16.Visible = AnnotationJob16.Visible Xor Swap
-        AnnotationJob17.Visible = AnnotationJob17.Visible Xor Swap
-        AnnotationJob18.Visible = AnnotationJob18.Visible Xor Swap
-        AnnotationJob19.Visible = AnnotationJob19.Visible Xor Swap
-        AnnotationJob20.Visible = AnnotationJob20.Visible Xor Swap
+        AnnotationJob2.Visible = Not AnnotationJob2.Visible
+        AnnotationJob3.Visible = Not AnnotationJob3.Visible
+        AnnotationJob4.Visible = Not AnnotationJob4.Visible
+        AnnotationJob5.Visible = Not AnnotationJob5.Visible
+        AnnotationJob6.Visible = Not AnnotationJob6.Visible
+        AnnotationJob7.Visible = Not AnnotationJob7.Visible
+        AnnotationJob8.Visible = Not AnnotationJob8.Visible
+        AnnotationJob9.Visible = Not AnnotationJob9.Visible
+        AnnotationJob10.Visible = Not AnnotationJob10.Visible
+        AnnotationJob11.Visible = Not AnnotationJob11.Visible
+        AnnotationJob12.Visible = Not AnnotationJob12.Visible
+        AnnotationJob13.Visible = Not AnnotationJob13.Visible
+        AnnotationJob14.Visible = Not AnnotationJob14.Visible
+        AnnotationJob15.Visible = Not AnnotationJob15.Visible
+        AnnotationJob16.Visible = Not AnnotationJob16.Visible
+        AnnotationJob17.Visible = Not AnnotationJob17.Visible
+        AnnotationJob18.Visible = Not AnnotationJob18.Visible
+        AnnotationJob19.Visible = Not AnnotationJob19.Visible
+        AnnotationJob20.Visible = Not AnnotationJob20.Visible
 
     End Sub
 

@@ -1224,26 +1224,25 @@ Public Class FrmTigGraphic
         ' every callout is hidden whenever the box is unchecked, which CHT_Create and
         ' CalloutAnnotationJob maintain. Callouts for jobs that were not selected are flipped too,
         ' but they are not on the chart.
-        Dim nBool As Boolean = True
-        AnnotationJob2.Visible = AnnotationJob2.Visible Xor nBool
-        AnnotationJob3.Visible = AnnotationJob3.Visible Xor nBool
-        AnnotationJob4.Visible = AnnotationJob4.Visible Xor nBool
-        AnnotationJob5.Visible = AnnotationJob5.Visible Xor nBool
-        AnnotationJob6.Visible = AnnotationJob6.Visible Xor nBool
-        AnnotationJob7.Visible = AnnotationJob7.Visible Xor nBool
-        AnnotationJob8.Visible = AnnotationJob8.Visible Xor nBool
-        AnnotationJob9.Visible = AnnotationJob9.Visible Xor nBool
-        AnnotationJob10.Visible = AnnotationJob10.Visible Xor nBool
-        AnnotationJob11.Visible = AnnotationJob11.Visible Xor nBool
-        AnnotationJob12.Visible = AnnotationJob12.Visible Xor nBool
-        AnnotationJob13.Visible = AnnotationJob13.Visible Xor nBool
-        AnnotationJob14.Visible = AnnotationJob14.Visible Xor nBool
-        AnnotationJob15.Visible = AnnotationJob15.Visible Xor nBool
-        AnnotationJob16.Visible = AnnotationJob16.Visible Xor nBool
-        AnnotationJob17.Visible = AnnotationJob17.Visible Xor nBool
-        AnnotationJob18.Visible = AnnotationJob18.Visible Xor nBool
-        AnnotationJob19.Visible = AnnotationJob19.Visible Xor nBool
-        AnnotationJob20.Visible = AnnotationJob20.Visible Xor nBool
+        AnnotationJob2.Visible = Not AnnotationJob2.Visible
+        AnnotationJob3.Visible = Not AnnotationJob3.Visible
+        AnnotationJob4.Visible = Not AnnotationJob4.Visible
+        AnnotationJob5.Visible = Not AnnotationJob5.Visible
+        AnnotationJob6.Visible = Not AnnotationJob6.Visible
+        AnnotationJob7.Visible = Not AnnotationJob7.Visible
+        AnnotationJob8.Visible = Not AnnotationJob8.Visible
+        AnnotationJob9.Visible = Not AnnotationJob9.Visible
+        AnnotationJob10.Visible = Not AnnotationJob10.Visible
+        AnnotationJob11.Visible = Not AnnotationJob11.Visible
+        AnnotationJob12.Visible = Not AnnotationJob12.Visible
+        AnnotationJob13.Visible = Not AnnotationJob13.Visible
+        AnnotationJob14.Visible = Not AnnotationJob14.Visible
+        AnnotationJob15.Visible = Not AnnotationJob15.Visible
+        AnnotationJob16.Visible = Not AnnotationJob16.Visible
+        AnnotationJob17.Visible = Not AnnotationJob17.Visible
+        AnnotationJob18.Visible = Not AnnotationJob18.Visible
+        AnnotationJob19.Visible = Not AnnotationJob19.Visible
+        AnnotationJob20.Visible = Not AnnotationJob20.Visible
     End Sub
     '***********************************************************************************
     Private Sub CHT_Tig_Click(sender As Object, e As EventArgs) Handles CHT_Tig.Click
