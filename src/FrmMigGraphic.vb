@@ -463,7 +463,7 @@ Public Class FrmMigGraphic
                         ' 39.37 turns metres into inches, so m/min becomes in/min. Convert.ToInt32
                         ' rounds to the nearest whole number, half to even. Example: 8.5 m/min
                         ' gives 334.645, stored as 335.
-                        Value = Convert.ToInt32(Value * 39.37F)
+                        Value = Convert.ToInt32(Value * K_INCH)
                     End If
 
                     If MinY3 >= Value Then
@@ -770,7 +770,7 @@ Public Class FrmMigGraphic
                     If MIG_SettingValue.Type_Measure = 1 Then
                         ' This is the same conversion as in the bounds scan, so plotted values and
                         ' axis limits share one unit.
-                        Value = Convert.ToInt32(Value * 39.37F)
+                        Value = Convert.ToInt32(Value * K_INCH)
                     End If
                     CHT.Series(SerieWireSpeed).Points.AddXY(MIG_StrRowDataFilter(i, 3), Value)
                 End If
@@ -1514,7 +1514,7 @@ Public Class FrmMigGraphic
             '################## CALCOLO WIRE SPEED  ###############################################
             nWirespeed = MIG_StrRowDataFilter(ValueCHT.ItemStartTime + ValueDa, 9)
             If MIG_SettingValue.Type_Measure = 1 Then
-                nWirespeed = Convert.ToInt32(nWirespeed * 39.37F)
+                nWirespeed = Convert.ToInt32(nWirespeed * K_INCH)
             End If
             nWirespeed_Sum = nWirespeed_Sum + (nWirespeed)
 
