@@ -326,8 +326,8 @@ Public Class FrmMigGraphic
         Me.CB_EndTime.SelectedIndex = ValueCHT.nPointAsseX_Real - 1
 
         'Setting
-        Me.TB_StepAsseX.Text = 5
-        Me.TB_StepAsseY.Text = 5
+        Me.TB_StepAsseX.Text = STEP_ASSEX
+        Me.TB_StepAsseY.Text = STEP_ASSEY
         Me.TB_StepAsseY2.Text = 5
 
         Me.CB_TimeBreak.Checked = False

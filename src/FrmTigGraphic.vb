@@ -314,8 +314,8 @@ Public Class FrmTigGraphic
         CB_EndTime.SelectedIndex = ValueCHT.nPointAsseX_Real - 1
         ' Each assignment fires its TextChanged handler, which sets the interval on ChartAreas(0)
         ' immediately.
-        TB_StepAsseX.Text = 5
-        TB_StepAsseY.Text = 5
+        TB_StepAsseX.Text = STEP_ASSEX
+        TB_StepAsseY.Text = STEP_ASSEY
         TB_StepAsseY2.Text = 5
         CB_TimeBreak.Checked = False
         CB_Zoom.Checked = False
