@@ -26,9 +26,9 @@ Public Class FrmMigGraphic
     ''' The tables are indexed by job number from 1 to 20; index 0 is never written. PNL_Create
     ''' resets every entry before each scan.
     ''' </summary>
-    Dim XPointStartJob(20) As Integer
-    Dim XItemStartJob(20) As Integer
-    Dim XItemEndJob(20) As Integer
+    Dim XPointStartJob(MAX_JOBS_GRAPHIC) As Integer
+    Dim XItemStartJob(MAX_JOBS_GRAPHIC) As Integer
+    Dim XItemEndJob(MAX_JOBS_GRAPHIC) As Integer
     Dim LineInitJobColor As Color = Color.Black
     Dim LineInitJobSize As Integer = 2
     ''' <summary>
@@ -286,7 +286,7 @@ Public Class FrmMigGraphic
                 ' guard stops at 20, so at most 20 starts are kept and index 0 is never written.
                 ' XPointStartJob takes the number of kept rows before this one, which is the row's
                 ' zero-based position among kept rows.
-                If CInt(MIG_StrRowDataFilter(i, 0)) = 0 And ValueCHT.nLineStartJob <= 20 Then
+                If CInt(MIG_StrRowDataFilter(i, 0)) = 0 And ValueCHT.nLineStartJob <= MAX_JOBS_GRAPHIC Then
                     XPointStartJob(ValueCHT.nLineStartJob) = ValueCHT.nPointAsseX_Real
                     XItemStartJob(ValueCHT.nLineStartJob) = i
                     ValueCHT.nLineStartJob += 1
@@ -294,7 +294,7 @@ Public Class FrmMigGraphic
                 ' This is written after the counter may have moved on, so XItemEndJob(n) ends up
                 ' holding the last row read before job n's start row. Once the counter passes 20,
                 ' later rows are not stored.
-                If ValueCHT.nLineStartJob <= 20 Then XItemEndJob(ValueCHT.nLineStartJob) = i
+                If ValueCHT.nLineStartJob <= MAX_JOBS_GRAPHIC Then XItemEndJob(ValueCHT.nLineStartJob) = i
 
                 'CB SelectTime
                 CB_StartTime.Items.Add(MIG_StrRowDataFilter(i, 3))

@@ -56,9 +56,9 @@ Public Class FrmTigGraphic
     ''' <summary>
     ''' Index 0 is unused, and slot n belongs to the nth job start.
     ''' </summary>
-    Private XPointStartJob(20) As Integer
-    Private XItemStartJob(20) As Integer
-    Private XItemEndJob(20) As Integer
+    Private XPointStartJob(MAX_JOBS_GRAPHIC) As Integer
+    Private XItemStartJob(MAX_JOBS_GRAPHIC) As Integer
+    Private XItemEndJob(MAX_JOBS_GRAPHIC) As Integer
     Private LineInitJobColor As Color = Color.Black
     Private LineInitJobSize As Integer = 2
     Private VerticalJob1 As VerticalLineAnnotation = New VerticalLineAnnotation
@@ -280,7 +280,7 @@ Public Class FrmTigGraphic
                 ' start at 1, so slot n holds the nth job start, and at most 20 starts are
                 ' recorded. XPointStartJob stores how many included rows came before that row,
                 ' which is its zero-based position among the plotted points.
-                If CInt(MVariablesTig.TIG_StrRowDataFilter(x, 0)) = 0 And ValueCHT.nLineStartJob <= 20 Then
+                If CInt(MVariablesTig.TIG_StrRowDataFilter(x, 0)) = 0 And ValueCHT.nLineStartJob <= MAX_JOBS_GRAPHIC Then
                     XPointStartJob(ValueCHT.nLineStartJob) = ValueCHT.nPointAsseX_Real
                     XItemStartJob(ValueCHT.nLineStartJob) = x
                     ValueCHT.nLineStartJob += 1
@@ -288,7 +288,7 @@ Public Class FrmTigGraphic
                 ' This is written after the increment above. XItemEndJob(n) therefore ends up as
                 ' the last included row seen before job n starts, which is the last row of job
                 ' n-1. CalloutAnnotationJob reads it that way.
-                If ValueCHT.nLineStartJob <= 20 Then XItemEndJob(ValueCHT.nLineStartJob) = x
+                If ValueCHT.nLineStartJob <= MAX_JOBS_GRAPHIC Then XItemEndJob(ValueCHT.nLineStartJob) = x
 
                 CB_StartTime.Items.Add(MVariablesTig.TIG_StrRowDataFilter(x, 3))
                 CB_EndTime.Items.Add(MVariablesTig.TIG_StrRowDataFilter(x, 3))
