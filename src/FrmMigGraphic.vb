@@ -188,7 +188,7 @@ Public Class FrmMigGraphic
             Me.L_mmin.ForeColor = FD_Label.Color
             ' Type_Measure 1 selects the inch unit for the speed header; any other value selects
             ' m/min.
-            If MIG_SettingValue.Type_Measure = 1 Then
+            If MIG_SettingValue.Type_Measure = TYPE_MEASURE_INCH Then
                 Me.L_mmin.Text = STR_UNIT_INMIN(1)
             Else
                 Me.L_mmin.Text = STR_UNIT_MMIN(1)
@@ -459,7 +459,7 @@ Public Class FrmMigGraphic
             For i As Integer = 0 To MIG_ValueDataFilter.MaxRows - 1
                 If MIG_StrRowDataFilter(i, 29) = True Then
                     Value = MIG_StrRowDataFilter(i, 9)
-                    If MIG_SettingValue.Type_Measure = 1 Then
+                    If MIG_SettingValue.Type_Measure = TYPE_MEASURE_INCH Then
                         ' 39.37 turns metres into inches, so m/min becomes in/min. Convert.ToInt32
                         ' rounds to the nearest whole number, half to even. Example: 8.5 m/min
                         ' gives 334.645, stored as 335.
@@ -611,7 +611,7 @@ Public Class FrmMigGraphic
                         .LabelStyle.Angle = 0
                         .TitleFont = FD_SpeedY.Font
                         .TitleForeColor = FD_SpeedY.Color
-                        If MIG_SettingValue.Type_Measure = 1 Then
+                        If MIG_SettingValue.Type_Measure = TYPE_MEASURE_INCH Then
                             .Title = STR_UNIT_INMIN(1)
                         Else
                             .Title = STR_UNIT_MMIN(1)
@@ -633,7 +633,7 @@ Public Class FrmMigGraphic
                         .LabelStyle.Angle = 0
                         .TitleFont = FD_SpeedY.Font
                         .TitleForeColor = FD_SpeedY.Color
-                        If MIG_SettingValue.Type_Measure = 1 Then
+                        If MIG_SettingValue.Type_Measure = TYPE_MEASURE_INCH Then
                             .Title = STR_UNIT_INMIN(1)
                         Else
                             .Title = STR_UNIT_MMIN(1)
@@ -661,7 +661,7 @@ Public Class FrmMigGraphic
                         .LabelStyle.Angle = 0
                         .TitleFont = FD_VoltageSpeedY.Font
                         .TitleForeColor = FD_VoltageSpeedY.Color
-                        If MIG_SettingValue.Type_Measure = 1 Then
+                        If MIG_SettingValue.Type_Measure = TYPE_MEASURE_INCH Then
                             .Title = STR_UNIT_V(1) & " / " & STR_UNIT_INMIN(1)
                         Else
                             .Title = STR_UNIT_V(1) & " / " & STR_UNIT_MMIN(1)
@@ -710,7 +710,7 @@ Public Class FrmMigGraphic
                             .LabelStyle.Angle = 0
                             .TitleFont = FD_SpeedY.Font
                             .TitleForeColor = FD_SpeedY.Color
-                            If MIG_SettingValue.Type_Measure = 1 Then
+                            If MIG_SettingValue.Type_Measure = TYPE_MEASURE_INCH Then
                                 .Title = STR_UNIT_INMIN(1)
                             Else
                                 .Title = STR_UNIT_MMIN(1)
@@ -767,7 +767,7 @@ Public Class FrmMigGraphic
                 '###### SERIE VELOCITA' DI SALDATURA ###############################################
                 If CB_WireFeedSpeed.Checked = True Then
                     Value = MIG_StrRowDataFilter(i, 9)
-                    If MIG_SettingValue.Type_Measure = 1 Then
+                    If MIG_SettingValue.Type_Measure = TYPE_MEASURE_INCH Then
                         ' This is the same conversion as in the bounds scan, so plotted values and
                         ' axis limits share one unit.
                         Value = Convert.ToInt32(Value * K_INCH)
@@ -1057,7 +1057,7 @@ Public Class FrmMigGraphic
                     Next
 
                     With CHT.Series(SerieWireSpeed).Points(oResult.PointIndex)
-                        If MIG_SettingValue.Type_Measure = 1 Then
+                        If MIG_SettingValue.Type_Measure = TYPE_MEASURE_INCH Then
                             .Label = .YValues(0) & STR_UNIT_INMIN(0)
                         Else
                             .Label = .YValues(0) & STR_UNIT_MMIN(0)
@@ -1513,7 +1513,7 @@ Public Class FrmMigGraphic
 
             '################## CALCOLO WIRE SPEED  ###############################################
             nWirespeed = MIG_StrRowDataFilter(ValueCHT.ItemStartTime + ValueDa, 9)
-            If MIG_SettingValue.Type_Measure = 1 Then
+            If MIG_SettingValue.Type_Measure = TYPE_MEASURE_INCH Then
                 nWirespeed = Convert.ToInt32(nWirespeed * K_INCH)
             End If
             nWirespeed_Sum = nWirespeed_Sum + (nWirespeed)
