@@ -98,7 +98,7 @@ Public Class FrmMigManualSetting
         Me.Close()
 
     End Sub
-    Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnBack.Click
+    Private Sub btnBack_Click(sender As Object, e As EventArgs) Handles btnBack.Click
 
         Me.Close()
 
