@@ -435,8 +435,8 @@ Public Class FrmMigMenu
                         Case 13
                             MIG_StrRowData(MIG_ValueData.nRow, 13) = words(i)
                         Case 14
-                            ' LOCALE_SDECIMAL is 14, so this stores field 14 in column 14.
-                            MIG_StrRowData(MIG_ValueData.nRow, LOCALE_SDECIMAL) = words(i)
+                            ' MIG_COL_DATA.Torch is 14, so this stores field 14 in column 14.
+                            MIG_StrRowData(MIG_ValueData.nRow, MIG_COL_DATA.Torch) = words(i)
                         Case 15
                             MIG_StrRowData(MIG_ValueData.nRow, 15) = words(i)
                         Case 16
@@ -680,9 +680,9 @@ Public Class FrmMigMenu
                 MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, 11) = MIG_StrRowDataFilter(MIG_ValueDataFilter.nRow, 7)
                 MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, 12) = MIG_StrRowDataFilter(MIG_ValueDataFilter.nRow, 8)        'modalita
                 MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, 13) = MIG_StrRowDataFilter(MIG_ValueDataFilter.nRow, 9)        'velocita MEDIA
-                MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, LOCALE_SDECIMAL) = MIG_StrRowDataFilter(MIG_ValueDataFilter.nRow, 10)        'I OUT MEDIA
+                MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, MIG_COL_DATA_DGV.AvgCurrent) = MIG_StrRowDataFilter(MIG_ValueDataFilter.nRow, 10)        'I OUT MEDIA
                 MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, 15) = MIG_StrRowDataFilter(MIG_ValueDataFilter.nRow, 11)     'V OUT MEDIA
-                MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, 16) = MIG_StrRowDataFilter(MIG_ValueDataFilter.nRow, LOCALE_SDECIMAL)      'TORCHIA
+                MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, 16) = MIG_StrRowDataFilter(MIG_ValueDataFilter.nRow, MIG_COL_DATA_FILTER.Torch)      'TORCHIA
                 MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, 18) = MIG_StrRowDataFilter(MIG_ValueDataFilter.nRow, 16)       'Peso del filo
 
                 ' Called with the grid row not yet incremented, this writes the totals gathered so
@@ -760,7 +760,7 @@ Public Class FrmMigMenu
                 ConvertAVG = CDbl(MIG_ValueDataDGV.Iout / MIG_ValueDataDGV.IoutRowNoZero)
                 FixPoint = 0
                 MIG_ValueDataDGV.StrValue = FormatNumDecimal(ConvertAVG, FixPoint)
-                MIG_StrRowDataDGV(nRowPlusDGV - 1, LOCALE_SDECIMAL) = MIG_ValueDataDGV.StrValue
+                MIG_StrRowDataDGV(nRowPlusDGV - 1, MIG_COL_DATA_DGV.AvgCurrent) = MIG_ValueDataDGV.StrValue
                 MIG_ValueDataDGV.Iout = 0
                 ConvertAVG = CDbl(MIG_ValueDataDGV.Vout / MIG_ValueDataDGV.VoutRowNoZero)
                 FixPoint = 1
@@ -871,7 +871,7 @@ Public Class FrmMigMenu
         Else
             DGV_Mig.Columns(13).HeaderText = STR_AVG & UCase(STR_WIRE_SPEED(MIG_SettingValue.Type_Language)) & Environment.NewLine & STR_UNIT_MMIN(1)
         End If
-        DGV_Mig.Columns(LOCALE_SDECIMAL).HeaderText = STR_AVG & UCase(STR_CURRENT(MIG_SettingValue.Type_Language)) & Environment.NewLine & STR_UNIT_A(1)
+        DGV_Mig.Columns(MIG_COL_DGV.Current).HeaderText = STR_AVG & UCase(STR_CURRENT(MIG_SettingValue.Type_Language)) & Environment.NewLine & STR_UNIT_A(1)
         DGV_Mig.Columns(15).HeaderText = STR_AVG & UCase(STR_VOLTAGE(MIG_SettingValue.Type_Language)) & Environment.NewLine & STR_UNIT_V(1)
         DGV_Mig.Columns(16).HeaderText = UCase(STR_TORCH(MIG_SettingValue.Type_Language))
         DGV_Mig.Columns(17).HeaderText = UCase(STR_ALARM(MIG_SettingValue.Type_Language))
