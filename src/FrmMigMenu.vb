@@ -358,8 +358,8 @@ Public Class FrmMigMenu
             Else
                 TSSL_Name.Text = ""
             End If
-            Dim DataWeldingRec As String = String.Empty
-            Dim TotJobs As Byte = 0
+            Dim PrevTimeField As String = String.Empty
+            Dim SameSecondCount As Byte = 0
             MIG_ValueData.nRow = 0
             If MIG_ValueData.VersionRecFile = 4 Then
                 If Not MIG_ValueData.MachineName = String.Empty Then
@@ -397,20 +397,20 @@ Public Class FrmMigMenu
                             ' The file stamps time only to the second, so several rows can share
                             ' one. The first row of a second gets ".0" after the eighth character
                             ' and the next one ".5": "10:15:30" becomes "10:15:30.0", then
-                            ' "10:15:30.5". A third row with the same time sets TotJobs to 2. That
+                            ' "10:15:30.5". A third row with the same time sets SameSecondCount to 2. That
                             ' row is then not counted below, and the next line overwrites it.
                             ' Field 3 needs at least 8 characters or Insert throws.
-                            If words(i) = DataWeldingRec Then
-                                If TotJobs < 1 Then
+                            If words(i) = PrevTimeField Then
+                                If SameSecondCount < 1 Then
                                     MIG_StrRowData(MIG_ValueData.nRow, 3) = words(i).Insert(8, ".5")
-                                    TotJobs += 1
+                                    SameSecondCount += 1
                                 Else
-                                    TotJobs = 2
+                                    SameSecondCount = 2
                                 End If
                             Else
                                 MIG_StrRowData(MIG_ValueData.nRow, MIG_ValueData.nCol) = words(i).Insert(8, ".0")
-                                DataWeldingRec = words(i)
-                                TotJobs = 0
+                                PrevTimeField = words(i)
+                                SameSecondCount = 0
                             End If
                         Case 4
                             MIG_StrRowData(MIG_ValueData.nRow, 4) = words(i)
@@ -472,8 +472,8 @@ Public Class FrmMigMenu
                     End Select
                     MIG_ValueData.nCol = MIG_ValueData.nCol + 1
                 Next
-                ' Rows with TotJobs = 2 are not counted, so at most two rows per second are kept.
-                If TotJobs <= 1 Then MIG_ValueData.nRow = MIG_ValueData.nRow + 1
+                ' Rows with SameSecondCount = 2 are not counted, so at most two rows per second are kept.
+                If SameSecondCount <= 1 Then MIG_ValueData.nRow = MIG_ValueData.nRow + 1
             End While
             MIG_ValueData.MaxCols = MIG_ValueData.nCol
             ' Only rows 0 to MaxRows - 1 are valid; a dropped duplicate on the last line can leave

@@ -281,8 +281,8 @@ Partial Public Class FrmTigMenu
                 Else
                     TSSL_Name.Text = ""
                 End If
-                Dim StrTmp As String = String.Empty
-                Dim nRowTmp As Byte = 0
+                Dim PrevTimeField As String = String.Empty
+                Dim SameSecondCount As Byte = 0
                 TIG_ValueData.nRow = 0
                 If (TIG_ValueData.MachineName <> String.Empty) Then
                     Me.Text = STR_TITLE_PROJECT + " - " + CStr(TIG_ValueData.MachineName)
@@ -310,18 +310,18 @@ Partial Public Class FrmTigMenu
                                 ' second. The first record of a second gets ".0" after "hh:mm:ss"
                                 ' and the second gets ".5", so "10:15:03" becomes "10:15:03.0" and
                                 ' then "10:15:03.5". A third record with the same time sets
-                                ' nRowTmp to 2, and the next record overwrites it.
-                                If currentRow2(i) = StrTmp Then
-                                    If nRowTmp < 1 Then
+                                ' SameSecondCount to 2, and the next record overwrites it.
+                                If currentRow2(i) = PrevTimeField Then
+                                    If SameSecondCount < 1 Then
                                         TIG_StrRowData(TIG_ValueData.nRow, 3) = currentRow2(i).Insert(8, ".5")
-                                        nRowTmp = nRowTmp + 1
+                                        SameSecondCount = SameSecondCount + 1
                                     Else
-                                        nRowTmp = 2
+                                        SameSecondCount = 2
                                     End If
                                 Else
                                     TIG_StrRowData(TIG_ValueData.nRow, TIG_ValueData.nCol) = currentRow2(i).Insert(8, ".0")
-                                    StrTmp = currentRow2(i)
-                                    nRowTmp = 0
+                                    PrevTimeField = currentRow2(i)
+                                    SameSecondCount = 0
                                 End If
                             Case 4
                                 TIG_StrRowData(TIG_ValueData.nRow, 4) = currentRow2(i)
@@ -353,9 +353,9 @@ Partial Public Class FrmTigMenu
                         End Select
                         TIG_ValueData.nCol += 1
                     Next
-                    ' Only rows with nRowTmp 0 or 1 advance the counter, so at most two records
+                    ' Only rows with SameSecondCount 0 or 1 advance the counter, so at most two records
                     ' per second are kept.
-                    If (nRowTmp <= 1) Then TIG_ValueData.nRow += 1
+                    If (SameSecondCount <= 1) Then TIG_ValueData.nRow += 1
                 Loop
                 TIG_ValueData.MaxCols = TIG_ValueData.nCol
                 TIG_ValueData.MaxRows = TIG_ValueData.nRow
