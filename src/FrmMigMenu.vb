@@ -95,15 +95,15 @@ Public Class FrmMigMenu
 
         ' The current culture's NumberFormat is read-only, so a new CultureInfo is built from its
         ' name to get a writable copy.
-        Dim napa As String = System.Threading.Thread.CurrentThread.CurrentCulture.Name       '//en-US
-        Dim nfi As System.Globalization.CultureInfo = New System.Globalization.CultureInfo(napa)
+        Dim cultureName As String = System.Threading.Thread.CurrentThread.CurrentCulture.Name       '//en-US
+        Dim culture As System.Globalization.CultureInfo = New System.Globalization.CultureInfo(cultureName)
         ' Only a "." separator is swapped to ",". The loader produces strings like "12,5", and
         ' CDbl and the other conversions use this culture. It is switched before the settings are
         ' read, so the prices saved as text ("1,53") are read with the separator they were saved
         ' with.
-        If nfi.NumberFormat.NumberDecimalSeparator = "." Then
-            nfi.NumberFormat.NumberDecimalSeparator = ","
-            System.Threading.Thread.CurrentThread.CurrentCulture = nfi
+        If culture.NumberFormat.NumberDecimalSeparator = "." Then
+            culture.NumberFormat.NumberDecimalSeparator = ","
+            System.Threading.Thread.CurrentThread.CurrentCulture = culture
         End If
 
         ' If the config cannot be opened, FrmSetting_SaveRestore runs and the config is opened
