@@ -1073,30 +1073,30 @@ Public Class FrmMigMenu
     Public Function MigCheckSelectItem(ByRef Cont As Boolean) As Integer
         'Number
         Dim TotJobSelected As Integer = 0
-        Dim TotJobWeldingSelected As Byte = 0
-        Dim DataTmp As Boolean = False
+        Dim SelectedBlockCount As Byte = 0
+        Dim PrevRowChecked As Boolean = False
 
-        ' With Cont set, TotJobWeldingSelected counts runs of consecutive checked rows: a checked
+        ' With Cont set, SelectedBlockCount counts runs of consecutive checked rows: a checked
         ' row after an unchecked one starts a run. Rows 2, 3 and 4 make one run; rows 2 and 4 make
         ' two and are rejected.
         For I As Integer = 0 To DGV_Mig.RowCount - 1
             If Cont Then
-                If Not DataTmp And
+                If Not PrevRowChecked And
                    DGV_Mig.Rows(I).Cells(1).Value = True Then
-                    TotJobWeldingSelected += 1
+                    SelectedBlockCount += 1
                 End If
-                DataTmp = DGV_Mig.Rows(I).Cells(1).Value
+                PrevRowChecked = DGV_Mig.Rows(I).Cells(1).Value
             End If
             If DGV_Mig.Rows(I).Cells(1).Value = True Then TotJobSelected += 1
         Next
 
         If Cont Then
-            If TotJobWeldingSelected > 1 Then
+            If SelectedBlockCount > 1 Then
                 MessageBox.Show(STR_JOBS_MUST_BE_SELECTED(MIG_SettingValue.Type_Language),
                                             STR_INFO(MIG_SettingValue.Type_Language),
                                             MessageBoxButtons.OK, MessageBoxIcon.Information)
                 TotJobSelected = 0
-            ElseIf TotJobWeldingSelected = 0 Then
+            ElseIf SelectedBlockCount = 0 Then
                 MessageBox.Show(STR_JOB_NOT_SELECTED(MIG_SettingValue.Type_Language),
                                             STR_INFO(MIG_SettingValue.Type_Language),
                                             MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -820,16 +820,16 @@ Partial Public Class FrmTigMenu
     ''' </summary>
     Public Function TigCheckSelectItem(ByRef Cont As Boolean) As Integer
         Dim JobsNumberSelected As Integer = 0
-        Dim nJob_Tmp As Byte = 0
-        Dim flgnJob As Boolean = False
+        Dim SelectedBlockCount As Byte = 0
+        Dim PrevRowChecked As Boolean = False
         For IndexLine As Integer = 0 To DGV_Tig.RowCount - 1
             If Cont Then
                 ' A new block starts where a checked row follows an unchecked row or opens the
                 ' grid.
-                If flgnJob = False And DGV_Tig.Rows(IndexLine).Cells(1).Value = True Then
-                    nJob_Tmp += 1
+                If PrevRowChecked = False And DGV_Tig.Rows(IndexLine).Cells(1).Value = True Then
+                    SelectedBlockCount += 1
                 End If
-                flgnJob = DGV_Tig.Rows(IndexLine).Cells(1).Value
+                PrevRowChecked = DGV_Tig.Rows(IndexLine).Cells(1).Value
 
             End If
             If DGV_Tig.Rows(IndexLine).Cells(1).Value = True Then
@@ -837,10 +837,10 @@ Partial Public Class FrmTigMenu
             End If
         Next
         If Cont Then
-            If nJob_Tmp > 1 Then
+            If SelectedBlockCount > 1 Then
                 MessageBox.Show(STR_JOBS_MUST_BE_SELECTED(TIG_SettingValue.Type_Language), STR_INFO(TIG_SettingValue.Type_Language), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 JobsNumberSelected = 0
-            ElseIf nJob_Tmp = 0 Then
+            ElseIf SelectedBlockCount = 0 Then
                 MessageBox.Show(STR_JOB_NOT_SELECTED(TIG_SettingValue.Type_Language), STR_INFO(TIG_SettingValue.Type_Language), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 JobsNumberSelected = 0
             ElseIf JobsNumberSelected > 20 Then
