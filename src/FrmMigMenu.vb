@@ -544,9 +544,9 @@ Public Class FrmMigMenu
 
     Private Sub FrmMigMenu_StrRowData_AddJobTime()
         'Switch To Id::FrmMigMain
-        Dim DataWeldingEnd As Boolean = False
+        Dim PastFirstRow As Boolean = False
 
-        Dim nJobSum As Integer = 0
+        Dim JobRow As Integer = 0
         Dim nRowSum As Integer = 0
 
         Dim JobTime As Double = 0
@@ -557,15 +557,15 @@ Public Class FrmMigMenu
         ' the column 19 of row 2, and rows 3-4 that of row 4. The first row opens a job whatever
         ' its column 0 holds.
         For MIG_ValueData.nRow = 0 To MIG_ValueData.MaxRows - 1
-            If MIG_StrRowData(MIG_ValueData.nRow, 0) = 0 And DataWeldingEnd = True Then
+            If MIG_StrRowData(MIG_ValueData.nRow, 0) = 0 And PastFirstRow = True Then
                 JobTime = CDbl(MIG_StrRowData(MIG_ValueData.nRow - 1, 19))
-                For nJobSum = MIG_ValueData.nRow - nRowSum To MIG_ValueData.nRow - 1
-                    MIG_StrRowData(nJobSum, 20) = CStr(JobTime)
+                For JobRow = MIG_ValueData.nRow - nRowSum To MIG_ValueData.nRow - 1
+                    MIG_StrRowData(JobRow, 20) = CStr(JobTime)
                 Next
                 nRowSum = 0
                 JobTime = 0
             Else
-                DataWeldingEnd = True
+                PastFirstRow = True
             End If
             nRowSum += 1
         Next
@@ -574,8 +574,8 @@ Public Class FrmMigMenu
             ' After the For loop MIG_ValueData.nRow equals MaxRows, so nRow - 1 is the last row
             ' and this closes the final job. With no rows the MaxRows check skips it.
             JobTime = CDbl(MIG_StrRowData(MIG_ValueData.nRow - 1, 19))
-            For nJobSum = MIG_ValueData.nRow - nRowSum To MIG_ValueData.nRow - 1
-                MIG_StrRowData(nJobSum, 20) = CStr(JobTime)
+            For JobRow = MIG_ValueData.nRow - nRowSum To MIG_ValueData.nRow - 1
+                MIG_StrRowData(JobRow, 20) = CStr(JobTime)
             Next
         End If
     End Sub
