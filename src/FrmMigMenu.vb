@@ -610,10 +610,10 @@ Public Class FrmMigMenu
 
     Private Sub FrmMigMenu_StrRowDataFilter_AddBreakTime()
 
-        Dim DataWeldingEndfilter As String = ""
+        Dim JobStartText As String = ""
 
-        Dim JobTimeTmp As Double = 0
-        Dim BreakTimeTmp As Double = 0
+        Dim JobStartSec As Double = 0
+        Dim PrevRowSec As Double = 0
         Dim BreakTime As Double = 0
         Dim Price As Double
 
@@ -627,17 +627,17 @@ Public Class FrmMigMenu
             If CInt(MIG_StrRowDataFilter(MIG_ValueDataFilter.nRow, 0)) = 0 Then
                 MIG_ValueDataFilter.nJob += 1
 
-                DataWeldingEndfilter = MIG_StrRowDataFilter(MIG_ValueDataFilter.nRow, 3)
+                JobStartText = MIG_StrRowDataFilter(MIG_ValueDataFilter.nRow, 3)
                 If MIG_ValueDataFilter.nJob > 1 Then
-                    ' The job start keeps its ".0"/".5" fraction, while BreakTimeTmp is cut to
+                    ' The job start keeps its ".0"/".5" fraction, while PrevRowSec is cut to
                     ' whole seconds by Substring(0, 8).
-                    JobTimeTmp = (TimeSpan.Parse(DataWeldingEndfilter)).TotalSeconds
+                    JobStartSec = (TimeSpan.Parse(JobStartText)).TotalSeconds
                 Else
-                    JobTimeTmp = 0
-                    BreakTimeTmp = 0
+                    JobStartSec = 0
+                    PrevRowSec = 0
                 End If
 
-                BreakTime = JobTimeTmp - BreakTimeTmp
+                BreakTime = JobStartSec - PrevRowSec
                 If BreakTime < 0 Then BreakTime += 86400
             End If
 
@@ -648,7 +648,7 @@ Public Class FrmMigMenu
             ' grid column 0. MigNumberSelectItem matches the two to find a job's rows.
             MIG_StrRowDataFilter(MIG_ValueDataFilter.nRow, 30) = MIG_ValueDataFilter.nJob
             'Sub print Time 
-            BreakTimeTmp = (TimeSpan.Parse(MIG_StrRowDataFilter(MIG_ValueDataFilter.nRow, 3).Substring(0, 8))).TotalSeconds
+            PrevRowSec = (TimeSpan.Parse(MIG_StrRowDataFilter(MIG_ValueDataFilter.nRow, 3).Substring(0, 8))).TotalSeconds
 
             MIG_StrRowDataFilter(MIG_ValueDataFilter.nRow, 31) = BreakTime
             ' Break cost is Price_Work per hour times break seconds: Price_Work 36 and 270.5

@@ -479,29 +479,29 @@ Partial Public Class FrmTigMenu
     End Sub
 
     Private Sub FrmTigMenu_StrRowDataFilter_AddBreakTime()
-        Dim JobTime_StrTMP As String
-        Dim JobAndBreakTimeTMP As Double = 0
-        Dim JobTimeTMP As Double = 0
+        Dim JobStartText As String
+        Dim JobStartSec As Double = 0
+        Dim PrevRowSec As Double = 0
         Dim BreakTimeTMP As Double = 0
         Dim BreakTimePriceTMP As Double = 0
-        JobTime_StrTMP = ""
+        JobStartText = ""
         TIG_ValueDataFilter.nJob = 0
         For TIG_ValueDataFilter.nRow = 0 To TIG_ValueDataFilter.MaxRows - 1
             If CInt(TIG_StrRowDataFilter(TIG_ValueDataFilter.nRow, 0)) = 0 Then
                 TIG_ValueDataFilter.nJob += 1
-                JobTime_StrTMP = CStr(TIG_StrRowDataFilter(TIG_ValueDataFilter.nRow, 3))
+                JobStartText = CStr(TIG_StrRowDataFilter(TIG_ValueDataFilter.nRow, 3))
                 ' The first filtered job has no predecessor, so its break is 0.
                 If TIG_ValueDataFilter.nJob > 1 Then
-                    JobAndBreakTimeTMP = TimeSpan.Parse(JobTime_StrTMP).TotalSeconds
+                    JobStartSec = TimeSpan.Parse(JobStartText).TotalSeconds
                 Else
-                    JobAndBreakTimeTMP = 0.0
-                    JobTimeTMP = 0.0
+                    JobStartSec = 0.0
+                    PrevRowSec = 0.0
                 End If
-                ' JobTimeTMP still holds the time of the previous job's last record, so the break
+                ' PrevRowSec still holds the time of the previous job's last record, so the break
                 ' is this start minus the previous end. For example, "10:17:20.5" is cut to 37040
                 ' s and a start of "10:20:00.0" is 37200 s, giving a break of 160 s. A break
                 ' across midnight has one day added.
-                BreakTimeTMP = JobAndBreakTimeTMP - JobTimeTMP
+                BreakTimeTMP = JobStartSec - PrevRowSec
                 If BreakTimeTMP < 0 Then BreakTimeTMP += 86400
             End If
             If TIG_UpdateStrRowData.ResetJobSelection Then TIG_StrRowDataFilter(TIG_ValueDataFilter.nRow, 25) = CStr(False)
@@ -510,7 +510,7 @@ Partial Public Class FrmTigMenu
             ' TIG_StrRowDataDGV, and TigNumberSelectItem relies on this.
             TIG_StrRowDataFilter(TIG_ValueDataFilter.nRow, 26) = TIG_ValueDataFilter.nJob
             ' Cut to "hh:mm:ss", so the half-second fraction of the last record is dropped.
-            JobTimeTMP = TimeSpan.Parse(CStr(TIG_StrRowDataFilter(TIG_ValueDataFilter.nRow, 3).Substring(0, 8))).TotalSeconds
+            PrevRowSec = TimeSpan.Parse(CStr(TIG_StrRowDataFilter(TIG_ValueDataFilter.nRow, 3).Substring(0, 8))).TotalSeconds
             TIG_StrRowDataFilter(TIG_ValueDataFilter.nRow, 27) = CStr(BreakTimeTMP)
             ' Price_Work 36 per hour and a 160 s break give 36 / 3600 * 160 = 1.6.
             BreakTimePriceTMP = (TIG_SettingValue.Price_Work / 3600) * CDbl(TIG_StrRowDataFilter(TIG_ValueDataFilter.nRow, 27))
