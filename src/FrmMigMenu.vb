@@ -1165,10 +1165,10 @@ Public Class FrmMigMenu
                 If System.IO.File.Exists(pathExcel) Then
                     System.IO.File.Delete(pathExcel)
                 End If
-                Dim Nothing1 As Object = System.Reflection.Missing.Value
+                Dim oMissing As Object = System.Reflection.Missing.Value
                 ' Starts Excel late-bound, so Excel must be installed.
                 m_Excel = CreateObject("Excel.Application")
-                m_Book = m_Excel.Workbooks.Add(Nothing1)
+                m_Book = m_Excel.Workbooks.Add(oMissing)
                 m_Sheet = CType(m_Book.Worksheets(1), Microsoft.Office.Interop.Excel.Worksheet)
                 With m_Sheet
                     .Range("A1").ColumnWidth = 5
