@@ -589,8 +589,8 @@ Partial Public Class FrmTigMenu
                 TIG_StrRowDataDGV(nRowPlusDGV - 1, 7) = TIG_ValueDataDGV.StrValue
                 TIG_ValueDataDGV.BreakTime = 0
 
-                Dim x1 As Decimal = FixDecimal(CDec(TIG_ValueDataDGV.GasFlow), 1)  'To Liter
-                TIG_ValueDataDGV.StrValue = CStr(x1)
+                Dim GasLiters As Decimal = FixDecimal(CDec(TIG_ValueDataDGV.GasFlow), 1)  'To Liter
+                TIG_ValueDataDGV.StrValue = CStr(GasLiters)
                 TIG_StrRowDataDGV(nRowPlusDGV - 1, 16) = TIG_ValueDataDGV.StrValue
                 TIG_ValueDataDGV.GasFlow = 0
 
