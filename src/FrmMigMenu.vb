@@ -750,19 +750,19 @@ Public Class FrmMigMenu
             MIG_ValueDataDGV.BreakTimePrice = MIG_StrRowDataFilter(nRowPlus, 32)
         Else
             If Not nRowPlusDGV = 0 Then
-                ConvertAVG = CDbl(MIG_ValueDataDGV.Speed / MIG_ValueDataDGV.SpeedRowNoZero)
+                ConvertAVG = MIG_ValueDataDGV.Speed / MIG_ValueDataDGV.SpeedRowNoZero
                 ' Speed is written with 1 decimal, current with 0 and voltage with 1; times and
                 ' costs use 6.
                 FixPoint = 1
                 MIG_ValueDataDGV.StrValue = FormatNumDecimal(ConvertAVG, FixPoint)
                 MIG_StrRowDataDGV(nRowPlusDGV - 1, 13) = MIG_ValueDataDGV.StrValue
                 MIG_ValueDataDGV.Speed = 0
-                ConvertAVG = CDbl(MIG_ValueDataDGV.Iout / MIG_ValueDataDGV.IoutRowNoZero)
+                ConvertAVG = MIG_ValueDataDGV.Iout / MIG_ValueDataDGV.IoutRowNoZero
                 FixPoint = 0
                 MIG_ValueDataDGV.StrValue = FormatNumDecimal(ConvertAVG, FixPoint)
                 MIG_StrRowDataDGV(nRowPlusDGV - 1, MIG_COL_DATA_DGV.AvgCurrent) = MIG_ValueDataDGV.StrValue
                 MIG_ValueDataDGV.Iout = 0
-                ConvertAVG = CDbl(MIG_ValueDataDGV.Vout / MIG_ValueDataDGV.VoutRowNoZero)
+                ConvertAVG = MIG_ValueDataDGV.Vout / MIG_ValueDataDGV.VoutRowNoZero
                 FixPoint = 1
                 MIG_ValueDataDGV.StrValue = FormatNumDecimal(ConvertAVG, FixPoint)
                 MIG_StrRowDataDGV(nRowPlusDGV - 1, 15) = MIG_ValueDataDGV.StrValue

@@ -248,8 +248,8 @@ Partial Public Class FrmTigMenu
                     ' Row 0 must have exactly 4 fields, with the serial number in field 1 and the
                     ' machine name in field 2.
                     If (currentRow.Length - 1) = 3 Then
-                        TIG_ValueData.SerialNumber = CStr(currentRow(1))
-                        TIG_ValueData.MachineName = CStr(currentRow(2))
+                        TIG_ValueData.SerialNumber = currentRow(1)
+                        TIG_ValueData.MachineName = currentRow(2)
                     Else
                         FileError = True
                         Exit Do
@@ -272,12 +272,12 @@ Partial Public Class FrmTigMenu
                 Array.Clear(TIG_StrRowData, 0, TIG_StrRowData.Length)
                 TSSL_FileName.Text = OFD.FileName
                 If (TIG_ValueData.SerialNumber <> "") Then
-                    TSSL_SN.Text = "S/N=" + CStr(TIG_ValueData.SerialNumber)
+                    TSSL_SN.Text = "S/N=" + TIG_ValueData.SerialNumber
                 Else
                     TSSL_SN.Text = ""
                 End If
                 If (TIG_ValueData.MachineName <> "") Then
-                    TSSL_Name.Text = CStr(TIG_ValueData.MachineName)
+                    TSSL_Name.Text = TIG_ValueData.MachineName
                 Else
                     TSSL_Name.Text = ""
                 End If
@@ -285,7 +285,7 @@ Partial Public Class FrmTigMenu
                 Dim SameSecondCount As Byte = 0
                 TIG_ValueData.nRow = 0
                 If (TIG_ValueData.MachineName <> String.Empty) Then
-                    Me.Text = STR_TITLE_PROJECT + " - " + CStr(TIG_ValueData.MachineName)
+                    Me.Text = STR_TITLE_PROJECT + " - " + TIG_ValueData.MachineName
                 Else
                     Me.Text = STR_TITLE_PROJECT
                 End If
@@ -295,7 +295,7 @@ Partial Public Class FrmTigMenu
                 Do While Not MyReader2.EndOfData
                     Dim currentRow2() As String = MyReader2.ReadFields()
                     TIG_ValueData.nCol = 0
-                    For i As Integer = 0 + 0 To TIG_ValueData.MAX_COLS_FILE - 1
+                    For i As Integer = 0 To TIG_ValueData.MAX_COLS_FILE - 1
                         Select Case i
                             Case 0
                                 ' CLng throws on a non-numeric field 0. A value of 0 marks the
@@ -489,7 +489,7 @@ Partial Public Class FrmTigMenu
         For TIG_ValueDataFilter.nRow = 0 To TIG_ValueDataFilter.MaxRows - 1
             If CInt(TIG_StrRowDataFilter(TIG_ValueDataFilter.nRow, 0)) = 0 Then
                 TIG_ValueDataFilter.nJob += 1
-                JobStartText = CStr(TIG_StrRowDataFilter(TIG_ValueDataFilter.nRow, 3))
+                JobStartText = TIG_StrRowDataFilter(TIG_ValueDataFilter.nRow, 3)
                 ' The first filtered job has no predecessor, so its break is 0.
                 If TIG_ValueDataFilter.nJob > 1 Then
                     JobStartSec = TimeSpan.Parse(JobStartText).TotalSeconds
@@ -510,7 +510,7 @@ Partial Public Class FrmTigMenu
             ' TIG_StrRowDataDGV, and TigNumberSelectItem relies on this.
             TIG_StrRowDataFilter(TIG_ValueDataFilter.nRow, 26) = TIG_ValueDataFilter.nJob
             ' Cut to "hh:mm:ss", so the half-second fraction of the last record is dropped.
-            PrevRowSec = TimeSpan.Parse(CStr(TIG_StrRowDataFilter(TIG_ValueDataFilter.nRow, 3).Substring(0, 8))).TotalSeconds
+            PrevRowSec = TimeSpan.Parse(TIG_StrRowDataFilter(TIG_ValueDataFilter.nRow, 3).Substring(0, 8)).TotalSeconds
             TIG_StrRowDataFilter(TIG_ValueDataFilter.nRow, 27) = CStr(BreakTimeTMP)
             ' Price_Work 36 per hour and a 160 s break give 36 / 3600 * 160 = 1.6.
             BreakTimePriceTMP = (TIG_SettingValue.Price_Work / 3600) * CDbl(TIG_StrRowDataFilter(TIG_ValueDataFilter.nRow, 27))
