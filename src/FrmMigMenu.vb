@@ -35,38 +35,29 @@ Public Class FrmMigMenu
     End Sub
 
     Private Sub MSB_Graphic_Click(sender As Object, e As EventArgs) Handles MSB_Graphic.Click
-        Dim Value As Integer = 0
         Dim Cont As Boolean = True
 
         ' Cont = True requires one unbroken block of selected rows and at most 20 jobs. A return
         ' of 0 means the check failed and the user was already told.
-        Value = MigCheckSelectItem(Cont)
-
-        If Value > 0 Then
+        If MigCheckSelectItem(Cont) > 0 Then
             FrmMigGraphic.ShowDialog()
         End If
     End Sub
 
     Private Sub MSB_SummaryData_Click(sender As Object, e As EventArgs) Handles MSB_SummaryData.Click
-        Dim Value As Integer = 0
         Dim Cont As Boolean = False
 
         ' Cont = False only requires at least one selected job.
-        Value = MigCheckSelectItem(Cont)
-
-        If Value > 0 Then
+        If MigCheckSelectItem(Cont) > 0 Then
             FrmMigSummaryData.ShowDialog()
         End If
 
     End Sub
 
     Private Sub MSB_MigManualSetting_Click(sender As Object, e As EventArgs) Handles MSB_MigManualSetting.Click
-        Dim Value As Integer = 0
         Dim Cont As Boolean = False
 
-        Value = MigCheckSelectItem(Cont)
-
-        If Value > 0 Then
+        If MigCheckSelectItem(Cont) > 0 Then
             FrmMigManualSetting.ShowDialog()
         End If
     End Sub
@@ -1147,10 +1138,8 @@ Public Class FrmMigMenu
     End Sub
 
     Private Sub MSB_ExportFile_Click(sender As Object, e As EventArgs) Handles MSB_ExportFile.Click
-        Dim Value As Integer = 0
         Dim Cont As Boolean = False
-        Value = MigCheckSelectItem(Cont)
-        If Value > 0 Then
+        If MigCheckSelectItem(Cont) > 0 Then
             SFD.Filter = "Excel Files (*.xlsx*)|*.xlsx"
             SFD.Title = STR_TITLE_PROJECT & " -> Export Excel File To"
             If (SFD.ShowDialog() = System.Windows.Forms.DialogResult.OK) Then
