@@ -224,7 +224,7 @@ Public Class FrmMigManualSetting
 
         ' Type_Measure 1 gives inch icons, any other value gives mm. Both lists keep six rows in
         ' the same order, so SelectWire means the same diameter in either unit.
-        If MIG_SettingValue.Type_Measure = 1 Then
+        If MIG_SettingValue.Type_Measure = TYPE_MEASURE_INCH Then
             With DGV_Wire
                 .Rows.Add()
                 .Rows(0).Cells(0).Value = My.Resources.ICON_D06_INCH_S

@@ -857,7 +857,7 @@ Public Class FrmMigMenu
         DGV_Mig.Columns(10).HeaderText = UCase(STR_WIRE(MIG_SettingValue.Type_Language)) & " " & STR_UNIT_DIAMETER(1)
         DGV_Mig.Columns(11).HeaderText = UCase(STR_GAS(MIG_SettingValue.Type_Language))
         DGV_Mig.Columns(12).HeaderText = UCase(STR_MODALITY(MIG_SettingValue.Type_Language))
-        If MIG_SettingValue.Type_Measure = 1 Then
+        If MIG_SettingValue.Type_Measure = TYPE_MEASURE_INCH Then
             DGV_Mig.Columns(13).HeaderText = STR_AVG & UCase(STR_WIRE_SPEED(MIG_SettingValue.Type_Language)) & Environment.NewLine & STR_UNIT_INMIN(1)
         Else
             DGV_Mig.Columns(13).HeaderText = STR_AVG & UCase(STR_WIRE_SPEED(MIG_SettingValue.Type_Language)) & Environment.NewLine & STR_UNIT_MMIN(1)
@@ -1092,7 +1092,7 @@ Public Class FrmMigMenu
                                             STR_INFO(MIG_SettingValue.Type_Language),
                                             MessageBoxButtons.OK, MessageBoxIcon.Information)
                 TotJobSelected = 0
-            ElseIf TotJobSelected > 20 Then
+            ElseIf TotJobSelected > MAX_JOBS_GRAPHIC Then
                 MessageBox.Show(STR_JOBS_MAX_SELECTED(MIG_SettingValue.Type_Language),
                                             STR_INFO(MIG_SettingValue.Type_Language),
                                             MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -392,7 +392,7 @@ Partial Public Class FrmTigMenu
             TIG_ValueData.GasLiter = MModuleTig.CodeGasFlow()
             ' Each record stands for half a second. If CodeGasFlow returns 12, the record adds 12
             ' / 60 * 0.5 = 0.1.
-            TIG_ValueData.GasLiter = (TIG_ValueData.GasLiter / 60) * 0.5  '2 sample per sec sample
+            TIG_ValueData.GasLiter = (TIG_ValueData.GasLiter / 60) * TIME_STEP_WELDING  '2 sample per sec sample
             TIG_StrRowData(TIG_ValueData.nRow, 20) = String.Format("{0:f6}", TIG_ValueData.GasLiter)
             TIG_ValueData.GasPrice = MModuleTig.CodeGasPrice()
             TIG_ValueData.GasPrice = TIG_ValueData.GasLiter * TIG_ValueData.GasPrice
@@ -401,7 +401,7 @@ Partial Public Class FrmTigMenu
             TIG_ValueData.Iout = CDbl(TIG_StrRowData(TIG_ValueData.nRow, 8))
             ' Volts times amps over the 0.5 s sample gives watt-seconds: 25.3 V * 120 A * 0.5 =
             ' 1518.
-            TIG_ValueData.EnergyWattSec = (TIG_ValueData.Vout * TIG_ValueData.Iout) * 0.5
+            TIG_ValueData.EnergyWattSec = (TIG_ValueData.Vout * TIG_ValueData.Iout) * TIME_STEP_WELDING
             TIG_StrRowData(TIG_ValueData.nRow, 22) = String.Format("{0:f6}", TIG_ValueData.EnergyWattSec)
             ' Dividing by 3600 and 1000 turns a per-kWh price into a per-watt-second price: 0.36
             ' gives 1e-7, and 1e-7 * 1518 = 0.0001518.
@@ -409,7 +409,7 @@ Partial Public Class FrmTigMenu
             TIG_StrRowData(TIG_ValueData.nRow, 23) = String.Format("{0:f6}", TIG_ValueData.EnergyPriceWatt)
             ' Labour for one half-second record: Price_Work 36 per hour gives 36 / 3600 * 0.5 =
             ' 0.005.
-            TIG_ValueData.WorkPrice = (TIG_SettingValue.Price_Work / 3600) * 0.5
+            TIG_ValueData.WorkPrice = (TIG_SettingValue.Price_Work / 3600) * TIME_STEP_WELDING
             TIG_StrRowData(TIG_ValueData.nRow, 24) = String.Format("{0:f6}", TIG_ValueData.WorkPrice)
         Next
     End Sub
@@ -843,7 +843,7 @@ Partial Public Class FrmTigMenu
             ElseIf SelectedBlockCount = 0 Then
                 MessageBox.Show(STR_JOB_NOT_SELECTED(TIG_SettingValue.Type_Language), STR_INFO(TIG_SettingValue.Type_Language), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 JobsNumberSelected = 0
-            ElseIf JobsNumberSelected > 20 Then
+            ElseIf JobsNumberSelected > MAX_JOBS_GRAPHIC Then
                 MessageBox.Show(STR_JOBS_MAX_SELECTED(TIG_SettingValue.Type_Language), STR_INFO(TIG_SettingValue.Type_Language), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 JobsNumberSelected = 0
             End If
