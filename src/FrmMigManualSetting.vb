@@ -80,7 +80,7 @@ Public Class FrmMigManualSetting
     Private Sub btnConfirmation_Click(sender As Object, e As EventArgs)
 
         For Row As Integer = 0 To MIG_ValueDataFilter.MaxRows - 1
-            If MIG_StrRowDataFilter(Row, 29) = CStr(True) And (MIG_StrRowDataFilter(Row, 4) = CStr(10) Or MIG_StrRowDataFilter(Row, 4) = CStr(20)) Then
+            If MIG_StrRowDataFilter(Row, 29) = CStr(True) And (MIG_StrRowDataFilter(Row, 4) = CStr(MIG_PROCESS_CODE.MIG_MANUAL) Or MIG_StrRowDataFilter(Row, 4) = CStr(MIG_PROCESS_CODE.MIG_MANUAL_SPOOLGUN)) Then
                 MIG_StrRowDataFilter(Row, 5) = CStr(MIG_ManualSetting.SelectMaterial + 1)
                 MIG_StrRowDataFilter(Row, 6) = CStr(MIG_ManualSetting.SelectWire + 1)
                 MIG_StrRowDataFilter(Row, 7) = CStr(MIG_ManualSetting.SelectGas + 1)

@@ -963,7 +963,7 @@ Public Class FrmMigMenu
             Next
             ' Process codes 10 and 20 count as manual. The manual setting item is enabled only
             ' when at least one manual job and no other job is selected.
-            If MIG_StrRowDataDGV(RowDGV, 8) = CStr(10) Or MIG_StrRowDataDGV(RowDGV, 8) = CStr(20) Then
+            If MIG_StrRowDataDGV(RowDGV, 8) = CStr(MIG_PROCESS_CODE.MIG_MANUAL) Or MIG_StrRowDataDGV(RowDGV, 8) = CStr(MIG_PROCESS_CODE.MIG_MANUAL_SPOOLGUN) Then
                 MIG_ManualSetting.nSelectProcessManual -= 1
             Else
                 MIG_ManualSetting.nSelectProcessNoManual -= 1
@@ -994,14 +994,14 @@ Public Class FrmMigMenu
                 ' The first selected job fixes the reference date (grid column 3) and the process
                 ' group: codes 10 to 21 form group 10, and any other code forms group 30.
                 MIG_ValueDataDGV.DataWeldingTmp = MIG_StrRowDataDGV(RowDGV, 3)
-                If MIG_StrRowDataDGV(RowDGV, 8) >= 10 And MIG_StrRowDataDGV(RowDGV, 8) <= 21 Then
+                If MIG_StrRowDataDGV(RowDGV, 8) >= MIG_PROCESS_CODE.MIG_MIN And MIG_StrRowDataDGV(RowDGV, 8) <= MIG_PROCESS_CODE.MIG_MAX Then
                     MIG_ValueDataDGV.ProcessTmp = 10
                 Else
                     MIG_ValueDataDGV.ProcessTmp = 30
                 End If
             End If
 
-            If MIG_StrRowDataDGV(RowDGV, 8) >= 10 And MIG_StrRowDataDGV(RowDGV, 8) <= 21 Then
+            If MIG_StrRowDataDGV(RowDGV, 8) >= MIG_PROCESS_CODE.MIG_MIN And MIG_StrRowDataDGV(RowDGV, 8) <= MIG_PROCESS_CODE.MIG_MAX Then
                 MIG_ValueDataDGV.ProcessTmp2 = 10
             Else
                 MIG_ValueDataDGV.ProcessTmp2 = 30
@@ -1022,7 +1022,7 @@ Public Class FrmMigMenu
                         MIG_StrRowDataFilter(MIG_ValueDataFilter.nRow, 29) = CStr(True)
                     End If
                 Next
-                If MIG_StrRowDataDGV(RowDGV, 8) = CStr(10) Or MIG_StrRowDataDGV(RowDGV, 8) = CStr(20) Then
+                If MIG_StrRowDataDGV(RowDGV, 8) = CStr(MIG_PROCESS_CODE.MIG_MANUAL) Or MIG_StrRowDataDGV(RowDGV, 8) = CStr(MIG_PROCESS_CODE.MIG_MANUAL_SPOOLGUN) Then
                     MIG_ManualSetting.nSelectProcessManual += 1
                 Else
                     MIG_ManualSetting.nSelectProcessNoManual += 1

@@ -769,13 +769,13 @@ Partial Public Class FrmTigMenu
         Else
             If TIG_ValueDataDGV.JobsNumberSelected = 0 Then
                 TIG_ValueDataDGV.DataWeldingTmp = TIG_StrRowDataDGV(RowDGV, 3)
-                If (TIG_StrRowDataDGV(RowDGV, 8) >= 1) And (TIG_StrRowDataDGV(RowDGV, 8) <= 4) Then
+                If (TIG_StrRowDataDGV(RowDGV, 8) >= TIG_PROCESS_CODE.TIG_MIN) And (TIG_StrRowDataDGV(RowDGV, 8) <= TIG_PROCESS_CODE.TIG_MAX) Then
                     TIG_ValueDataDGV.ProcessTmp = CStr(1)
                 Else
                     TIG_ValueDataDGV.ProcessTmp = CStr(5)
                 End If
             End If
-            If (TIG_StrRowDataDGV(RowDGV, 8) >= 1) And (TIG_StrRowDataDGV(RowDGV, 8) <= 4) Then
+            If (TIG_StrRowDataDGV(RowDGV, 8) >= TIG_PROCESS_CODE.TIG_MIN) And (TIG_StrRowDataDGV(RowDGV, 8) <= TIG_PROCESS_CODE.TIG_MAX) Then
                 TIG_ValueDataDGV.ProcessTmp2 = CStr(1)
             Else
                 TIG_ValueDataDGV.ProcessTmp2 = CStr(5)
