@@ -193,13 +193,13 @@ Module MVariablesMig
 #Region "VARIABILI"
 
     ' Matrice STRING per carocamento dati File  e Filterr data
-    Public MIG_StrRowData(10000, 33) As String
-    Public MIG_StrRowDataFilter(10000, 33) As String
+    Public MIG_StrRowData(MIG_MAX_ROWS_FILE, MIG_COL_DATA.Max) As String
+    Public MIG_StrRowDataFilter(MIG_MAX_ROWS, MIG_COL_DATA_FILTER.Max) As String
 
     ''' <summary>
     ''' Grid table with 28 columns, 0 to 27.
     ''' </summary>
-    Public MIG_StrRowDataDGV(10000, 27) As String
+    Public MIG_StrRowDataDGV(MIG_MAX_ROWS, MIG_COL_DATA_DGV.Max) As String
 
     ''' <summary>
     ''' Code tables with seven slots each, indexed 0 to 6.

@@ -127,13 +127,13 @@ Module MVariablesTig
 #Region "VARIABILI"
 
     ' Matrice STRING per carocamento dati File  e Filterr data
-    Public TIG_StrRowData(10000, 29) As String
-    Public TIG_StrRowDataFilter(10000, 29) As String
+    Public TIG_StrRowData(TIG_MAX_ROWS_FILE, TIG_COL_DATA.Max) As String
+    Public TIG_StrRowDataFilter(TIG_MAX_ROWS, TIG_COL_DATA_FILTER.Max) As String
 
     ''' <summary>
     ''' Grid table with 23 columns, 0 to 22.
     ''' </summary>
-    Public TIG_StrRowDataDGV(10000, 22) As String
+    Public TIG_StrRowDataDGV(TIG_MAX_ROWS, TIG_COL_DATA_DGV.Max) As String
 
     ''' <summary>
     ''' (6) gives seven slots, indexed 0 to 6.
