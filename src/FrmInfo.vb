@@ -23,7 +23,7 @@ Public Class FrmInfo
     End Sub
 #End Region
 #Region "EVENTI CONTROLLI"
-    Private Sub BT_Close_Click(sender As Object, e As EventArgs) Handles BT_Back.Click
+    Private Sub BT_Back_Click(sender As Object, e As EventArgs) Handles BT_Back.Click
         Me.Close()
     End Sub
 #End Region

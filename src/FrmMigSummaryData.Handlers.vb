@@ -59,11 +59,11 @@ Partial Public Class FrmMigSummaryData
     Private Sub CB_Gas_CheckedChanged(sender As Object, e As EventArgs) Handles CB_Gas.CheckedChanged
         ConsumptionCalculationTotal()
     End Sub
-    Private Sub TextBox4_TextChanged(sender As Object, e As EventArgs) Handles TB_AvgVoltage2.TextChanged
+    Private Sub TB_AvgVoltage2_TextChanged(sender As Object, e As EventArgs) Handles TB_AvgVoltage2.TextChanged
 
     End Sub
 
-    Private Sub TB_WireSpeed5_TextChanged(sender As Object, e As EventArgs) Handles TB_AvgWireSpeed5.TextChanged
+    Private Sub TB_AvgWireSpeed5_TextChanged(sender As Object, e As EventArgs) Handles TB_AvgWireSpeed5.TextChanged
 
     End Sub
 
@@ -79,7 +79,7 @@ Partial Public Class FrmMigSummaryData
         ConsumptionCalculationTotal()
     End Sub
 
-    Private Sub CB_WireChange_CheckedChanged(sender As Object, e As EventArgs) Handles CB_WireCoilChange.CheckedChanged
+    Private Sub CB_WireCoilChange_CheckedChanged(sender As Object, e As EventArgs) Handles CB_WireCoilChange.CheckedChanged
         ConsumptionCalculationTotal()
     End Sub
 

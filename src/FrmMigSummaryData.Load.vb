@@ -4,7 +4,7 @@ Partial Public Class FrmMigSummaryData
     '*----------------------------------------------------------------------
     '* Sub Form Load
     '*----------------------------------------------------------------------
-    Private Sub FrmConsumption_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmMigSummaryData_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The caption comes from a per-language string array indexed by the configured language,
         ' so Type_Language must be a valid index into STR_SUMMARY_DATA.
         Me.Text = STR_TITLE_PROJECT & " - " & STR_SUMMARY_DATA(MIG_SettingValue.Type_Language)

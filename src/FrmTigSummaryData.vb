@@ -106,7 +106,7 @@ Public Class FrmTigSummaryData
     ''' Order matters here. The sums must exist before any total is computed, and the check boxes
     ''' are set last so their handlers total the finished sums.
     ''' </summary>
-    Private Sub FrmConsumption_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmTigSummaryData_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Me.Text = STR_TITLE_PROJECT & " - " & STR_SUMMARY_DATA(TIG_SettingValue.Type_Language)
 
