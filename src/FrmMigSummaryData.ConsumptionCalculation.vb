@@ -21,8 +21,8 @@ Partial Public Class FrmMigSummaryData
 
         Dim Counter As Integer
         Dim Counter2 As Integer
-        Dim Temp_CodeJobSelected As Integer = 0
-        Dim Temp_CodeJobRunning As Integer = 0
+        Dim Temp_SelectedJobCount As Integer = 0
+        Dim Temp_PrevSelectedRow As Integer = 0
         Dim Temp_JobBreakTime As Double = 0
 
         Dim Temp_CheckLenghtArc As String = 0
@@ -36,8 +36,8 @@ Partial Public Class FrmMigSummaryData
         Dim Temp_WireCoilChange As String = "0"
         Dim Temp_WireCoilChangeCount As Integer = 0
 
-        Dim Temp_GasCoilChange As String = "0"
-        Dim Temp_GasCoilChangeCount As Integer = 0
+        Dim Temp_PrevGasCode As String = "0"
+        Dim Temp_GasChangeCount As Integer = 0
         Dim CheckProcess As Integer = 0
 
         ' These totals are form fields accumulated with += below. They must be reset here so that
@@ -207,9 +207,9 @@ Partial Public Class FrmMigSummaryData
                     Temp_WireCoilChangeCount += 1
                 End If
 
-                If MIG_StrRowDataDGV(Counter, 11) <> Temp_GasCoilChange Then
-                    Temp_GasCoilChange = MIG_StrRowDataDGV(Counter, 11)
-                    Temp_GasCoilChangeCount += 1
+                If MIG_StrRowDataDGV(Counter, 11) <> Temp_PrevGasCode Then
+                    Temp_PrevGasCode = MIG_StrRowDataDGV(Counter, 11)
+                    Temp_GasChangeCount += 1
                 End If
 
                 Temp_EnergyConsumer += MIG_StrRowDataDGV(Counter, 23)
@@ -231,39 +231,39 @@ Partial Public Class FrmMigSummaryData
                 Temp_JobTimeConsumer += MIG_StrRowDataDGV(Counter, 6)
                 JobTimePrice += MIG_StrRowDataDGV(Counter, 25)
 
-                ' Temp_CodeJobSelected holds how many rows were selected before this one. For the
+                ' Temp_SelectedJobCount holds how many rows were selected before this one. For the
                 ' first selected row the break total stays at zero, so any pause before the first
                 ' job is never counted.
-                If Temp_CodeJobSelected = 0 Then
+                If Temp_SelectedJobCount = 0 Then
                     Temp_JobBreakTime = 0
                     BreakTimePrice = 0
-                    Temp_CodeJobRunning = Counter
+                    Temp_PrevSelectedRow = Counter
                 Else
-                    ' Temp_CodeJobRunning holds the index of the previous selected row. This holds
+                    ' Temp_PrevSelectedRow holds the index of the previous selected row. This holds
                     ' when this row directly follows it; otherwise the rows in between are counted
                     ' as break time in the branch below.
-                    If Temp_CodeJobRunning + 1 = Counter Then
+                    If Temp_PrevSelectedRow + 1 = Counter Then
                         Temp_JobBreakTime += MIG_StrRowDataDGV(Counter, 7)
                         BreakTimePrice += MIG_StrRowDataDGV(Counter, 26)
-                        Temp_CodeJobRunning = Counter
+                        Temp_PrevSelectedRow = Counter
                     Else
-                        Temp_CodeJobRunning += 1
+                        Temp_PrevSelectedRow += 1
                         'Inserito il ciclo while per calcolare il break time tra due jobs.
-                        While Temp_CodeJobRunning < Counter
-                            Temp_JobBreakTime += MIG_StrRowDataDGV(Temp_CodeJobRunning, 7)
-                            Temp_JobBreakTime += MIG_StrRowDataDGV(Temp_CodeJobRunning, 6)
-                            BreakTimePrice += MIG_StrRowDataDGV(Temp_CodeJobRunning, 26)
-                            BreakTimePrice += MIG_StrRowDataDGV(Temp_CodeJobRunning, 25)
-                            Temp_CodeJobRunning += 1
+                        While Temp_PrevSelectedRow < Counter
+                            Temp_JobBreakTime += MIG_StrRowDataDGV(Temp_PrevSelectedRow, 7)
+                            Temp_JobBreakTime += MIG_StrRowDataDGV(Temp_PrevSelectedRow, 6)
+                            BreakTimePrice += MIG_StrRowDataDGV(Temp_PrevSelectedRow, 26)
+                            BreakTimePrice += MIG_StrRowDataDGV(Temp_PrevSelectedRow, 25)
+                            Temp_PrevSelectedRow += 1
                         End While
-                        Temp_JobBreakTime += MIG_StrRowDataDGV(Temp_CodeJobRunning, 7)
-                        BreakTimePrice += MIG_StrRowDataDGV(Temp_CodeJobRunning, 26)
+                        Temp_JobBreakTime += MIG_StrRowDataDGV(Temp_PrevSelectedRow, 7)
+                        BreakTimePrice += MIG_StrRowDataDGV(Temp_PrevSelectedRow, 26)
                     End If
                 End If
                 ' The count is incremented after the break-time step, because that step needs the
                 ' count of rows before this one.
-                Temp_CodeJobSelected += 1
-                'Temp_CodeJobSelected ritorna il numero di job selezionati.
+                Temp_SelectedJobCount += 1
+                'Temp_SelectedJobCount ritorna il numero di job selezionati.
             End If
         Next
 
@@ -272,7 +272,7 @@ Partial Public Class FrmMigSummaryData
         TB_StartTime.Text = Mid(Temp_StartTime, 1, 8)
         TB_EndDate.Text = Temp_EndDate
         TB_EndTime.Text = Mid(Temp_EndTime, 1, 8)
-        TB_Jobs.Text = Temp_CodeJobSelected
+        TB_Jobs.Text = Temp_SelectedJobCount
 
         PB_Process1.Image = MModuleMig.ImgCodeProcess(MIG_StrProcessCode(0), True)
         PB_Process2.Image = MModuleMig.ImgCodeProcess(MIG_StrProcessCode(1), True)
@@ -391,10 +391,10 @@ Partial Public Class FrmMigSummaryData
 
         ' Gas changes follow the same rule with column 11 alone: one count per difference from the
         ' previous selected row, minus the first.
-        Temp_GasCoilChangeCount = Temp_GasCoilChangeCount - 1
-        Temp_TimeSpanCalcValueMinute = New TimeSpan(0, CInt(Temp_GasCoilChangeCount * MIG_SettingValue.Change_Time_Gas), 0)
+        Temp_GasChangeCount = Temp_GasChangeCount - 1
+        Temp_TimeSpanCalcValueMinute = New TimeSpan(0, CInt(Temp_GasChangeCount * MIG_SettingValue.Change_Time_Gas), 0)
         TB_GasChangeConsumer.Text = Temp_TimeSpanCalcValueMinute.ToString
-        GasChangePrice = (Temp_GasCoilChangeCount * MIG_SettingValue.Change_Time_Gas)
+        GasChangePrice = (Temp_GasChangeCount * MIG_SettingValue.Change_Time_Gas)
         GasChangePrice = MIG_SettingValue.Price_Work * (GasChangePrice / 60)
         TB_GasChangePrice.Text = FormatNumDecimal(GasChangePrice, 6)
 

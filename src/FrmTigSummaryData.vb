@@ -305,16 +305,16 @@ Public Class FrmTigSummaryData
     ''' </summary>
     Private Sub Consumption_Calculation()
 
-        Dim W4_EndTime As String = ""
-        Dim W4_StartTime As String = ""
-        Dim W4_EndDate As String = ""
-        Dim W4_StartDate As String = ""
+        Dim EndTime As String = ""
+        Dim StartTime As String = ""
+        Dim EndDate As String = ""
+        Dim StartDate As String = ""
 
         Dim r1, hh As Integer
-        Dim TimeCounter As Integer = 0
-        Dim TimePeriod As Integer = 0
+        Dim SelectedJobCount As Integer = 0
+        Dim PrevSelectedRow As Integer = 0
 
-        Dim OnTimeCount As Boolean = True
+        Dim FirstRow As Boolean = True
 
         'Weld Parameters 
         Dim EnergyConsumer As Double = 0.0
@@ -390,7 +390,7 @@ Public Class FrmTigSummaryData
         Next
 
         Dim Write_ProcessRowCount As Integer = 0
-        Dim IsDistinctIndexData_Result As Integer = 0
+        Dim MatchCount As Integer = 0
 
         For r1 = 0 To TIG_ValueDataDGV.MaxRows - 1
 
@@ -400,16 +400,16 @@ Public Class FrmTigSummaryData
 
                 ' Start comes from column 4 of the first counted row. End is overwritten on each
                 ' counted row, so it ends as column 5 of the last one.
-                If (OnTimeCount = True) Then
+                If (FirstRow = True) Then
 
                     ' Column 3 gets "20" put in front as the century.
-                    W4_StartDate = "20" & TIG_StrRowDataDGV(r1, 3)
-                    W4_StartTime = TIG_StrRowDataDGV(r1, 4)
-                    OnTimeCount = False
+                    StartDate = "20" & TIG_StrRowDataDGV(r1, 3)
+                    StartTime = TIG_StrRowDataDGV(r1, 4)
+                    FirstRow = False
                 End If
 
-                W4_EndDate = "20" & TIG_StrRowDataDGV(r1, 3)
-                W4_EndTime = TIG_StrRowDataDGV(r1, 5)
+                EndDate = "20" & TIG_StrRowDataDGV(r1, 3)
+                EndTime = TIG_StrRowDataDGV(r1, 5)
 
                 ' Once six distinct combinations are stored, later rows are no longer compared,
                 ' but they still add to all sums.
@@ -423,31 +423,31 @@ Public Class FrmTigSummaryData
 
 
                     If Write_ProcessRowCount >= 1 Then
-                        IsDistinctIndexData_Result = 0
+                        MatchCount = 0
 
                         For hh = 0 To Write_ProcessRowCount - 1
 
                             ' Reset for each slot, so after the loop it is 3 only if one earlier
                             ' slot matched on all three codes.
-                            IsDistinctIndexData_Result = 0
+                            MatchCount = 0
 
                             If TIG_StrProcessCode(hh) = TIG_StrProcessCode(Write_ProcessRowCount) Then
-                                IsDistinctIndexData_Result += 1
+                                MatchCount += 1
                             End If
 
                             If TIG_StrWeldingTypeCode(hh) = TIG_StrWeldingTypeCode(Write_ProcessRowCount) Then
-                                IsDistinctIndexData_Result += 1
+                                MatchCount += 1
                             End If
 
                             If TIG_StrWaveformPolarityCode(hh) = TIG_StrWaveformPolarityCode(Write_ProcessRowCount) Then
-                                IsDistinctIndexData_Result += 1
+                                MatchCount += 1
                             End If
 
 
                             ' On a full match the slot goes back to the empty codes and the
                             ' position is not advanced, so the next row reuses it. Example: rows
                             ' (1,2,3), (1,2,3), (1,2,4) leave two slots, (1,2,3) and (1,2,4).
-                            If IsDistinctIndexData_Result = 3 Then
+                            If MatchCount = 3 Then
                                 TIG_StrProcessCode(Write_ProcessRowCount) = "0"
                                 TIG_StrWeldingTypeCode(Write_ProcessRowCount) = "99"
                                 TIG_StrWaveformPolarityCode(Write_ProcessRowCount) = "99"
@@ -459,7 +459,7 @@ Public Class FrmTigSummaryData
                     End If
                     ' A first row, or a combination unlike every earlier slot, advances the write
                     ' position.
-                    If IsDistinctIndexData_Result <> 3 Then
+                    If MatchCount <> 3 Then
                         Write_ProcessRowCount += 1
                     End If
 
@@ -479,21 +479,21 @@ Public Class FrmTigSummaryData
 
                 JobTimePrice += TIG_StrRowDataDGV(r1, 20)
 
-                ' TimeCounter counts the rows taken so far. The first counted row adds no break
+                ' SelectedJobCount counts the rows taken so far. The first counted row adds no break
                 ' time and restarts both break sums.
-                If TimeCounter = 0 Then
+                If SelectedJobCount = 0 Then
 
                     BreakTimeConsumer = 0.0
                     BreakTimePrice = 0.0
-                    TimePeriod = r1
+                    PrevSelectedRow = r1
 
-                ElseIf TimePeriod + 1 = r1 Then
+                ElseIf PrevSelectedRow + 1 = r1 Then
 
                     ' Reached when no row was skipped since the last counted one, so only this
                     ' row's break columns 7 and 21 are added.
                     BreakTimeConsumer += TIG_StrRowDataDGV(r1, 7)
                     BreakTimePrice += TIG_StrRowDataDGV(r1, 21)
-                    TimePeriod = r1
+                    PrevSelectedRow = r1
 
                 Else
 
@@ -501,39 +501,39 @@ Public Class FrmTigSummaryData
                     ' row up to r1 - 1 add both job and break time, then this row adds its break
                     ' time. Example: rows 0 and 3 counted, 1 and 2 not. At r1 = 3 the last counted
                     ' row is 0, so rows 1 and 2 add columns 6+7 and 20+21, and row 3 adds 7 and 21.
-                    TimePeriod = TimePeriod + 1
+                    PrevSelectedRow = PrevSelectedRow + 1
 
-                    Do While TimePeriod < r1
+                    Do While PrevSelectedRow < r1
 
-                        BreakTimeConsumer += TIG_StrRowDataDGV(TimePeriod, 7)
+                        BreakTimeConsumer += TIG_StrRowDataDGV(PrevSelectedRow, 7)
 
-                        BreakTimeConsumer += TIG_StrRowDataDGV(TimePeriod, 6)
+                        BreakTimeConsumer += TIG_StrRowDataDGV(PrevSelectedRow, 6)
 
-                        BreakTimePrice += TIG_StrRowDataDGV(TimePeriod, 21)
+                        BreakTimePrice += TIG_StrRowDataDGV(PrevSelectedRow, 21)
 
-                        BreakTimePrice += TIG_StrRowDataDGV(TimePeriod, 20)
-                        TimePeriod += 1
+                        BreakTimePrice += TIG_StrRowDataDGV(PrevSelectedRow, 20)
+                        PrevSelectedRow += 1
                     Loop
-                    ' After the loop TimePeriod equals r1, so these two lines add the current row.
-                    BreakTimeConsumer += TIG_StrRowDataDGV(TimePeriod, 7)
-                    BreakTimePrice += TIG_StrRowDataDGV(TimePeriod, 21)
+                    ' After the loop PrevSelectedRow equals r1, so these two lines add the current row.
+                    BreakTimeConsumer += TIG_StrRowDataDGV(PrevSelectedRow, 7)
+                    BreakTimePrice += TIG_StrRowDataDGV(PrevSelectedRow, 21)
 
                 End If
 
                 ' This is also the job count shown in TB_Jobs.
-                TimeCounter += 1
+                SelectedJobCount += 1
 
             End If
 
         Next
 
-        TB_StartDate.Text = W4_StartDate
+        TB_StartDate.Text = StartDate
         ' Keeps at most the first 8 characters, the width of hh:mm:ss. An empty string stays
         ' empty.
-        TB_StartTime.Text = Mid(W4_StartTime, 1, 8)
-        TB_EndDate.Text = W4_EndDate
-        TB_EndTime.Text = Mid(W4_EndTime, 1, 8)
-        TB_Jobs.Text = TimeCounter
+        TB_StartTime.Text = Mid(StartTime, 1, 8)
+        TB_EndDate.Text = EndDate
+        TB_EndTime.Text = Mid(EndTime, 1, 8)
+        TB_Jobs.Text = SelectedJobCount
 
         PB_Process1.Image = MModuleTig.ImgCodeProcess(TIG_StrProcessCode(0), True)
         PB_Process2.Image = MModuleTig.ImgCodeProcess(TIG_StrProcessCode(1), True)
