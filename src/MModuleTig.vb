@@ -6,30 +6,30 @@ Module MModuleTig
     ''' the missing icon. A non-numeric or empty Value makes CInt throw.
     ''' </summary>
     Public Function ImgCodeProcess(ByVal Value As String, ByVal EmptyIcon As Boolean) As Bitmap
-        Dim TmpStr As Bitmap
+        Dim Img As Bitmap
 
         Select Case CInt(Value)
             Case 1
-                TmpStr = My.Resources.ICON_TIG_HF
+                Img = My.Resources.ICON_TIG_HF
             Case 2
-                TmpStr = My.Resources.ICON_TIG_LIFT
+                Img = My.Resources.ICON_TIG_LIFT
             Case 3
-                TmpStr = My.Resources.ICON_TIG_HF_PULSE
+                Img = My.Resources.ICON_TIG_HF_PULSE
             Case 4
-                TmpStr = My.Resources.ICON_TIG_LIFT_PULSE
+                Img = My.Resources.ICON_TIG_LIFT_PULSE
             Case 5
-                TmpStr = My.Resources.ICON_MMA
+                Img = My.Resources.ICON_MMA
             Case 6
-                TmpStr = My.Resources.ICON_MMA_PULSE
+                Img = My.Resources.ICON_MMA_PULSE
             Case Else
                 If EmptyIcon Then
-                    TmpStr = Nothing
+                    Img = Nothing
                 Else
-                    TmpStr = My.Resources.ICON_MISSING_S
+                    Img = My.Resources.ICON_MISSING_S
                 End If
         End Select
 
-        Return TmpStr
+        Return Img
     End Function
     ''' <summary>
     ''' Keep these codes and labels in step with ImgCodeProcess. Unknown codes give "" or "MISSING"
@@ -62,23 +62,23 @@ Module MModuleTig
         Return TmpStr
     End Function
     Public Function ImgCodeWeldingType(ByVal Value As String, ByVal EmptyIcon As Boolean) As Bitmap
-        Dim TmpStr As Bitmap
+        Dim Img As Bitmap
 
         ' CInt accepts "0" and "00" alike here, unlike the AcDc test in the waveform functions.
         Select Case CInt(Value)
             Case 0
-                TmpStr = My.Resources.ICON_AC
+                Img = My.Resources.ICON_AC
             Case 1
-                TmpStr = My.Resources.ICON_DC
+                Img = My.Resources.ICON_DC
             Case Else
                 If EmptyIcon Then
-                    TmpStr = Nothing
+                    Img = Nothing
                 Else
-                    TmpStr = My.Resources.ICON_MISSING_S
+                    Img = My.Resources.ICON_MISSING_S
                 End If
         End Select
 
-        Return TmpStr
+        Return Img
     End Function
     Public Function StrCodeWeldingType(ByVal Value As String, ByVal EmptyIcon As Boolean) As String
         Dim TmpStr As String
@@ -99,41 +99,41 @@ Module MModuleTig
         Return TmpStr
     End Function
     Public Function ImgCodeWaveformPolarity(ByVal Value As String, ByVal AcDc As String, ByVal EmptyIcon As Boolean) As Bitmap
-        Dim TmpStr As Bitmap
+        Dim Img As Bitmap
 
         ' Only the exact string "00" selects the AC table. "0", "" and Nothing all fall to the DC
         ' table.
         If AcDc = "00" Then
             Select Case CInt(Value)
                 Case 0
-                    TmpStr = My.Resources.ICON_AC_SQUARE
+                    Img = My.Resources.ICON_AC_SQUARE
                 Case 1
-                    TmpStr = My.Resources.ICON_AC_OPTIMAL
+                    Img = My.Resources.ICON_AC_OPTIMAL
                 Case 2
-                    TmpStr = My.Resources.ICON_AC_SINUS
+                    Img = My.Resources.ICON_AC_SINUS
                 Case Else
                     If EmptyIcon Then
-                        TmpStr = Nothing
+                        Img = Nothing
                     Else
-                        TmpStr = My.Resources.ICON_MISSING_S
+                        Img = My.Resources.ICON_MISSING_S
                     End If
             End Select
         Else
             Select Case CInt(Value)
                 Case 0
-                    TmpStr = My.Resources.ICON_DC_NEG
+                    Img = My.Resources.ICON_DC_NEG
                 Case 1
-                    TmpStr = My.Resources.ICON_DC_POS
+                    Img = My.Resources.ICON_DC_POS
                 Case Else
                     If EmptyIcon Then
-                        TmpStr = Nothing
+                        Img = Nothing
                     Else
-                        TmpStr = My.Resources.ICON_MISSING_S
+                        Img = My.Resources.ICON_MISSING_S
                     End If
             End Select
         End If
 
-        Return TmpStr
+        Return Img
     End Function
 
     Public Function StrCodeWaveformPolarity(ByVal Value As String, ByVal AcDc As String, ByVal EmptyIcon As Boolean) As String
@@ -173,35 +173,35 @@ Module MModuleTig
         Return TmpStr
     End Function
     Public Function ImgCodeModality(ByVal Value As String, ByVal Process As String, ByVal EmptyIcon As Boolean) As Bitmap
-        Dim TmpStr As Bitmap
+        Dim Img As Bitmap
 
         ' Process is a String compared with numbers, so it is converted first and a non-numeric
         ' Process throws. Codes 5 and 6 always get the missing icon, whatever Value and EmptyIcon
         ' are.
         If Process = 5 Or Process = 6 Then
-            TmpStr = My.Resources.ICON_MISSING_S
+            Img = My.Resources.ICON_MISSING_S
         Else
             Select Case CInt(Value)
                 Case 0
-                    TmpStr = My.Resources.ICON_2T
+                    Img = My.Resources.ICON_2T
                 Case 1
-                    TmpStr = My.Resources.ICON_4T
+                    Img = My.Resources.ICON_4T
                 Case 2
-                    TmpStr = My.Resources.ICON_4TBL
+                    Img = My.Resources.ICON_4TBL
                 Case 3
-                    TmpStr = My.Resources.ICON_2T_SPOT
+                    Img = My.Resources.ICON_2T_SPOT
                 Case 4
-                    TmpStr = My.Resources.ICON_4T_SPOT
+                    Img = My.Resources.ICON_4T_SPOT
                 Case Else
                     If EmptyIcon Then
-                        TmpStr = Nothing
+                        Img = Nothing
                     Else
-                        TmpStr = My.Resources.ICON_MISSING_S
+                        Img = My.Resources.ICON_MISSING_S
                     End If
             End Select
         End If
 
-        Return TmpStr
+        Return Img
     End Function
     Public Function StrCodeModality(ByVal Value As String, ByVal Process As String, ByVal EmptyIcon As Boolean) As String
         Dim TmpStr As String
@@ -234,32 +234,32 @@ Module MModuleTig
         Return TmpStr
     End Function
     Public Function ImgCodeTorch(ByVal Value As String, ByVal EmptyIcon As Boolean) As Bitmap
-        Dim TmpStr As Bitmap
+        Dim Img As Bitmap
 
         ' Codes 1 and 2 share one icon. Codes 3 and 8 return the missing icon even when EmptyIcon
         ' is True. Codes 4 and 5 fall to Case Else.
         Select Case CInt(Value)
             Case 1
-                TmpStr = My.Resources.ICON_UP_DOWN_S
+                Img = My.Resources.ICON_UP_DOWN_S
             Case 2
-                TmpStr = My.Resources.ICON_UP_DOWN_S
+                Img = My.Resources.ICON_UP_DOWN_S
             Case 3
-                TmpStr = My.Resources.ICON_MISSING_S
+                Img = My.Resources.ICON_MISSING_S
             Case 6
-                TmpStr = My.Resources.ICON_PUSHPULL_S
+                Img = My.Resources.ICON_PUSHPULL_S
             Case 7
-                TmpStr = My.Resources.ICON_SPOOLGUN_S
+                Img = My.Resources.ICON_SPOOLGUN_S
             Case 8
-                TmpStr = My.Resources.ICON_MISSING_S
+                Img = My.Resources.ICON_MISSING_S
             Case Else
                 If EmptyIcon Then
-                    TmpStr = Nothing
+                    Img = Nothing
                 Else
-                    TmpStr = My.Resources.ICON_MISSING_S
+                    Img = My.Resources.ICON_MISSING_S
                 End If
         End Select
 
-        Return TmpStr
+        Return Img
     End Function
     Public Function StrCodeTorch(ByVal Value As String, ByVal EmptyIcon As Boolean) As String
         Dim TmpStr As String
@@ -289,26 +289,26 @@ Module MModuleTig
         Return TmpStr
     End Function
     Public Function ImgCodeRemote(ByVal Value As String, ByVal EmptyIcon As Boolean) As Bitmap
-        Dim TmpStr As Bitmap
+        Dim Img As Bitmap
 
         ' Codes 1 and 2 share one icon. Code 3 returns the missing icon even when EmptyIcon is
         ' True.
         Select Case CInt(Value)
             Case 1
-                TmpStr = My.Resources.ICON_UP_DOWN_S
+                Img = My.Resources.ICON_UP_DOWN_S
             Case 2
-                TmpStr = My.Resources.ICON_UP_DOWN_S
+                Img = My.Resources.ICON_UP_DOWN_S
             Case 3
-                TmpStr = My.Resources.ICON_MISSING_S
+                Img = My.Resources.ICON_MISSING_S
             Case Else
                 If EmptyIcon Then
-                    TmpStr = Nothing
+                    Img = Nothing
                 Else
-                    TmpStr = My.Resources.ICON_MISSING_S
+                    Img = My.Resources.ICON_MISSING_S
                 End If
         End Select
 
-        Return TmpStr
+        Return Img
     End Function
     Public Function StrCodeRemote(ByVal Value As String, ByVal EmptyIcon As Boolean) As String
         Dim TmpStr As String
