@@ -457,7 +457,7 @@ Module MModuleMig
                     Case 1
                         '================================================
                         ' 19.12.2017
-                        ' Bug#303: Impostate a standard tutte le torce
+                        ' Impostate a standard tutte le torce
                         ' Per Technomig 5.35
                         '================================================
                         If LSet(MIG_StrRowDataFilter(Row, 1), 6) = FW_TECHNOMIG_243 Then
@@ -536,7 +536,7 @@ Module MModuleMig
                     Case 1
                         '================================================
                         ' 19.12.2017
-                        ' Bug#303: Impostate a standard tutte le torce
+                        ' Impostate a standard tutte le torce
                         ' Per Technomig 5.35
                         '================================================
                         If LSet(MIG_StrRowDataFilter(Row, 1), 6) = FW_TECHNOMIG_243 Then
