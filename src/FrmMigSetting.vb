@@ -1507,9 +1507,9 @@ Public Class FrmMigSetting
         ' Currencies 1 to 3 show 2900 with pressure unit 1 in the price header; currency 0 shows
         ' 200 with pressure unit 0.
         If MIG_SettingValue.Type_Currency = 1 Or MIG_SettingValue.Type_Currency = 2 Or MIG_SettingValue.Type_Currency = 3 Then
-            DGV_Gas.Columns(1).HeaderText = STR_UNIT_CURRENCY(MIG_SettingValue.Type_Currency, 0) & STR_UNIT_L(2) & Environment.NewLine & 2900 & STR_UNIT_PRESSURE(1)
+            DGV_Gas.Columns(1).HeaderText = STR_UNIT_CURRENCY(MIG_SettingValue.Type_Currency, 0) & STR_UNIT_L(2) & Environment.NewLine & GAS_PRESSURE_PSI & STR_UNIT_PRESSURE(1)
         Else
-            DGV_Gas.Columns(1).HeaderText = STR_UNIT_CURRENCY(MIG_SettingValue.Type_Currency, 0) & STR_UNIT_L(2) & Environment.NewLine & 200 & STR_UNIT_PRESSURE(0)
+            DGV_Gas.Columns(1).HeaderText = STR_UNIT_CURRENCY(MIG_SettingValue.Type_Currency, 0) & STR_UNIT_L(2) & Environment.NewLine & GAS_PRESSURE_BAR & STR_UNIT_PRESSURE(0)
         End If
 
     End Sub

@@ -219,7 +219,7 @@ Partial Public Class FrmMigSummaryData
                 ' kilogram, so 1.5 becomes 3.30693. This matches the unit label set from
                 ' Type_Weight. The wire price in column 20 is added unchanged.
                 If MIG_SettingValue.Type_Weight = 1 Then
-                    Temp_WireConsumer += 2.20462F * Convert.ToDouble(MIG_StrRowDataDGV(Counter, 19))
+                    Temp_WireConsumer += K_LIBBRA * Convert.ToDouble(MIG_StrRowDataDGV(Counter, 19))
                 Else
                     Temp_WireConsumer += MIG_StrRowDataDGV(Counter, 19)
                 End If

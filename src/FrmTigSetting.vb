@@ -776,11 +776,11 @@ Public Class FrmTigSetting
         ' currency 0.
         If TIG_SettingValue.Type_Currency = 1 Or TIG_SettingValue.Type_Currency = 2 Or TIG_SettingValue.Type_Currency = 3 Then
 
-            DGV_Gas.Columns(1).HeaderText = STR_UNIT_CURRENCY(TIG_SettingValue.Type_Currency, 0) & STR_UNIT_L(2) & Environment.NewLine & 2900 & STR_UNIT_PRESSURE(1)
+            DGV_Gas.Columns(1).HeaderText = STR_UNIT_CURRENCY(TIG_SettingValue.Type_Currency, 0) & STR_UNIT_L(2) & Environment.NewLine & GAS_PRESSURE_PSI & STR_UNIT_PRESSURE(1)
 
         Else
 
-            DGV_Gas.Columns(1).HeaderText = STR_UNIT_CURRENCY(TIG_SettingValue.Type_Currency, 0) & STR_UNIT_L(2) & Environment.NewLine & 200 & STR_UNIT_PRESSURE(0)
+            DGV_Gas.Columns(1).HeaderText = STR_UNIT_CURRENCY(TIG_SettingValue.Type_Currency, 0) & STR_UNIT_L(2) & Environment.NewLine & GAS_PRESSURE_BAR & STR_UNIT_PRESSURE(0)
 
         End If
 
