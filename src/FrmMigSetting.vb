@@ -288,7 +288,7 @@ Public Class FrmMigSetting
 
         ' Type_Weight is 1 for lb and 0 for kg. Any other value updates neither density set in the
         ' file.
-        If MIG_SettingValue.Type_Weight = 1 Then
+        If MIG_SettingValue.Type_Weight = TYPE_WEIGHT_LB Then
             'SAVE VALUES WIRE
             DRXmlWrite.PS_LB_WIRE_FE = DGV_Wire.Rows(0).Cells(2).Value
             DRXmlWrite.PS_LB_WIRE_SS = DGV_Wire.Rows(1).Cells(2).Value
@@ -297,7 +297,7 @@ Public Class FrmMigSetting
             DRXmlWrite.PS_LB_WIRE_CUAL8 = DGV_Wire.Rows(4).Cells(2).Value
             DRXmlWrite.PS_LB_WIRE_CUSI3 = DGV_Wire.Rows(5).Cells(2).Value
             DRXmlWrite.PS_LB_WIRE_ALMGMN = DGV_Wire.Rows(6).Cells(2).Value
-        ElseIf MIG_SettingValue.Type_Weight = 0 Then
+        ElseIf MIG_SettingValue.Type_Weight = TYPE_WEIGHT_KG Then
             'SAVE VALUES WIRE
             DRXmlWrite.PS_KG_WIRE_FE = DGV_Wire.Rows(0).Cells(2).Value
             DRXmlWrite.PS_KG_WIRE_SS = DGV_Wire.Rows(1).Cells(2).Value
@@ -338,12 +338,12 @@ Public Class FrmMigSetting
 
         ' Currency index 0 to 3 is EUR, GBP, USD, BRL, matching the order filled in
         ' CB_Currency_Init. Any other value writes no prices.
-        If MIG_SettingValue.Type_Currency = 0 Then 'EUR
+        If MIG_SettingValue.Type_Currency = TYPE_CURRENCY_EUR Then 'EUR
 
             DRXmlWrite.PRICE_EUR_ENERGY = TB_Energy.Text
             DRXmlWrite.PRICE_EUR_WORK = TB_Work.Text
 
-            If MIG_SettingValue.Type_Weight = 0 Then
+            If MIG_SettingValue.Type_Weight = TYPE_WEIGHT_KG Then
                 DRXmlWrite.PRICE_EUR_KG_WIRE_FE = DGV_Wire.Rows(0).Cells(1).Value
                 DRXmlWrite.PRICE_EUR_KG_WIRE_SS = DGV_Wire.Rows(1).Cells(1).Value
                 DRXmlWrite.PRICE_EUR_KG_WIRE_ALMG5 = DGV_Wire.Rows(2).Cells(1).Value
@@ -351,7 +351,7 @@ Public Class FrmMigSetting
                 DRXmlWrite.PRICE_EUR_KG_WIRE_CUAL8 = DGV_Wire.Rows(4).Cells(1).Value
                 DRXmlWrite.PRICE_EUR_KG_WIRE_CUSI3 = DGV_Wire.Rows(5).Cells(1).Value
                 DRXmlWrite.PRICE_EUR_KG_WIRE_ALMGMN = DGV_Wire.Rows(6).Cells(1).Value
-            ElseIf MIG_SettingValue.Type_Weight = 1 Then
+            ElseIf MIG_SettingValue.Type_Weight = TYPE_WEIGHT_LB Then
                 DRXmlWrite.PRICE_EUR_LB_WIRE_FE = DGV_Wire.Rows(0).Cells(1).Value
                 DRXmlWrite.PRICE_EUR_LB_WIRE_SS = DGV_Wire.Rows(1).Cells(1).Value
                 DRXmlWrite.PRICE_EUR_LB_WIRE_ALMG5 = DGV_Wire.Rows(2).Cells(1).Value
@@ -369,12 +369,12 @@ Public Class FrmMigSetting
             DRXmlWrite.PRICE_EUR_LT_GAS_ARCO2_9802 = DGV_Gas.Rows(5).Cells(1).Value
             DRXmlWrite.PRICE_EUR_LT_GAS_AR_100 = DGV_Gas.Rows(6).Cells(1).Value
 
-        ElseIf MIG_SettingValue.Type_Currency = 1 Then   'GBP
+        ElseIf MIG_SettingValue.Type_Currency = TYPE_CURRENCY_GBP Then   'GBP
 
             DRXmlWrite.PRICE_GBP_ENERGY = TB_Energy.Text
             DRXmlWrite.PRICE_GBP_WORK = TB_Work.Text
 
-            If MIG_SettingValue.Type_Weight = 0 Then
+            If MIG_SettingValue.Type_Weight = TYPE_WEIGHT_KG Then
                 DRXmlWrite.PRICE_GBP_KG_WIRE_FE = DGV_Wire.Rows(0).Cells(1).Value
                 DRXmlWrite.PRICE_GBP_KG_WIRE_SS = DGV_Wire.Rows(1).Cells(1).Value
                 DRXmlWrite.PRICE_GBP_KG_WIRE_ALMG5 = DGV_Wire.Rows(2).Cells(1).Value
@@ -382,7 +382,7 @@ Public Class FrmMigSetting
                 DRXmlWrite.PRICE_GBP_KG_WIRE_CUAL8 = DGV_Wire.Rows(4).Cells(1).Value
                 DRXmlWrite.PRICE_GBP_KG_WIRE_CUSI3 = DGV_Wire.Rows(5).Cells(1).Value
                 DRXmlWrite.PRICE_GBP_KG_WIRE_ALMGMN = DGV_Wire.Rows(6).Cells(1).Value
-            ElseIf MIG_SettingValue.Type_Weight = 1 Then
+            ElseIf MIG_SettingValue.Type_Weight = TYPE_WEIGHT_LB Then
                 DRXmlWrite.PRICE_GBP_LB_WIRE_FE = DGV_Wire.Rows(0).Cells(1).Value
                 DRXmlWrite.PRICE_GBP_LB_WIRE_SS = DGV_Wire.Rows(1).Cells(1).Value
                 DRXmlWrite.PRICE_GBP_LB_WIRE_ALMG5 = DGV_Wire.Rows(2).Cells(1).Value
@@ -400,12 +400,12 @@ Public Class FrmMigSetting
             DRXmlWrite.PRICE_GBP_LT_GAS_ARCO2_9802 = DGV_Gas.Rows(5).Cells(1).Value
             DRXmlWrite.PRICE_GBP_LT_GAS_AR_100 = DGV_Gas.Rows(6).Cells(1).Value
 
-        ElseIf MIG_SettingValue.Type_Currency = 2 Then  ' USD
+        ElseIf MIG_SettingValue.Type_Currency = TYPE_CURRENCY_USD Then  ' USD
 
             DRXmlWrite.PRICE_USD_ENERGY = TB_Energy.Text
             DRXmlWrite.PRICE_USD_WORK = TB_Work.Text
 
-            If MIG_SettingValue.Type_Weight = 0 Then
+            If MIG_SettingValue.Type_Weight = TYPE_WEIGHT_KG Then
                 DRXmlWrite.PRICE_USD_KG_WIRE_FE = DGV_Wire.Rows(0).Cells(1).Value
                 DRXmlWrite.PRICE_USD_KG_WIRE_SS = DGV_Wire.Rows(1).Cells(1).Value
                 DRXmlWrite.PRICE_USD_KG_WIRE_ALMG5 = DGV_Wire.Rows(2).Cells(1).Value
@@ -413,7 +413,7 @@ Public Class FrmMigSetting
                 DRXmlWrite.PRICE_USD_KG_WIRE_CUAL8 = DGV_Wire.Rows(4).Cells(1).Value
                 DRXmlWrite.PRICE_USD_KG_WIRE_CUSI3 = DGV_Wire.Rows(5).Cells(1).Value
                 DRXmlWrite.PRICE_USD_KG_WIRE_ALMGMN = DGV_Wire.Rows(6).Cells(1).Value
-            ElseIf MIG_SettingValue.Type_Weight = 1 Then
+            ElseIf MIG_SettingValue.Type_Weight = TYPE_WEIGHT_LB Then
                 DRXmlWrite.PRICE_USD_LB_WIRE_FE = DGV_Wire.Rows(0).Cells(1).Value
                 DRXmlWrite.PRICE_USD_LB_WIRE_SS = DGV_Wire.Rows(1).Cells(1).Value
                 DRXmlWrite.PRICE_USD_LB_WIRE_ALMG5 = DGV_Wire.Rows(2).Cells(1).Value
@@ -431,12 +431,12 @@ Public Class FrmMigSetting
             DRXmlWrite.PRICE_USD_LT_GAS_ARCO2_9802 = DGV_Gas.Rows(5).Cells(1).Value
             DRXmlWrite.PRICE_USD_LT_GAS_AR_100 = DGV_Gas.Rows(6).Cells(1).Value
 
-        ElseIf MIG_SettingValue.Type_Currency = 3 Then  ' BRL
+        ElseIf MIG_SettingValue.Type_Currency = TYPE_CURRENCY_BRL Then  ' BRL
 
             DRXmlWrite.PRICE_BRL_ENERGY = CDbl(TB_Energy.Text)
             DRXmlWrite.PRICE_BRL_WORK = CDbl(TB_Work.Text)
 
-            If MIG_SettingValue.Type_Weight = 0 Then
+            If MIG_SettingValue.Type_Weight = TYPE_WEIGHT_KG Then
                 DRXmlWrite.PRICE_BRL_KG_WIRE_FE = CDbl(DGV_Wire.Rows(0).Cells(1).Value)
                 DRXmlWrite.PRICE_BRL_KG_WIRE_SS = CDbl(DGV_Wire.Rows(1).Cells(1).Value)
                 DRXmlWrite.PRICE_BRL_KG_WIRE_ALMG5 = CDbl(DGV_Wire.Rows(2).Cells(1).Value)
@@ -444,7 +444,7 @@ Public Class FrmMigSetting
                 DRXmlWrite.PRICE_BRL_KG_WIRE_CUAL8 = CDbl(DGV_Wire.Rows(4).Cells(1).Value)
                 DRXmlWrite.PRICE_BRL_KG_WIRE_CUSI3 = CDbl(DGV_Wire.Rows(5).Cells(1).Value)
                 DRXmlWrite.PRICE_BRL_KG_WIRE_ALMGMN = CDbl(DGV_Wire.Rows(6).Cells(1).Value)
-            ElseIf MIG_SettingValue.Type_Weight = 1 Then
+            ElseIf MIG_SettingValue.Type_Weight = TYPE_WEIGHT_LB Then
                 DRXmlWrite.PRICE_BRL_LB_WIRE_FE = CDbl(DGV_Wire.Rows(0).Cells(1).Value)
                 DRXmlWrite.PRICE_BRL_LB_WIRE_SS = CDbl(DGV_Wire.Rows(1).Cells(1).Value)
                 DRXmlWrite.PRICE_BRL_LB_WIRE_ALMG5 = CDbl(DGV_Wire.Rows(2).Cells(1).Value)
@@ -517,7 +517,7 @@ Public Class FrmMigSetting
                     End If
                     MIG_SettingValue.JobTimeFilter = xRowOpen.JOBTIME_FILTER
 
-                    If MIG_SettingValue.Type_Weight = 1 Then
+                    If MIG_SettingValue.Type_Weight = TYPE_WEIGHT_LB Then
                         'SAVE VALUES WIRE
                         MIG_SettingValue.Ps_Wire_FE = xRowOpen.PS_LB_WIRE_FE
                         MIG_SettingValue.Ps_Wire_SS = xRowOpen.PS_LB_WIRE_SS
@@ -526,7 +526,7 @@ Public Class FrmMigSetting
                         MIG_SettingValue.Ps_Wire_CUAL8 = xRowOpen.PS_LB_WIRE_CUAL8
                         MIG_SettingValue.Ps_Wire_CUSI3 = xRowOpen.PS_LB_WIRE_CUSI3
                         MIG_SettingValue.Ps_Wire_ALMGMN = xRowOpen.PS_LB_WIRE_ALMGMN
-                    ElseIf MIG_SettingValue.Type_Weight = 0 Then
+                    ElseIf MIG_SettingValue.Type_Weight = TYPE_WEIGHT_KG Then
                         'SAVE VALUES WIRE
                         MIG_SettingValue.Ps_Wire_FE = xRowOpen.PS_KG_WIRE_FE
                         MIG_SettingValue.Ps_Wire_SS = xRowOpen.PS_KG_WIRE_SS
@@ -546,11 +546,11 @@ Public Class FrmMigSetting
                     MIG_SettingValue.Flow_Gas_ARCO2_9802 = xRowOpen.FLOW_LT_GAS_ARCO2_9802
                     MIG_SettingValue.Flow_Gas_AR_100 = xRowOpen.FLOW_LT_GAS_AR_100
 
-                    If MIG_SettingValue.Type_Currency = 0 Then 'EUR
+                    If MIG_SettingValue.Type_Currency = TYPE_CURRENCY_EUR Then 'EUR
                         MIG_SettingValue.Price_Work = xRowOpen.PRICE_EUR_WORK
                         MIG_SettingValue.Price_Energy = xRowOpen.PRICE_EUR_ENERGY
 
-                        If MIG_SettingValue.Type_Weight = 0 Then
+                        If MIG_SettingValue.Type_Weight = TYPE_WEIGHT_KG Then
                             MIG_SettingValue.Price_Wire_FE = xRowOpen.PRICE_EUR_KG_WIRE_FE
                             MIG_SettingValue.Price_Wire_SS = xRowOpen.PRICE_EUR_KG_WIRE_SS
                             MIG_SettingValue.Price_Wire_ALMG5 = xRowOpen.PRICE_EUR_KG_WIRE_ALMG5
@@ -558,7 +558,7 @@ Public Class FrmMigSetting
                             MIG_SettingValue.Price_Wire_CUAL8 = xRowOpen.PRICE_EUR_KG_WIRE_CUAL8
                             MIG_SettingValue.Price_Wire_CUSI3 = xRowOpen.PRICE_EUR_KG_WIRE_CUSI3
                             MIG_SettingValue.Price_Wire_ALMGMN = xRowOpen.PRICE_EUR_KG_WIRE_ALMGMN
-                        ElseIf MIG_SettingValue.Type_Weight = 1 Then
+                        ElseIf MIG_SettingValue.Type_Weight = TYPE_WEIGHT_LB Then
                             MIG_SettingValue.Price_Wire_FE = xRowOpen.PRICE_EUR_LB_WIRE_FE
                             MIG_SettingValue.Price_Wire_SS = xRowOpen.PRICE_EUR_LB_WIRE_SS
                             MIG_SettingValue.Price_Wire_ALMG5 = xRowOpen.PRICE_EUR_LB_WIRE_ALMG5
@@ -576,11 +576,11 @@ Public Class FrmMigSetting
                         MIG_SettingValue.Price_Gas_ARCO2_9802 = xRowOpen.PRICE_EUR_LT_GAS_ARCO2_9802
                         MIG_SettingValue.Price_Gas_AR_100 = xRowOpen.PRICE_EUR_LT_GAS_AR_100
 
-                    ElseIf MIG_SettingValue.Type_Currency = 1 Then   'GBP
+                    ElseIf MIG_SettingValue.Type_Currency = TYPE_CURRENCY_GBP Then   'GBP
                         MIG_SettingValue.Price_Work = xRowOpen.PRICE_GBP_WORK
                         MIG_SettingValue.Price_Energy = xRowOpen.PRICE_GBP_ENERGY
 
-                        If MIG_SettingValue.Type_Weight = 0 Then
+                        If MIG_SettingValue.Type_Weight = TYPE_WEIGHT_KG Then
                             MIG_SettingValue.Price_Wire_FE = xRowOpen.PRICE_GBP_KG_WIRE_FE
                             MIG_SettingValue.Price_Wire_SS = xRowOpen.PRICE_GBP_KG_WIRE_SS
                             MIG_SettingValue.Price_Wire_ALMG5 = xRowOpen.PRICE_GBP_KG_WIRE_ALMG5
@@ -588,7 +588,7 @@ Public Class FrmMigSetting
                             MIG_SettingValue.Price_Wire_CUAL8 = xRowOpen.PRICE_GBP_KG_WIRE_CUAL8
                             MIG_SettingValue.Price_Wire_CUSI3 = xRowOpen.PRICE_GBP_KG_WIRE_CUSI3
                             MIG_SettingValue.Price_Wire_ALMGMN = xRowOpen.PRICE_GBP_KG_WIRE_ALMGMN
-                        ElseIf MIG_SettingValue.Type_Weight = 1 Then
+                        ElseIf MIG_SettingValue.Type_Weight = TYPE_WEIGHT_LB Then
                             MIG_SettingValue.Price_Wire_FE = xRowOpen.PRICE_GBP_LB_WIRE_FE
                             MIG_SettingValue.Price_Wire_SS = xRowOpen.PRICE_GBP_LB_WIRE_SS
                             MIG_SettingValue.Price_Wire_ALMG5 = xRowOpen.PRICE_GBP_LB_WIRE_ALMG5
@@ -605,11 +605,11 @@ Public Class FrmMigSetting
                         MIG_SettingValue.Price_Gas_ARO2_9802 = xRowOpen.PRICE_GBP_LT_GAS_ARO2_9802
                         MIG_SettingValue.Price_Gas_ARCO2_9802 = xRowOpen.PRICE_GBP_LT_GAS_ARCO2_9802
                         MIG_SettingValue.Price_Gas_AR_100 = xRowOpen.PRICE_GBP_LT_GAS_AR_100
-                    ElseIf MIG_SettingValue.Type_Currency = 2 Then   'USD
+                    ElseIf MIG_SettingValue.Type_Currency = TYPE_CURRENCY_USD Then   'USD
                         MIG_SettingValue.Price_Work = xRowOpen.PRICE_USD_WORK
                         MIG_SettingValue.Price_Energy = xRowOpen.PRICE_USD_ENERGY
 
-                        If MIG_SettingValue.Type_Weight = 0 Then
+                        If MIG_SettingValue.Type_Weight = TYPE_WEIGHT_KG Then
                             MIG_SettingValue.Price_Wire_FE = xRowOpen.PRICE_USD_KG_WIRE_FE
                             MIG_SettingValue.Price_Wire_SS = xRowOpen.PRICE_USD_KG_WIRE_SS
                             MIG_SettingValue.Price_Wire_ALMG5 = xRowOpen.PRICE_USD_KG_WIRE_ALMG5
@@ -617,7 +617,7 @@ Public Class FrmMigSetting
                             MIG_SettingValue.Price_Wire_CUAL8 = xRowOpen.PRICE_USD_KG_WIRE_CUAL8
                             MIG_SettingValue.Price_Wire_CUSI3 = xRowOpen.PRICE_USD_KG_WIRE_CUSI3
                             MIG_SettingValue.Price_Wire_ALMGMN = xRowOpen.PRICE_USD_KG_WIRE_ALMGMN
-                        ElseIf MIG_SettingValue.Type_Weight = 1 Then
+                        ElseIf MIG_SettingValue.Type_Weight = TYPE_WEIGHT_LB Then
                             MIG_SettingValue.Price_Wire_FE = xRowOpen.PRICE_USD_LB_WIRE_FE
                             MIG_SettingValue.Price_Wire_SS = xRowOpen.PRICE_USD_LB_WIRE_SS
                             MIG_SettingValue.Price_Wire_ALMG5 = xRowOpen.PRICE_USD_LB_WIRE_ALMG5
@@ -634,11 +634,11 @@ Public Class FrmMigSetting
                         MIG_SettingValue.Price_Gas_ARO2_9802 = xRowOpen.PRICE_USD_LT_GAS_ARO2_9802
                         MIG_SettingValue.Price_Gas_ARCO2_9802 = xRowOpen.PRICE_USD_LT_GAS_ARCO2_9802
                         MIG_SettingValue.Price_Gas_AR_100 = xRowOpen.PRICE_USD_LT_GAS_AR_100
-                    ElseIf MIG_SettingValue.Type_Currency = 3 Then   'BRL
+                    ElseIf MIG_SettingValue.Type_Currency = TYPE_CURRENCY_BRL Then   'BRL
                         MIG_SettingValue.Price_Work = xRowOpen.PRICE_BRL_WORK
                         MIG_SettingValue.Price_Energy = xRowOpen.PRICE_BRL_ENERGY
 
-                        If MIG_SettingValue.Type_Weight = 0 Then
+                        If MIG_SettingValue.Type_Weight = TYPE_WEIGHT_KG Then
                             MIG_SettingValue.Price_Wire_FE = xRowOpen.PRICE_BRL_KG_WIRE_FE
                             MIG_SettingValue.Price_Wire_SS = xRowOpen.PRICE_BRL_KG_WIRE_SS
                             MIG_SettingValue.Price_Wire_ALMG5 = xRowOpen.PRICE_BRL_KG_WIRE_ALMG5
@@ -646,7 +646,7 @@ Public Class FrmMigSetting
                             MIG_SettingValue.Price_Wire_CUAL8 = xRowOpen.PRICE_BRL_KG_WIRE_CUAL8
                             MIG_SettingValue.Price_Wire_CUSI3 = xRowOpen.PRICE_BRL_KG_WIRE_CUSI3
                             MIG_SettingValue.Price_Wire_ALMGMN = xRowOpen.PRICE_BRL_KG_WIRE_ALMGMN
-                        ElseIf MIG_SettingValue.Type_Weight = 1 Then
+                        ElseIf MIG_SettingValue.Type_Weight = TYPE_WEIGHT_LB Then
                             MIG_SettingValue.Price_Wire_FE = xRowOpen.PRICE_BRL_LB_WIRE_FE
                             MIG_SettingValue.Price_Wire_SS = xRowOpen.PRICE_BRL_LB_WIRE_SS
                             MIG_SettingValue.Price_Wire_ALMG5 = xRowOpen.PRICE_BRL_LB_WIRE_ALMG5
@@ -844,7 +844,7 @@ Public Class FrmMigSetting
         ds.ReadXml(AppDataPath, XmlReadMode.IgnoreSchema)
         If ds.MainMig.Rows.Count > 0 Then
 
-            If MIG_SettingValue.Type_Weight = 1 Then
+            If MIG_SettingValue.Type_Weight = TYPE_WEIGHT_LB Then
                 'SAVE VALUES WIRE
                 MIG_SettingValue.Ps_Wire_FE = xRowOpen.PS_LB_WIRE_FE
                 MIG_SettingValue.Ps_Wire_SS = xRowOpen.PS_LB_WIRE_SS
@@ -853,7 +853,7 @@ Public Class FrmMigSetting
                 MIG_SettingValue.Ps_Wire_CUAL8 = xRowOpen.PS_LB_WIRE_CUAL8
                 MIG_SettingValue.Ps_Wire_CUSI3 = xRowOpen.PS_LB_WIRE_CUSI3
                 MIG_SettingValue.Ps_Wire_ALMGMN = xRowOpen.PS_LB_WIRE_ALMGMN
-            ElseIf MIG_SettingValue.Type_Weight = 0 Then
+            ElseIf MIG_SettingValue.Type_Weight = TYPE_WEIGHT_KG Then
                 'SAVE VALUES WIRE
                 MIG_SettingValue.Ps_Wire_FE = xRowOpen.PS_KG_WIRE_FE
                 MIG_SettingValue.Ps_Wire_SS = xRowOpen.PS_KG_WIRE_SS
@@ -864,11 +864,11 @@ Public Class FrmMigSetting
                 MIG_SettingValue.Ps_Wire_ALMGMN = xRowOpen.PS_KG_WIRE_ALMGMN
             End If
 
-            If MIG_SettingValue.Type_Currency = 0 Then 'EUR
+            If MIG_SettingValue.Type_Currency = TYPE_CURRENCY_EUR Then 'EUR
                 MIG_SettingValue.Price_Work = xRowOpen.PRICE_EUR_WORK
                 MIG_SettingValue.Price_Energy = xRowOpen.PRICE_EUR_ENERGY
 
-                If MIG_SettingValue.Type_Weight = 0 Then
+                If MIG_SettingValue.Type_Weight = TYPE_WEIGHT_KG Then
                     MIG_SettingValue.Price_Wire_FE = xRowOpen.PRICE_EUR_KG_WIRE_FE
                     MIG_SettingValue.Price_Wire_SS = xRowOpen.PRICE_EUR_KG_WIRE_SS
                     MIG_SettingValue.Price_Wire_ALMG5 = xRowOpen.PRICE_EUR_KG_WIRE_ALMG5
@@ -894,11 +894,11 @@ Public Class FrmMigSetting
                 MIG_SettingValue.Price_Gas_ARCO2_9802 = xRowOpen.PRICE_EUR_LT_GAS_ARCO2_9802
                 MIG_SettingValue.Price_Gas_AR_100 = xRowOpen.PRICE_EUR_LT_GAS_AR_100
 
-            ElseIf MIG_SettingValue.Type_Currency = 1 Then   'GBP
+            ElseIf MIG_SettingValue.Type_Currency = TYPE_CURRENCY_GBP Then   'GBP
                 MIG_SettingValue.Price_Work = xRowOpen.PRICE_GBP_WORK
                 MIG_SettingValue.Price_Energy = xRowOpen.PRICE_GBP_ENERGY
 
-                If MIG_SettingValue.Type_Weight = 0 Then
+                If MIG_SettingValue.Type_Weight = TYPE_WEIGHT_KG Then
                     MIG_SettingValue.Price_Wire_FE = xRowOpen.PRICE_GBP_KG_WIRE_FE
                     MIG_SettingValue.Price_Wire_SS = xRowOpen.PRICE_GBP_KG_WIRE_SS
                     MIG_SettingValue.Price_Wire_ALMG5 = xRowOpen.PRICE_GBP_KG_WIRE_ALMG5
@@ -923,11 +923,11 @@ Public Class FrmMigSetting
                 MIG_SettingValue.Price_Gas_ARO2_9802 = xRowOpen.PRICE_GBP_LT_GAS_ARO2_9802
                 MIG_SettingValue.Price_Gas_ARCO2_9802 = xRowOpen.PRICE_GBP_LT_GAS_ARCO2_9802
                 MIG_SettingValue.Price_Gas_AR_100 = xRowOpen.PRICE_GBP_LT_GAS_AR_100
-            ElseIf MIG_SettingValue.Type_Currency = 2 Then   'USD
+            ElseIf MIG_SettingValue.Type_Currency = TYPE_CURRENCY_USD Then   'USD
                 MIG_SettingValue.Price_Work = xRowOpen.PRICE_USD_WORK
                 MIG_SettingValue.Price_Energy = xRowOpen.PRICE_USD_ENERGY
 
-                If MIG_SettingValue.Type_Weight = 0 Then
+                If MIG_SettingValue.Type_Weight = TYPE_WEIGHT_KG Then
                     MIG_SettingValue.Price_Wire_FE = xRowOpen.PRICE_USD_KG_WIRE_FE
                     MIG_SettingValue.Price_Wire_SS = xRowOpen.PRICE_USD_KG_WIRE_SS
                     MIG_SettingValue.Price_Wire_ALMG5 = xRowOpen.PRICE_USD_KG_WIRE_ALMG5
@@ -952,11 +952,11 @@ Public Class FrmMigSetting
                 MIG_SettingValue.Price_Gas_ARO2_9802 = xRowOpen.PRICE_USD_LT_GAS_ARO2_9802
                 MIG_SettingValue.Price_Gas_ARCO2_9802 = xRowOpen.PRICE_USD_LT_GAS_ARCO2_9802
                 MIG_SettingValue.Price_Gas_AR_100 = xRowOpen.PRICE_USD_LT_GAS_AR_100
-            ElseIf MIG_SettingValue.Type_Currency = 3 Then   'BRL
+            ElseIf MIG_SettingValue.Type_Currency = TYPE_CURRENCY_BRL Then   'BRL
                 MIG_SettingValue.Price_Work = xRowOpen.PRICE_BRL_WORK
                 MIG_SettingValue.Price_Energy = xRowOpen.PRICE_BRL_ENERGY
 
-                If MIG_SettingValue.Type_Weight = 0 Then
+                If MIG_SettingValue.Type_Weight = TYPE_WEIGHT_KG Then
                     MIG_SettingValue.Price_Wire_FE = xRowOpen.PRICE_BRL_KG_WIRE_FE
                     MIG_SettingValue.Price_Wire_SS = xRowOpen.PRICE_BRL_KG_WIRE_SS
                     MIG_SettingValue.Price_Wire_ALMG5 = xRowOpen.PRICE_BRL_KG_WIRE_ALMG5
@@ -1000,7 +1000,7 @@ Public Class FrmMigSetting
             ' The list is rebuilt from STR_TYPE_LANGUAGE, replacing the four designer items with
             ' two entries. A stored Type_Language outside 0 to 1 makes the SelectedIndex
             ' assignment throw.
-            For I As Byte = 0 To 1
+            For I As Byte = TYPE_LANGUAGE_MIN To TYPE_LANGUAGE_MAX
                 .Items.Add("   " & STR_TYPE_LANGUAGE(I))
             Next
             .SelectedIndex = MIG_SettingValue.Type_Language
@@ -1025,7 +1025,7 @@ Public Class FrmMigSetting
             .BackColor = CB_BACKCOLOR
             ' Four entries, indexes 0 to 3, which are the currency codes used by save and load. A
             ' stored value outside that range throws on SelectedIndex.
-            For I As Byte = 0 To 3
+            For I As Byte = TYPE_CURRENCY_MIN To TYPE_CURRENCY_MAX
                 .Items.Add("  " & STR_TYPE_CURRENCY(I))
             Next
             .SelectedIndex = MIG_SettingValue.Type_Currency
@@ -1052,7 +1052,7 @@ Public Class FrmMigSetting
             .Font = FD_ComboBox.Font
             .ForeColor = FD_ComboBox.Color
             .BackColor = CB_BACKCOLOR
-            For I As Byte = 0 To 1
+            For I As Byte = TYPE_MEASURE_MIN To TYPE_MEASURE_MAX
                 .Items.Add("  " & STR_TYPE_MEASURE(I))
             Next
             .SelectedIndex = MIG_SettingValue.Type_Measure
@@ -1076,7 +1076,7 @@ Public Class FrmMigSetting
             .ForeColor = FD_ComboBox.Color
             .BackColor = CB_BACKCOLOR
             ' Two entries: index 0 is kg and index 1 is lb, as used in the save and load branches.
-            For I As Byte = 0 To 1
+            For I As Byte = TYPE_WEIGHT_MIN To TYPE_WEIGHT_MAX
                 .Items.Add("  " & STR_TYPE_WEIGHT(I))
             Next
             .SelectedIndex = MIG_SettingValue.Type_Weight
@@ -1506,7 +1506,7 @@ Public Class FrmMigSetting
 
         ' Currencies 1 to 3 show 2900 with pressure unit 1 in the price header; currency 0 shows
         ' 200 with pressure unit 0.
-        If MIG_SettingValue.Type_Currency = 1 Or MIG_SettingValue.Type_Currency = 2 Or MIG_SettingValue.Type_Currency = 3 Then
+        If MIG_SettingValue.Type_Currency = TYPE_CURRENCY_GBP Or MIG_SettingValue.Type_Currency = TYPE_CURRENCY_USD Or MIG_SettingValue.Type_Currency = TYPE_CURRENCY_BRL Then
             DGV_Gas.Columns(1).HeaderText = STR_UNIT_CURRENCY(MIG_SettingValue.Type_Currency, 0) & STR_UNIT_L(2) & Environment.NewLine & GAS_PRESSURE_PSI & STR_UNIT_PRESSURE(1)
         Else
             DGV_Gas.Columns(1).HeaderText = STR_UNIT_CURRENCY(MIG_SettingValue.Type_Currency, 0) & STR_UNIT_L(2) & Environment.NewLine & GAS_PRESSURE_BAR & STR_UNIT_PRESSURE(0)

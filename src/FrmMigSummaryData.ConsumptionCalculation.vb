@@ -67,7 +67,7 @@ Partial Public Class FrmMigSummaryData
         L_Wire.Text = STR_WIRE(MIG_SettingValue.Type_Language)
         L_Gas.Text = STR_GAS(MIG_SettingValue.Type_Language)
         ' Only the unit label depends on Type_Measure. The averages below use column 13 as stored.
-        If MIG_SettingValue.Type_Measure = 1 Then
+        If MIG_SettingValue.Type_Measure = TYPE_MEASURE_INCH Then
             L_AvgWireSpeed.Text = STR_AVG & STR_WIRE_SPEED(MIG_SettingValue.Type_Language) & " " & STR_UNIT_INMIN(1)
         Else
             L_AvgWireSpeed.Text = STR_AVG & STR_WIRE_SPEED(MIG_SettingValue.Type_Language) & " " & STR_UNIT_MMIN(1)
@@ -218,7 +218,7 @@ Partial Public Class FrmMigSummaryData
                 ' When Type_Weight = 1, the wire weight is multiplied by 2.20462 pounds per
                 ' kilogram, so 1.5 becomes 3.30693. This matches the unit label set from
                 ' Type_Weight. The wire price in column 20 is added unchanged.
-                If MIG_SettingValue.Type_Weight = 1 Then
+                If MIG_SettingValue.Type_Weight = TYPE_WEIGHT_LB Then
                     Temp_WireConsumer += K_LIBBRA * Convert.ToDouble(MIG_StrRowDataDGV(Counter, 19))
                 Else
                     Temp_WireConsumer += MIG_StrRowDataDGV(Counter, 19)

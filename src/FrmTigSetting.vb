@@ -140,25 +140,25 @@ Public Class FrmTigSetting
 
         ' Branch values follow the currency combo order: 0 EUR, 1 GBP, 2 USD, 3 BRL, as the column
         ' names show. Only one currency's prices are saved per call.
-        If TIG_SettingValue.Type_Currency = 0 Then
+        If TIG_SettingValue.Type_Currency = TYPE_CURRENCY_EUR Then
 
             row.PRICE_EUR_ENERGY = TB_Energy.Text
             row.PRICE_EUR_WORK = TB_Work.Text
             row.PRICE_EUR_LT_GAS_AR_100 = DGV_Gas.Rows.Item(0).Cells.Item(1).Value
 
-        ElseIf TIG_SettingValue.Type_Currency = 1 Then
+        ElseIf TIG_SettingValue.Type_Currency = TYPE_CURRENCY_GBP Then
 
             row.PRICE_GBP_ENERGY = TB_Energy.Text
             row.PRICE_GBP_WORK = TB_Work.Text
             row.PRICE_GBP_LT_GAS_AR_100 = DGV_Gas.Rows.Item(0).Cells.Item(1).Value
 
-        ElseIf TIG_SettingValue.Type_Currency = 2 Then
+        ElseIf TIG_SettingValue.Type_Currency = TYPE_CURRENCY_USD Then
 
             row.PRICE_USD_ENERGY = TB_Energy.Text
             row.PRICE_USD_WORK = TB_Work.Text
             row.PRICE_USD_LT_GAS_AR_100 = DGV_Gas.Rows.Item(0).Cells.Item(1).Value
 
-        ElseIf TIG_SettingValue.Type_Currency = 3 Then
+        ElseIf TIG_SettingValue.Type_Currency = TYPE_CURRENCY_BRL Then
 
             row.PRICE_BRL_ENERGY = CDbl(TB_Energy.Text)
             row.PRICE_BRL_WORK = CDbl(TB_Work.Text)
@@ -218,25 +218,25 @@ Public Class FrmTigSetting
 
                     TIG_SettingValue.Flow_Gas_AR_100 = xRowOpen.FLOW_LT_GAS_AR_100
 
-                    If TIG_SettingValue.Type_Currency = 0 Then
+                    If TIG_SettingValue.Type_Currency = TYPE_CURRENCY_EUR Then
 
                         TIG_SettingValue.Price_Work = xRowOpen.PRICE_EUR_WORK
                         TIG_SettingValue.Price_Energy = xRowOpen.PRICE_EUR_ENERGY
                         TIG_SettingValue.Price_Gas_AR_100 = xRowOpen.PRICE_EUR_LT_GAS_AR_100
 
-                    ElseIf TIG_SettingValue.Type_Currency = 1 Then
+                    ElseIf TIG_SettingValue.Type_Currency = TYPE_CURRENCY_GBP Then
 
                         TIG_SettingValue.Price_Work = xRowOpen.PRICE_GBP_WORK
                         TIG_SettingValue.Price_Energy = xRowOpen.PRICE_GBP_ENERGY
                         TIG_SettingValue.Price_Gas_AR_100 = xRowOpen.PRICE_GBP_LT_GAS_AR_100
 
-                    ElseIf TIG_SettingValue.Type_Currency = 2 Then
+                    ElseIf TIG_SettingValue.Type_Currency = TYPE_CURRENCY_USD Then
 
                         TIG_SettingValue.Price_Work = xRowOpen.PRICE_USD_WORK
                         TIG_SettingValue.Price_Energy = xRowOpen.PRICE_USD_ENERGY
                         TIG_SettingValue.Price_Gas_AR_100 = xRowOpen.PRICE_USD_LT_GAS_AR_100
 
-                    ElseIf TIG_SettingValue.Type_Currency = 3 Then
+                    ElseIf TIG_SettingValue.Type_Currency = TYPE_CURRENCY_BRL Then
 
                         TIG_SettingValue.Price_Work = xRowOpen.PRICE_BRL_WORK
                         TIG_SettingValue.Price_Energy = xRowOpen.PRICE_BRL_ENERGY
@@ -319,25 +319,25 @@ Public Class FrmTigSetting
         ds.ReadXml(AppDataPath, XmlReadMode.IgnoreSchema)
         If ds.MainTig.Rows.Count > 0 Then
 
-            If TIG_SettingValue.Type_Currency = 0 Then
+            If TIG_SettingValue.Type_Currency = TYPE_CURRENCY_EUR Then
 
                 TIG_SettingValue.Price_Work = xRowOpen.PRICE_EUR_WORK
                 TIG_SettingValue.Price_Energy = xRowOpen.PRICE_EUR_ENERGY
                 TIG_SettingValue.Price_Gas_AR_100 = xRowOpen.PRICE_EUR_LT_GAS_AR_100
 
-            ElseIf TIG_SettingValue.Type_Currency = 1 Then
+            ElseIf TIG_SettingValue.Type_Currency = TYPE_CURRENCY_GBP Then
 
                 TIG_SettingValue.Price_Work = xRowOpen.PRICE_GBP_WORK
                 TIG_SettingValue.Price_Energy = xRowOpen.PRICE_GBP_ENERGY
                 TIG_SettingValue.Price_Gas_AR_100 = xRowOpen.PRICE_GBP_LT_GAS_AR_100
 
-            ElseIf TIG_SettingValue.Type_Currency = 2 Then
+            ElseIf TIG_SettingValue.Type_Currency = TYPE_CURRENCY_USD Then
 
                 TIG_SettingValue.Price_Work = xRowOpen.PRICE_USD_WORK
                 TIG_SettingValue.Price_Energy = xRowOpen.PRICE_USD_ENERGY
                 TIG_SettingValue.Price_Gas_AR_100 = xRowOpen.PRICE_USD_LT_GAS_AR_100
 
-            ElseIf TIG_SettingValue.Type_Currency = 3 Then
+            ElseIf TIG_SettingValue.Type_Currency = TYPE_CURRENCY_BRL Then
 
                 TIG_SettingValue.Price_Work = xRowOpen.PRICE_BRL_WORK
                 TIG_SettingValue.Price_Energy = xRowOpen.PRICE_BRL_ENERGY
@@ -363,7 +363,7 @@ Public Class FrmTigSetting
             .BackColor = CB_BACKCOLOR
 
             'TYPE LANGUAGE
-            For I_R As Byte = 0 To 1 Step 1
+            For I_R As Byte = TYPE_LANGUAGE_MIN To TYPE_LANGUAGE_MAX Step 1
 
                 ' Only two languages are listed, so Type_Language must be 0 or 1 here or setting
                 ' SelectedIndex throws. The leading spaces only pad the displayed text.
@@ -400,7 +400,7 @@ Public Class FrmTigSetting
             .BackColor = CB_BACKCOLOR
 
             'TYPE CURRENCY
-            For I_R As Byte = 0 To 3 Step 1
+            For I_R As Byte = TYPE_CURRENCY_MIN To TYPE_CURRENCY_MAX Step 1
 
                 ' Four entries, indices 0 to 3, which must match the currency branches in
                 ' SaveConfig and OpenConfig.
@@ -774,7 +774,7 @@ Public Class FrmTigSetting
 
         ' Currencies 1 to 3 show a different pressure figure and unit in the price header than
         ' currency 0.
-        If TIG_SettingValue.Type_Currency = 1 Or TIG_SettingValue.Type_Currency = 2 Or TIG_SettingValue.Type_Currency = 3 Then
+        If TIG_SettingValue.Type_Currency = TYPE_CURRENCY_GBP Or TIG_SettingValue.Type_Currency = TYPE_CURRENCY_USD Or TIG_SettingValue.Type_Currency = TYPE_CURRENCY_BRL Then
 
             DGV_Gas.Columns(1).HeaderText = STR_UNIT_CURRENCY(TIG_SettingValue.Type_Currency, 0) & STR_UNIT_L(2) & Environment.NewLine & GAS_PRESSURE_PSI & STR_UNIT_PRESSURE(1)
 

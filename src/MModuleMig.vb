@@ -189,7 +189,7 @@ Module MModuleMig
     Public Function ImgCodeWire(ByVal Value As String, ByVal EmptyIcon As Boolean) As Bitmap
         ' Type_Measure = 1 selects the inch icons, and any other value, including 0, selects the
         ' millimetre icons. Codes 1 to 6 name the same wire in both tables; only the unit differs.
-        If MIG_SettingValue.Type_Measure = 1 Then
+        If MIG_SettingValue.Type_Measure = TYPE_MEASURE_INCH Then
             Select Case CInt(Value)
                 Case 1
                     Return My.Resources.ICON_D06_INCH_S
@@ -241,7 +241,7 @@ Module MModuleMig
     Public Function StrCodeWire(ByVal Value As String, ByVal EmptyIcon As Boolean) As String
         ' This uses the same unit switch as ImgCodeWire. The inch and millimetre labels are paired
         ' by code; for example, code 5 is "0.045 inch" or "1.2 mm".
-        If MIG_SettingValue.Type_Measure = 1 Then
+        If MIG_SettingValue.Type_Measure = TYPE_MEASURE_INCH Then
             Select Case CInt(Value)
                 Case 1
                     Return "0.025 inch"
