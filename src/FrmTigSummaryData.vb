@@ -469,7 +469,7 @@ Public Class FrmTigSummaryData
                 EnergyPrice += TIG_StrRowDataDGV(r1, 19)
 
                 ' Process code 5 adds nothing to the gas sums. What earlier rows added is kept.
-                If (TIG_StrRowDataDGV(r1, 8) <> 5) Then
+                If (TIG_StrRowDataDGV(r1, 8) <> TIG_PROCESS_CODE.MMA) Then
                     GasConsumer += TIG_StrRowDataDGV(r1, 16)
                     GasPrice += TIG_StrRowDataDGV(r1, 17)
                 End If

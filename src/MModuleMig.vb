@@ -422,7 +422,7 @@ Module MModuleMig
         '=====================================
         ' MMA/TIG
         '=====================================
-        If MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, 8) = 30 Or MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, 8) = 31 Then
+        If MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, 8) = MIG_PROCESS_CODE.MMA Or MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, 8) = MIG_PROCESS_CODE.TIG_DCLIFT Then
             ' The MMA/TIG test reads column 8 of the row in the global MIG_ValueDataDGV.nRow,
             ' while the firmware tests below use the Row argument, so both must refer to the same
             ' row. Process codes 30 and 31 take no torch, so they return MISSING without parsing
@@ -503,7 +503,7 @@ Module MModuleMig
         '=====================================
         ' MMA/TIG
         '=====================================
-        If MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, 8) = 30 Or MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, 8) = 31 Then
+        If MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, 8) = MIG_PROCESS_CODE.MMA Or MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow, 8) = MIG_PROCESS_CODE.TIG_DCLIFT Then
             ' MMA/TIG returns empty text here rather than "MISSING". The row rule is the same as
             ' in ImgCodeTorch: the global nRow is used for the process and Row for the firmware.
             Return ""
