@@ -110,7 +110,7 @@ Partial Public Class FrmMigSummaryData
 
         ' There are six slots for each list. The "0" written here marks a slot as free for the
         ' loops below, and unused slots are passed on as "0" to the image functions.
-        For Counter = 0 To 5
+        For Counter = 0 To MIG_IMG_MAX_SUMMARYDATA - 1
             MIG_StrProcessCode(Counter) = "0"
             MIG_StrMaterialCode(Counter) = "0"
             MIG_StrWireCode(Counter) = "0"
@@ -138,7 +138,7 @@ Partial Public Class FrmMigSummaryData
                 Temp_EndTime = MIG_StrRowDataDGV(Counter, 5)
 
                 CheckProcess = 0
-                For Counter2 = 0 To 5
+                For Counter2 = 0 To MIG_IMG_MAX_SUMMARYDATA - 1
                     ' Slots fill in order and "0" marks a free one, so reaching a "0" slot means
                     ' the process code has not been seen yet. If all six slots hold other codes,
                     ' this row adds nothing to the averages.
@@ -161,7 +161,7 @@ Partial Public Class FrmMigSummaryData
                     End If
                 Next
 
-                For Counter2 = 0 To 5
+                For Counter2 = 0 To MIG_IMG_MAX_SUMMARYDATA - 1
                     ' When the process was new (CheckProcess = 1), the match test is skipped and
                     ' the material goes into the next free slot even if it is already listed.
                     ' Otherwise it is added only when not yet present. The wire and gas loops
@@ -175,7 +175,7 @@ Partial Public Class FrmMigSummaryData
                         Exit For
                     End If
                 Next
-                For Counter2 = 0 To 5
+                For Counter2 = 0 To MIG_IMG_MAX_SUMMARYDATA - 1
                     If MIG_StrRowDataDGV(Counter, 10) <> MIG_StrWireCode(Counter2) Or CheckProcess = 1 Then
                         If MIG_StrWireCode(Counter2) = "0" Then
                             MIG_StrWireCode(Counter2) = MIG_StrRowDataDGV(Counter, 10)
@@ -185,7 +185,7 @@ Partial Public Class FrmMigSummaryData
                         Exit For
                     End If
                 Next
-                For Counter2 = 0 To 5
+                For Counter2 = 0 To MIG_IMG_MAX_SUMMARYDATA - 1
                     If MIG_StrRowDataDGV(Counter, 11) <> MIG_StrGasCode(Counter2) Or CheckProcess = 1 Then
                         If MIG_StrGasCode(Counter2) = "0" Then
                             MIG_StrGasCode(Counter2) = MIG_StrRowDataDGV(Counter, 11)

@@ -382,7 +382,7 @@ Public Class FrmTigSummaryData
 
         ' There are six icon slots. Unused slots keep these codes, which are the same ones a
         ' duplicate slot is set back to below. TIG_StrGasCode is only cleared here.
-        For r1 = 0 To 5
+        For r1 = 0 To TIG_IMG_MAX_SUMMARYDATA - 1
             TIG_StrProcessCode(r1) = "0"
             TIG_StrWeldingTypeCode(r1) = "99"
             TIG_StrWaveformPolarityCode(r1) = "99"
@@ -413,7 +413,7 @@ Public Class FrmTigSummaryData
 
                 ' Once six distinct combinations are stored, later rows are no longer compared,
                 ' but they still add to all sums.
-                If Write_ProcessRowCount <= 5 Then
+                If Write_ProcessRowCount < TIG_IMG_MAX_SUMMARYDATA Then
 
                     ' The row's process, type and waveform codes are written into the next free
                     ' slot first, then compared with each earlier slot.
