@@ -355,9 +355,8 @@ Public Class FrmMigGraphic
         Dim MinY3 As Double = 1000
         Dim MaxY3 As Double = 0
 
-        ' The number of plotted points: counted in the current loop and set again from the
-        ' kept-row count before the X step below, so it holds the point count whichever series
-        ' are plotted.
+        ' The number of plotted points, taken from the kept-row count before the X step below, so
+        ' it holds the point count whichever series are plotted.
         Dim PointCount As Integer = 0
         ' Every rebuild starts from an empty chart: series, area and annotations are all
         ' recreated. Cursor, zoom and measure settings made on the old area are therefore gone and
@@ -386,8 +385,6 @@ Public Class FrmMigGraphic
                     If MaxY1 <= Value Then
                         MaxY1 = Value
                     End If
-
-                    PointCount += 1
                 End If
             Next
 
