@@ -683,8 +683,8 @@ Public Class FrmMigMenu
                 FrmMigMenu_StrRowDataDGV_AddValues(MIG_ValueDataDGV.nRow, 0, False)
                 MIG_ValueDataDGV.nRow += 1
             Else
-                ' The end time shown is column 18 of the filter row before the current one.
-                MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow - 1, 5) = MIG_StrRowDataFilter(MIG_ValueDataFilter.nRow - 1, 18)
+                ' Overwritten on every row, so the end time is column 18 of the job's last row.
+                MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow - 1, 5) = MIG_StrRowDataFilter(MIG_ValueDataFilter.nRow, 18)
             End If
             ' Overwritten on every row, so the job keeps the alarm code of its last row.
             MIG_StrRowDataDGV(MIG_ValueDataDGV.nRow - 1, 17) = MIG_StrRowDataFilter(MIG_ValueDataFilter.nRow, 15)        'Allarmi

@@ -547,7 +547,7 @@ Partial Public Class FrmTigMenu
                 FrmTigMenu_StrRowDataDGV_AddValues(TIG_ValueDataDGV.nRow, 0, False)
                 TIG_ValueDataDGV.nRow += 1
             Else
-                TIG_StrRowDataDGV(TIG_ValueDataDGV.nRow - 1, 5) = TIG_StrRowDataFilter(TIG_ValueDataFilter.nRow - 1, 17)
+                TIG_StrRowDataDGV(TIG_ValueDataDGV.nRow - 1, 5) = TIG_StrRowDataFilter(TIG_ValueDataFilter.nRow, 17)
             End If
             ' This is overwritten on every record, so the job shows the alarm field of its last
             ' record.

@@ -59,8 +59,8 @@ Public Class MigMenuTests
                   Open("mig_v4_electromig330.log")
                   ' The second job lasts under a second and the job-time filter 0 drops it.
                   Assert.Equal(2, Menu.DGV_Mig.RowCount)
-                  Assert.Equal({"1", "False", "S00503", "24-05-13", "10:00:00.0", "00:00:03", "8,5", "168", "20,6", "NO"},
-                               {Cell(0, 0), Cell(1, 0), Cell(2, 0), Cell(3, 0), Cell(4, 0), Cell(6, 0), Cell(13, 0), Cell(14, 0), Cell(15, 0), Cell(17, 0)})
+                  Assert.Equal({"1", "False", "S00503", "24-05-13", "10:00:00.0", "10:00:03.5", "00:00:03", "8,5", "168", "20,6", "NO"},
+                               {Cell(0, 0), Cell(1, 0), Cell(2, 0), Cell(3, 0), Cell(4, 0), Cell(5, 0), Cell(6, 0), Cell(13, 0), Cell(14, 0), Cell(15, 0), Cell(17, 0)})
                   ' Wire, gas, energy and work of the first job: 8 samples of 0.5 s.
                   Assert.Equal({"0,003544", "0,005488", "0,4", "0,00384", "0,00384", "0,000883", "0,044448"},
                                {Cell(18, 0), Cell(19, 0), Cell(20, 0), Cell(21, 0), Cell(22, 0), Cell(23, 0), Cell(24, 0)})

@@ -61,8 +61,8 @@ Public Class TigMenuTests
                   Assert.True({Menu.TSSL_FileName, Menu.TSSL_SN, Menu.TSSL_Name}.All(Function(label) label.Visible))
                   ' Job 1: 8 samples of 0.5 s from 09:15:00, 6 l/min of argon at 1.12 per 200 l,
                   ' 0.23 per kWh, 40 per hour of work.
-                  Assert.Equal({"1", "False", "S00601", "24-05-14", "09:15:00.0", "00:00:03", "00:00:00", "NO"},
-                               {Cell(0, 0), Cell(1, 0), Cell(2, 0), Cell(3, 0), Cell(4, 0), Cell(6, 0), Cell(7, 0), Cell(14, 0)})
+                  Assert.Equal({"1", "False", "S00601", "24-05-14", "09:15:00.0", "09:15:03.5", "00:00:03", "00:00:00", "NO"},
+                               {Cell(0, 0), Cell(1, 0), Cell(2, 0), Cell(3, 0), Cell(4, 0), Cell(5, 0), Cell(6, 0), Cell(7, 0), Cell(14, 0)})
                   Assert.Equal({"0,4", "0,00224", "0,001635", "0,000378", "0,044448", "0"},
                                {Cell(15, 0), Cell(16, 0), Cell(17, 0), Cell(18, 0), Cell(19, 0), Cell(20, 0)})
                   For col = 8 To 13
