@@ -1391,7 +1391,7 @@ Public Class FrmMigSetting
         ' into the price cell. Backspace (8) and comma (44) pass; every other non-digit key is
         ' swallowed.
         If Key = 46 Then e.KeyChar = ","
-        If Not IsNumeric(e.KeyChar) And (Key <> 8) And (Key <> 44) Then e.Handled = True
+        If Not IsNumeric(e.KeyChar) And (Key <> 8) And (e.KeyChar <> ",") Then e.Handled = True
     End Sub
 
     Private Sub TextBox1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox1.KeyPress
@@ -1462,7 +1462,7 @@ Public Class FrmMigSetting
     Private Sub DGV_Gas_KeyPress(sender As Object, e As KeyPressEventArgs) Handles DGV_Gas.KeyPress
         Dim Key As Short = Asc(e.KeyChar)
         If Key = 46 Then e.KeyChar = ","
-        If Not IsNumeric(e.KeyChar) And (Key <> 8) And (Key <> 44) Then e.Handled = True
+        If Not IsNumeric(e.KeyChar) And (Key <> 8) And (e.KeyChar <> ",") Then e.Handled = True
     End Sub
 
 #End Region

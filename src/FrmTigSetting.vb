@@ -696,7 +696,7 @@ Public Class FrmTigSetting
 
         If C = 46 Then e.KeyChar = ","
 
-        If Not IsNumeric(e.KeyChar) And C <> 8 And C <> 44 Then e.Handled = True
+        If Not IsNumeric(e.KeyChar) And C <> 8 And e.KeyChar <> "," Then e.Handled = True
 
     End Sub
 
@@ -733,7 +733,7 @@ Public Class FrmTigSetting
 
         If C = 46 Then e.KeyChar = ","
 
-        If Not IsNumeric(e.KeyChar) And C <> 8 And C <> 44 Then e.Handled = True
+        If Not IsNumeric(e.KeyChar) And C <> 8 And e.KeyChar <> "," Then e.Handled = True
 
     End Sub
 

@@ -174,6 +174,12 @@ Public Class MigMenuTests
                   Open("mig_v4_electromig330.log")
                   Ui.OnForm.Enqueue(Sub(f)
                                         Dim s = DirectCast(f, FrmMigSetting)
+                                        ' A dot typed in a wire or gas price cell is kept, as a comma.
+                                        For Each handler In {"DGV_Wire_KeyPress", "DGV_Gas_KeyPress"}
+                                            Dim dot As New KeyPressEventArgs("."c)
+                                            Ui.Run(s, handler, Nothing, dot)
+                                            Assert.Equal({",", "False"}, {CStr(dot.KeyChar), CStr(dot.Handled)})
+                                        Next
                                         s.TB_FilterJob.Text = "2,5"
                                         s.CB_Language.SelectedIndex = 1
                                         Ui.Click(s, "BT_Save_Click")

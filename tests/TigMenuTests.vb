@@ -231,6 +231,12 @@ Public Class TigMenuTests
                                          CStr(TIG_SettingValue.Change_Time_Setup)}
                   Ui.OnForm.Enqueue(Sub(f)
                                         Dim s = DirectCast(f, FrmTigSetting)
+                                        ' A dot typed in the price cell is kept, as a comma, by each of its handlers.
+                                        For Each handler In {"DGV_Gas_KeyPress", "DGV_Gas_KeyPress1"}
+                                            Dim dot As New KeyPressEventArgs("."c)
+                                            Ui.Run(s, handler, Nothing, dot)
+                                            Assert.Equal({",", "False"}, {CStr(dot.KeyChar), CStr(dot.Handled)})
+                                        Next
                                         s.CB_Language.SelectedIndex = 1
                                         s.CB_Currency.SelectedIndex = 2
                                         Ui.Run(s, "CB_Currency_SelectionChangeCommitted", s.CB_Currency, EventArgs.Empty)
