@@ -66,7 +66,13 @@ Public Class FrmMigSetting
 #Region "BUTTO SAVE - RESTORES - BACK"
 
     Private Sub BT_Save_Click(sender As Object, e As EventArgs) Handles BT_Save.Click
-        FrmSetting_SaveConfig()
+        Try
+            FrmSetting_SaveConfig()
+        Catch ex As InvalidCastException
+            ' An empty or unreadable value: nothing is written to the file. The values assigned
+            ' before it stay in memory, as the combo boxes' choices do until Save.
+            MessageBox.Show(ex.Message, STR_ERROR(MIG_SettingValue.Type_Language), MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
     End Sub
 
     ''' <summary>

@@ -46,7 +46,13 @@ Public Class FrmTigSetting
 
     Private Sub BT_Save_Click(sender As Object, e As EventArgs) Handles BT_Save.Click
 
-        Call FrmSetting_SaveConfig()
+        Try
+            Call FrmSetting_SaveConfig()
+        Catch ex As InvalidCastException
+            ' An empty or unreadable value: nothing is written to the file. The values assigned
+            ' before it stay in memory, as the combo boxes' choices do until Save.
+            MessageBox.Show(ex.Message, STR_ERROR(TIG_SettingValue.Type_Language), MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
 
     End Sub
 

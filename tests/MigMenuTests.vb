@@ -180,6 +180,11 @@ Public Class MigMenuTests
                                             Ui.Run(s, handler, Nothing, dot)
                                             Assert.Equal({",", "False"}, {CStr(dot.KeyChar), CStr(dot.Handled)})
                                         Next
+                                        ' An emptied time box: SAVE shows the error and the window still answers.
+                                        s.TB_GasChange.Text = ""
+                                        Ui.Click(s, "BT_Save_Click")
+                                        Assert.Single(Ui.Messages)
+                                        s.TB_GasChange.Text = "2"
                                         s.TB_FilterJob.Text = "2,5"
                                         s.CB_Language.SelectedIndex = 1
                                         Ui.Click(s, "BT_Save_Click")

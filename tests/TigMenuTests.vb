@@ -237,6 +237,11 @@ Public Class TigMenuTests
                                             Ui.Run(s, handler, Nothing, dot)
                                             Assert.Equal({",", "False"}, {CStr(dot.KeyChar), CStr(dot.Handled)})
                                         Next
+                                        ' An emptied time box: SAVE shows the error and the window still answers.
+                                        s.TB_GasChange.Text = ""
+                                        Ui.Click(s, "BT_Save_Click")
+                                        Assert.Single(Ui.Messages)
+                                        s.TB_GasChange.Text = "2"
                                         s.CB_Language.SelectedIndex = 1
                                         s.CB_Currency.SelectedIndex = 2
                                         Ui.Run(s, "CB_Currency_SelectionChangeCommitted", s.CB_Currency, EventArgs.Empty)
